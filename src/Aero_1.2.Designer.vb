@@ -1,0 +1,67 @@
+Partial Class Aero_1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txt_CAP_Area As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents lbl_Intake_VEL As System.Windows.Forms.Label
+    Friend WithEvents Label140 As System.Windows.Forms.Label
+    Friend WithEvents Btn_Show_Stored As System.Windows.Forms.ToolStripButton
+    Friend WithEvents OnlineHelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Txt_SL_Press As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_SL_Temp As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_SL_Viscosity As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Intake_Rec As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_IntakeVel As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_IMF As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Bypass_Ratio As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Fan_ExitVel As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Fan_ExitMach As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Fan_ExitTemp As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Fan_Eff As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Fan_PR As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Fan_Mdot As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_NozzCD As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_FuzJuncWidth As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_LE_Sweep As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_SemiSpan As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_TipChord As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_RootChord As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_MachLENormal As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Aratio As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Re As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_MAC As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_WingAreaWet As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_WingAreaRef As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_WingSpan As System.Windows.Forms.TextBox
+    Friend WithEvents Shock As System.Windows.Forms.TabPage
+    Friend WithEvents ShockClicker As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GroupBox16 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox14 As System.Windows.Forms.GroupBox
+    Friend WithEvents Cmb_Shock_Theta As System.Windows.Forms.ComboBox
+    Friend WithEvents Btn_Calc_NorShk As System.Windows.Forms.Button
+    Friend WithEvents Btn_Calc_OblShk As System.Windows.Forms.Button
+    Friend WithEvents Label161 As System.Windows.Forms.Label
+    Friend WithEvents Label160 As System.Windows.Forms.Label
+    Friend WithEvents Label159 As System.Windows.Forms.Label
+    Friend WithEvents Label158 As System.Windows.Forms.Label
+    Friend WithEvents Label151 As System.Windows.Forms.Label
+    Friend WithEvents Label152 As System.Windows.Forms.Label
+    Friend WithEvents Label153 As System.Windows.Forms.Label
+    Friend WithEvents Txt_Shock_6 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Shock_5 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Shock_4 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Shock_3 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Shock_2 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Shock_1 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Shock_0 As System.Windows.Forms.TextBox
+    Friend WithEvents Label163 As System.Windows.Forms.Label
+    Friend WithEvents Label162 As System.Windows.Forms.Label
+    Friend WithEvents Txt_Shock_7 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Shock_8 As System.Windows.Forms.TextBox
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Radio_Obl_Weak As System.Windows.Forms.RadioButton
+    Friend WithEvents Radio_Obl_Strong As System.Windows.Forms.RadioButton
+    Friend WithEvents Txt_Shock_10 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Shock_9 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Shock_12 As System.Windows.Forms.TextBox
+
+End Class
