@@ -238,7 +238,7 @@ Partial Public Class Aero_1
         Fan_mdot = Nothing
         Ts_13 = Nothing
         Ma_13 = Nothing
-        v_13 = Nothing
+        v_16 = Nothing
         Fan_PR = Nothing
         PolyEff_Fan = Nothing
         'Done at this point here becuase when var wiped but textbox kept current data and

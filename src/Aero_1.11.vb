@@ -227,7 +227,7 @@ Partial Public Class Aero_1
             ' Speed of sound a = sqrt(gamma R T) at the fan exit static temperature, with
             ' Constants(0) in the place of R.
             a_13 = (Gamma_funct_T(Temp_T) * Constants(0) * Ts_13) ^ 0.5
-            v_13 = Ma_13 * a_13
+            v_16 = Ma_13 * a_13
 
             ' The compressor stage reads only Po_2_5 and To_2_5, so both branches must set them
             ' before the core calculation.
@@ -277,7 +277,7 @@ Partial Public Class Aero_1
         ' Same fixed six-pass scheme as the fan: gamma starts at the ambient temperature, then
         ' follows the latest To_3.
         For Counter = 0 To 5
-            To_3 = CDec(Compressor_Ratio ^ ((Gamma_funct_T(Temp_T) - 1) / Gamma_funct_T(Temp_T) * Eff_Comp)) * To_2_5
+            To_3 = CDec(Compressor_Ratio ^ ((Gamma_funct_T(Temp_T) - 1) / (Gamma_funct_T(Temp_T) * Eff_Comp))) * To_2_5
             Temp_T = To_3
             Debug.WriteLine("Core Calc - To_3 iteration - To_3= " & To_3 & " Iter " & Counter)
             'Run the loop 6 times
@@ -334,10 +334,10 @@ Partial Public Class Aero_1
         txt_StagPress.Text = StagPress.ToString(Press_DP)
 
         ' Written in both engine modes. In turbojet mode nothing in this routine updates Ts_13,
-        ' Ma_13 or v_13.
+        ' Ma_13 or v_16.
         Txt_Fan_ExitTemp.Text = Ts_13.ToString(Temp_DP)
         Txt_Fan_ExitMach.Text = Ma_13.ToString(Mach_DP)
-        Txt_Fan_ExitVel.Text = v_13.ToString(Vel_DP)
+        Txt_Fan_ExitVel.Text = v_16.ToString(Vel_DP)
 
         'Calculate nozzle Exit area - the press function is used to calculate the press at different altitudes
         Call Btn_CalcExitArea_Click(Nothing, Nothing)
@@ -473,12 +473,12 @@ Partial Public Class Aero_1
         Txt_Altitude.Text = Trck_altitude.Value
     End Sub
 
-    Private Sub Txt_NozzCD_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub Txt_NozzCD_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_NozzCD.KeyPress
         'Used to mask certain characters out of the text box
         Mask_txt_1(e, ActiveControl)
     End Sub
 
-    Private Sub Txt_NozzCD_TextChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub Txt_NozzCD_TextChanged(sender As System.Object, e As System.EventArgs) Handles Txt_NozzCD.TextChanged
 
         'This is an important section as it allows for both the nozzle
         'diameter determinations to be calculated in another function
@@ -503,17 +503,17 @@ Partial Public Class Aero_1
         frmEngineDiagram.ShowDialog()
     End Sub
 
-    Private Sub Txt_Fan_PR_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub Txt_Fan_PR_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Fan_PR.KeyPress
         'Used to mask certain characters out of the text box
         Mask_txt_1(e, ActiveControl)
     End Sub
 
-    Private Sub Txt_Fan_Eff_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub Txt_Fan_Eff_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Fan_Eff.KeyPress
         'Used to mask certain characters out of the text box
         Mask_txt_1(e, ActiveControl)
     End Sub
 
-    Private Sub Txt_Fan_PR_Leave(sender As System.Object, e As System.EventArgs)
+    Private Sub Txt_Fan_PR_Leave(sender As System.Object, e As System.EventArgs) Handles Txt_Fan_PR.Leave
 
         Dim PolyEff_Fan As Decimal
         ' The local holds the fan pressure ratio and hides the class member of the same name. This

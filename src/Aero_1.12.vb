@@ -45,8 +45,8 @@ Partial Public Class Aero_1
             MessageBox.Show("Ramp angle is greater than max value of " & Limits(17).ToString(Degrees_DP), "Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             ' The clamped angle is written back to the box and the data, but nothing is
             ' calculated. The next click runs with the clamped value.
-            Cmb_Shock_Theta.Text = Math.Round(Limits(17), 1)
-            DataOblShocks(0) = Math.Round(Limits(17), 1)
+            Cmb_Shock_Theta.Text = Math.Truncate(Limits(17) * 10) / 10
+            DataOblShocks(0) = Math.Truncate(Limits(17) * 10) / 10
             Exit Sub
         Else
             ' The stored angle only changes once the limit check has passed.

@@ -582,7 +582,7 @@ Partial Public Class Aero_1
 
     End Sub
 
-    Private Sub Txt_Nozz_mdot_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Txt_Nozz_mdot_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_Nozz_mdot.TextChanged
         TestNozzMdot()
     End Sub
 

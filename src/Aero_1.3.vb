@@ -56,6 +56,7 @@ Partial Public Class Aero_1
                 'An engine core was selected
                 If Radio_EngCore.Checked = True Then
                     TestIMF()
+                    Nozz_Mdot = EngCore_mdot
 
                     ThroatArea = Func_SubthroatArea(StagDens, StagTemp, NPR, Nozz_Mdot)
                     Txt_ThroatArea_Input.Text = ThroatArea.ToString(Area_DP)
@@ -105,6 +106,7 @@ Partial Public Class Aero_1
                 txt_ExitTemp.Text = String.Empty
                 txt_ExitDens.Text = String.Empty
                 txt_Exit_Visc.Text = String.Empty
+                txt_Exit_gamma.Text = String.Empty
                 txt_Exita.Text = String.Empty
                 txt_ExitU.Text = String.Empty
 
@@ -153,6 +155,7 @@ Partial Public Class Aero_1
                     txt_Dia_Input.Text = ThroatDia.ToString(Metres_DP)
                 End If
 
+                Txt_ExitRecAR.ReadOnly = False
                 ' The fixed 20 passes start from the stagnation gamma. No convergence test ends
                 ' the loop early.
                 ExitGamma = StagGamma
@@ -249,7 +252,7 @@ Partial Public Class Aero_1
         Nozz_MdotReal = Nozz_Mdot * NozzCD
         Txt_Nozz_Mdotreal.Text = Nozz_MdotReal.ToString(mdot_DP)
     End Sub
-    Private Sub Txt_SL_Press_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Txt_SL_Press_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_SL_Press.TextChanged
         TestSLPressure()
     End Sub
     ''' <summary>
@@ -274,7 +277,7 @@ Partial Public Class Aero_1
         End If
 
     End Sub
-    Private Sub Txt_SL_Temp_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Txt_SL_Temp_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_SL_Temp.TextChanged
         TestSLTemp()
     End Sub
     ''' <summary>
@@ -295,7 +298,7 @@ Partial Public Class Aero_1
         End If
     End Sub
 
-    Private Sub Txt_SL_Viscosity_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Txt_SL_Viscosity_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_SL_Viscosity.TextChanged
         TestSLVisc()
     End Sub
     ''' <summary>
@@ -316,7 +319,7 @@ Partial Public Class Aero_1
         End If
     End Sub
 
-    Private Sub Txt_Intake_Rec_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Txt_Intake_Rec_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_Intake_Rec.TextChanged
         TestIntakRec()
     End Sub
     Private Sub TestIntakRec()

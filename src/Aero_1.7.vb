@@ -316,13 +316,13 @@ Partial Public Class Aero_1
         End If
     End Sub
 
-    Private Sub Txt_IMF_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub Txt_IMF_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_IMF.KeyPress
         Dim ctl As Control = Me.ActiveControl
         Mask_txt_1(e, ctl)
         Me.ActiveControl = ctl
     End Sub
 
-    Private Sub Txt_IMF_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Txt_IMF_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txt_IMF.TextChanged
         ' Density is checked first because it is the divisor in the capture-area line below.
         If String.IsNullOrEmpty(txt_Alt_Dens.Text) Then
             Alt_Dens = Nothing

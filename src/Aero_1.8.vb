@@ -187,23 +187,23 @@ Partial Public Class Aero_1
         Mask_txt_1(e, ActiveControl)
     End Sub
 
-    Private Sub Txt_RootChord_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub Txt_RootChord_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_RootChord.KeyPress
         Mask_txt_1(e, ActiveControl)
     End Sub
 
-    Private Sub Txt_TipChord_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub Txt_TipChord_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_TipChord.KeyPress
         Mask_txt_1(e, ActiveControl)
     End Sub
 
-    Private Sub Txt_SemiSpan_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub Txt_SemiSpan_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_SemiSpan.KeyPress
         Mask_txt_1(e, ActiveControl)
     End Sub
 
-    Private Sub Txt_LE_Sweep_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub Txt_LE_Sweep_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_LE_Sweep.KeyPress
         Mask_txt_1(e, ActiveControl)
     End Sub
 
-    Private Sub Txt_FuzJuncWidth_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub Txt_FuzJuncWidth_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_FuzJuncWidth.KeyPress
         Mask_txt_1(e, ActiveControl)
     End Sub
 

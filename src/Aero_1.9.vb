@@ -742,7 +742,7 @@ Partial Public Class Aero_1
     ''' checks treat backspace the same way. A "-" is refused by the first check, and the second
     ''' check never clears Handled.
     ''' </summary>
-    Private Sub Txt_Bypass_Ratio_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub Txt_Bypass_Ratio_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Bypass_Ratio.KeyPress
         'ONLY allow numbers and "."
 
         If Asc(e.KeyChar) <> 8 AndAlso Asc(e.KeyChar) <> 46 AndAlso Not IsNumeric(e.KeyChar) Then
@@ -767,7 +767,7 @@ Partial Public Class Aero_1
     ''' Splits the intake mass flow into core and fan flow whenever the bypass ratio text changes.
     ''' If either field is empty it returns and leaves the previous flows and displays as they were.
     ''' </summary>
-    Private Sub Txt_Bypass_Ratio_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Txt_Bypass_Ratio_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_Bypass_Ratio.TextChanged
 
         If String.IsNullOrEmpty(Txt_IMF.Text) OrElse String.IsNullOrEmpty(Txt_Bypass_Ratio.Text) Then
             Exit Sub

@@ -354,12 +354,15 @@ Module Mach_Ratios
     End Sub
 
     ''' <summary>
-    ''' Reads the shared Temp and Mach, so Temp must hold the stagnation temperature before this is
+    ''' Reads the shared Temp and starts from ThroatMach and StagGamma, so Temp must hold the stagnation temperature before this is
     ''' called.
     ''' </summary>
     Private Sub IterateGamma()
 
         Debug.WriteLine("Private sub - Iterategamma")
+
+        Mach = ThroatMach
+        Gamma = StagGamma
 
         For i = 1 To 5
 

@@ -61,7 +61,7 @@ Module mdl_Mach_and_Vel
         End If
 
         ' Calculate the Equivalent Airspeed
-        FL_EAS = SL_SoundSpeed * FL_Mach * (Alt_Press_Final / SL_Press)
+        FL_EAS = SL_SoundSpeed * FL_Mach * (Alt_Press_Final / SL_Press) ^ 0.5
         ' Set the total temperature
         Temp_T = Alt_Temp_Final
         ' The total temperature is the ambient temperature, and gamma is evaluated at it.
@@ -90,7 +90,7 @@ Module mdl_Mach_and_Vel
                 ' Bypass Mass Flow - Extracted from the total mass flow based on the bypass ratio (i.e.
                 ' bypass hot or cold stream)
                 IMF = CDec(Aero_1.Txt_IMF.Text)
-                Byp_Ratio = CDec(Aero_1.Txt_Bypass_Ratio.Text)
+                Byp_Ratio = If(String.IsNullOrEmpty(Aero_1.Txt_Bypass_Ratio.Text), 0, CDec(Aero_1.Txt_Bypass_Ratio.Text))
 
                 ' The first checked radio button decides how the nozzle mass flow is obtained.
                 Select Case True

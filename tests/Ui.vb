@@ -11,6 +11,8 @@ Imports System.Threading
 Public Module Ui
     Private ReadOnly Jobs As New BlockingCollection(Of Action)
     Private ReadOnly Worker As Thread = StartWorker()
+    Private Seen As New List(Of String)
+    Private Answer As Action(Of Form)
 
     Private Function StartWorker() As Thread
         Dim t As New Thread(Sub()
@@ -24,22 +26,43 @@ Public Module Ui
         Return t
     End Function
 
-    ''' <summary>Runs the test body on the forms' thread and passes on what it throws.</summary>
+    ''' <summary>
+    ''' Runs the test body on the forms' thread and passes on what it throws. A modal window that the
+    ''' body does not expect through Answering is closed and fails the test.
+    ''' </summary>
     Public Sub Run(body As Action)
         Dim failure As Exception = Nothing
         Using done As New ManualResetEventSlim
             Jobs.Add(Sub()
+                         Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
+                         AddHandler timer.Tick, AddressOf CloseModalWindows
+                         Seen.Clear()
+                         timer.Start()
                          Try
                              body()
+                             If Seen.Count > 0 Then Throw New Xunit.Sdk.XunitException("Unexpected window: " & String.Join("; ", Seen))
                          Catch ex As Exception
                              failure = ex
                          Finally
+                             timer.Dispose()
                              done.Set()
                          End Try
                      End Sub)
             done.Wait()
         End Using
         If failure IsNot Nothing Then ExceptionDispatchInfo.Capture(failure).Throw()
+    End Sub
+
+    Private Sub CloseModalWindows(sender As Object, e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If f.Modal AndAlso f.Visible Then
+                Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                Seen.Add(If(text Is Nothing, "", CStr(text.GetValue(f)) & " | ") & f.Text)
+                If Answer IsNot Nothing AndAlso text Is Nothing Then Answer(f)
+                f.DialogResult = DialogResult.OK
+                f.Close()
+            End If
+        Next
     End Sub
 
     ''' <summary>The main form as the application framework makes it, shown, and reset for the test.</summary>
@@ -59,39 +82,44 @@ Public Module Ui
     ''' OK. Returns the texts of the windows closed, a message box's text with its caption.
     ''' </summary>
     Public Function Answering(action As Action, Optional answer As Action(Of Form) = Nothing) As List(Of String)
-        Dim seen As New List(Of String)
-        Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                       If f.Modal AndAlso f.Visible Then
-                                           Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                                           seen.Add(If(text Is Nothing, "", CStr(text.GetValue(f)) & " | ") & f.Text)
-                                           If answer IsNot Nothing AndAlso text Is Nothing Then answer(f)
-                                           f.DialogResult = DialogResult.OK
-                                           f.Close()
-                                       End If
-                                   Next
-                               End Sub
-        timer.Start()
+        Dim before = Seen
+        Seen = New List(Of String)
+        Ui.Answer = answer
         Try
             action()
+            Return Seen
         Finally
-            timer.Stop()
-            timer.Dispose()
+            Seen = before
+            Ui.Answer = Nothing
         End Try
-        Return seen
     End Function
 
-    ''' <summary>Types text into a box as a user does: focus, the keys' filter, the text, then leaving.</summary>
+    ''' <summary>Types text into a box as a user does: each key through the box's filter, then leaving it.</summary>
     Public Sub Type(box As Control, text As String)
+        Dim page = box.Parent
+        While page IsNot Nothing AndAlso TypeOf page IsNot TabPage
+            page = page.Parent
+        End While
+        If page IsNot Nothing Then CType(page.Parent, TabControl).SelectedTab = CType(page, TabPage)
         box.Focus()
-        box.Text = text
-        Leave(box)
+        Dim typed = ""
+        For Each key In text
+            Dim press As New KeyPressEventArgs(key)
+            Raise(box, "OnKeyPress", press)
+            If Not press.Handled Then typed &= key
+        Next
+        box.Text = typed
+        Raise(box, "OnLeave", EventArgs.Empty)
     End Sub
 
-    ''' <summary>Raises the box's Leave event as when the user tabs out.</summary>
-    Public Sub Leave(box As Control)
-        Dim raise = GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        raise.Invoke(box, {EventArgs.Empty})
+    ''' <summary>Raises a control's event through its protected On... method, as Windows does.</summary>
+    Public Sub Raise(target As Object, method As String, args As EventArgs)
+        target.GetType().GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance,
+                                   Nothing, {args.GetType()}, Nothing).Invoke(target, {args})
     End Sub
+
+    ''' <summary>The number a box shows.</summary>
+    Public Function Num(box As Control) As Double
+        Return CDbl(box.Text)
+    End Function
 End Module
