@@ -34,10 +34,18 @@ Public Module Ui
         Dim failure As Exception = Nothing
         Using done As New ManualResetEventSlim
             Jobs.Add(Sub()
-                         Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
-                         AddHandler timer.Tick, AddressOf CloseModalWindows
+                         ' Posted from another thread, so that the loop of any open window runs it, even a
+                         ' window opened while another is being answered.
+                         Dim pump As New Control
+                         pump.CreateControl()
+                         Dim closing As MethodInvoker = AddressOf CloseModalWindows
+                         Dim timer As New System.Threading.Timer(Sub()
+                                                                     Try
+                                                                         pump.BeginInvoke(closing)
+                                                                     Catch ex As Exception When pump.IsDisposed
+                                                                     End Try
+                                                                 End Sub, Nothing, 50, 50)
                          Seen.Clear()
-                         timer.Start()
                          Try
                              body()
                              If Seen.Count > 0 Then Throw New Xunit.Sdk.XunitException("Unexpected window: " & String.Join("; ", Seen))
@@ -45,6 +53,7 @@ Public Module Ui
                              failure = ex
                          Finally
                              timer.Dispose()
+                             pump.Dispose()
                              done.Set()
                          End Try
                      End Sub)
@@ -53,14 +62,18 @@ Public Module Ui
         If failure IsNot Nothing Then ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 
-    Private Sub CloseModalWindows(sender As Object, e As EventArgs)
+    ' A window being answered can open another (a message box), whose own loop runs this again.
+    Private ReadOnly InHand As New HashSet(Of Form)
+
+    Private Sub CloseModalWindows()
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If f.Modal AndAlso f.Visible Then
+            If f.Modal AndAlso f.Visible AndAlso InHand.Add(f) Then
                 Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                 Seen.Add(If(text Is Nothing, "", CStr(text.GetValue(f)) & " | ") & f.Text)
                 If Answer IsNot Nothing AndAlso text Is Nothing Then Answer(f)
                 f.DialogResult = DialogResult.OK
                 f.Close()
+                InHand.Remove(f)
             End If
         Next
     End Sub
@@ -94,7 +107,7 @@ Public Module Ui
         End Try
     End Function
 
-    ''' <summary>Types text into a box as a user does: each key through the box's filter, then leaving it.</summary>
+    ''' <summary>Types over a box's text as a user does, key by key through its filter, then tabs out of it.</summary>
     Public Sub Type(box As Control, text As String)
         Dim page = box.Parent
         While page IsNot Nothing AndAlso TypeOf page IsNot TabPage
@@ -102,14 +115,25 @@ Public Module Ui
         End While
         If page IsNot Nothing Then CType(page.Parent, TabControl).SelectedTab = CType(page, TabPage)
         box.Focus()
-        Dim typed = ""
+        Dim changed = False
+        Dim mark As EventHandler = Sub() changed = True
+        AddHandler box.TextChanged, mark
+        Dim first = True
         For Each key In text
             Dim press As New KeyPressEventArgs(key)
             Raise(box, "OnKeyPress", press)
-            If Not press.Handled Then typed &= key
+            If Not press.Handled Then
+                Dim before = box.Text
+                changed = False
+                box.Text = If(first, "", before) & key
+                ' Mono's ComboBox can take a text that matches an item without raising TextChanged,
+                ' which an edit by keyboard always raises.
+                If Not changed AndAlso box.Text <> before Then Raise(box, "OnTextChanged", EventArgs.Empty)
+            End If
+            first = False
         Next
-        box.Text = typed
-        Raise(box, "OnLeave", EventArgs.Empty)
+        RemoveHandler box.TextChanged, mark
+        box.FindForm().SelectNextControl(box, True, True, True, True)
     End Sub
 
     ''' <summary>Raises a control's event through its protected On... method, as Windows does.</summary>

@@ -1,0 +1,158 @@
+Public Class NozzleTests
+    ''' <summary>Use ISA, 1000 m, Mach 0.8, then the nozzle inputs typed on the Nozzle tab.</summary>
+    Private Shared Function Nozzle(stagTemp As String, npr As String, Optional massFlow As String = Nothing) As Aero.Aero_1
+        Dim main = Ui.Program()
+        main.btn_useISA.PerformClick()
+        Ui.Type(main.Txt_Altitude, "1000")
+        main.Radio_FLMach.Checked = True
+        Ui.Type(main.Txt_Flight_Mach, "0.8")
+        Ui.Type(main.Txt_StagTemp, stagTemp)
+        Ui.Type(main.Txt_NPR, npr)
+        If massFlow IsNot Nothing Then Ui.Type(main.Txt_Nozz_mdot, massFlow)
+        Return main
+    End Function
+
+    <Fact>
+    Public Sub ChokedNozzleByMassFlowSizesThroatAndExit()
+        Ui.Run(Sub()
+                   Dim main = Nozzle("700", "3", "20")
+                   main.Btn_CalcExitArea.PerformClick()
+                   Assert.Equal("Choked", main.Lbl_choked.Text)
+                   Assert.InRange(Ui.Num(main.txt_Throat_Area), 0.0488, 0.049)
+                   Assert.Equal(0.249, Ui.Num(main.txt_Throat_Dia), 3)
+                   Assert.Equal(0.0534, Ui.Num(main.txt_ExitArea), 4)
+                   Assert.Equal(Ui.Num(main.txt_Alt_Press), Ui.Num(main.txt_ExitPress), 0)
+                   Assert.InRange(Ui.Num(main.txt_Gross_Thrust), 12200, 12400)
+                   Assert.Equal(1.0, Ui.Num(main.txt_ThroatMach))
+                   Assert.NotEqual("", main.txt_Exit_Re.Text)
+                   Assert.NotEqual("", main.txt_ExitU.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub UnchokedNozzleClearsTheExitBoxes()
+        Ui.Run(Sub()
+                   Dim main = Nozzle("700", "3", "20")
+                   main.Btn_CalcExitArea.PerformClick()
+                   Ui.Type(main.Txt_NPR, "1.5")
+                   main.Btn_CalcExitArea.PerformClick()
+                   Assert.Equal("Unchoked", main.Lbl_choked.Text)
+                   Assert.Equal(0.79, Ui.Num(main.txt_ThroatMach), 2)
+                   Assert.Equal("", main.txt_ExitArea.Text)
+                   Assert.Equal("", main.txt_ExitMach.Text)
+                   Assert.Equal("", main.txt_Exit_gamma.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ChokedRunGivesTheSameResultsAfterAnUnchokedOne()
+        Ui.Run(Sub()
+                   Dim main = Nozzle("700", "3", "20")
+                   main.Btn_CalcExitArea.PerformClick()
+                   Dim throatTemp = main.txt_ThroatTemp.Text
+                   Dim exitArea = main.txt_ExitArea.Text
+                   Ui.Type(main.Txt_NPR, "1.5")
+                   main.Btn_CalcExitArea.PerformClick()
+                   Ui.Type(main.Txt_NPR, "3")
+                   main.Btn_CalcExitArea.PerformClick()
+                   Assert.Equal(throatTemp, main.txt_ThroatTemp.Text)
+                   Assert.Equal(exitArea, main.txt_ExitArea.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub NozzleByThroatDiameterOrAreaGivesTheMassFlow()
+        Ui.Run(Sub()
+                   Dim main = Nozzle("700", "3")
+                   main.Radio_NozzleDia.Checked = True
+                   Ui.Type(main.txt_Dia_Input, "0.3")
+                   main.Btn_CalcExitArea.PerformClick()
+                   Assert.Equal(28.9, Ui.Num(main.Txt_Nozz_mdot), 1)
+                   Dim area = main.Txt_ThroatArea_Input.Text
+                   main.Radio_NozzleArea.Checked = True
+                   Ui.Type(main.Txt_ThroatArea_Input, area)
+                   main.Btn_CalcExitArea.PerformClick()
+                   Assert.Equal(28.9, Ui.Num(main.Txt_Nozz_mdot), 1)
+                   Assert.Equal(0.3, Ui.Num(main.txt_Throat_Dia), 3)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DischargeCoefficientScalesTheRealMassFlow()
+        Ui.Run(Sub()
+                   Dim main = Nozzle("700", "3", "20")
+                   main.Btn_CalcExitArea.PerformClick()
+                   Ui.Type(main.Txt_NozzCD, "0.9")
+                   Assert.Equal(18, Ui.Num(main.Txt_Nozz_Mdotreal), 2)
+                   Dim seen = Ui.Answering(Sub() Ui.Type(main.Txt_NozzCD, "1.5"))
+                   Assert.Contains(seen, Function(s) s.StartsWith("Please enter a Nozzle Discharge Coefficient"))
+                   Assert.Equal(0.98, Ui.Num(main.Txt_NozzCD))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub NozzleMassFlowOverTheLimitIsRefused()
+        Ui.Run(Sub()
+                   Dim main = Nozzle("700", "3")
+                   Dim seen = Ui.Answering(Sub() Ui.Type(main.Txt_Nozz_mdot, "2000"))
+                   Assert.Contains(seen, Function(s) s.StartsWith("Mass flow limited to 1000kg/s"))
+                   Assert.Equal(1, Ui.Num(main.Txt_Nozz_mdot))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RectangularNozzleSizesThroatAndExit()
+        Ui.Run(Sub()
+                   Dim main = Nozzle("700", "3", "20")
+                   main.Btn_CalcExitArea.PerformClick()
+                   Ui.Type(main.Txt_NPR, "1.5")
+                   main.Btn_CalcExitArea.PerformClick()
+                   Ui.Type(main.Txt_NPR, "3")
+                   main.Btn_CalcExitArea.PerformClick()
+                   Assert.False(main.Txt_ExitRecAR.ReadOnly)
+                   Ui.Type(main.Txt_ThroatRecAR, "2")
+                   Ui.Type(main.Txt_ExitRecAR, "3")
+                   main.btn_CalcRec_AR.PerformClick()
+                   Assert.Equal(0.156, Ui.Num(main.txt_HeightStar), 3)
+                   Assert.Equal(0.313, Ui.Num(main.txt_WidthStar), 3)
+                   Assert.Equal(0.0534, 3 * Ui.Num(main.txt_HeightExit) ^ 2, 3)
+                   Assert.NotEqual("", main.txt_Hyd_diaExit.Text)
+                   Assert.NotEqual("", main.txt_Throat_Rec_Re.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ThrustTabShowsIntakeMomentumAndNetThrust()
+        Ui.Run(Sub()
+                   Dim main = Nozzle("700", "3", "20")
+                   main.ThrustClicker.Checked = True
+                   main.Btn_CalcExitArea.PerformClick()
+                   Assert.Contains(main.Thrust, main.TabControl1.TabPages.Cast(Of TabPage))
+                   Assert.Equal(Ui.Num(main.txt_Gross_Thrust) + Ui.Num(main.txt_Byp_GrossT) - Ui.Num(main.txt_IntakeMom),
+                                Ui.Num(main.txt_Net_Thrust), 0)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DebugShowsTheGammaIterations()
+        Ui.Run(Sub()
+                   Dim main = Nozzle("700", "3", "20")
+                   Dim iterations = Aero.My.MyProject.Forms.frmDisplayIterations
+                   Aero.My.MyProject.Forms.frmOptions.Chk_Debug.Checked = True
+                   Try
+                       Dim shown = 0
+                       Dim seen = Ui.Answering(Sub() main.Btn_CalcExitArea.PerformClick(),
+                                               Sub(f)
+                                                   shown = iterations.ListView_DisplayIterations.Items.Count
+                                                   iterations.Copyall.PerformClick()
+                                                   iterations.btn_clearall_list.PerformClick()
+                                               End Sub)
+                       Assert.True(shown > 0)
+                       Assert.Contains(seen, Function(s) s.StartsWith(main.txt_Throat_Gamma.Text.Substring(0, 3)) AndAlso s.EndsWith("Selected items"))
+                       Assert.Empty(iterations.ListView_DisplayIterations.Items)
+                   Finally
+                       Aero.My.MyProject.Forms.frmOptions.Chk_Debug.Checked = False
+                   End Try
+               End Sub)
+    End Sub
+End Class
