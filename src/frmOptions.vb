@@ -186,9 +186,8 @@ Public Class frmOptions
             ctrl.Visible = True              'make it visible
         Next
 
-        ' Txt_Bypass_Ratio must hold a number when turbofan is picked. CDec raises an error on
-        ' empty or non-numeric text.
-        Byp_Ratio = CDec(Aero_1.Txt_Bypass_Ratio.Text)                   'include the bypass ratio into the calculations
+        ' Txt_Bypass_Ratio is empty until one is typed; Val reads that as 0.
+        Byp_Ratio = Val(Aero_1.Txt_Bypass_Ratio.Text)                   'include the bypass ratio into the calculations
 
 
     End Sub
