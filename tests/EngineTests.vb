@@ -2,7 +2,7 @@ Public Class EngineTests
     ''' <summary>Use ISA, 1000 m, the flight Mach, the Engine tab, then the engine inputs.</summary>
     Private Shared Function Engine(mach As String, intake As String, pressureRatio As String, inletTemp As String) As Aero.Aero_1
         Dim main = Ui.Program()
-        main.btn_useISA.PerformClick()
+        Ui.Click(main.btn_useISA)
         Ui.Type(main.Txt_Altitude, "1000")
         main.Radio_FLMach.Checked = True
         Ui.Type(main.Txt_Flight_Mach, mach)
@@ -25,7 +25,7 @@ Public Class EngineTests
     Public Sub TurbojetCycleGivesStationsAndThrust()
         Ui.Run(Sub()
                    Dim main = Engine("0.8", "20", "8", "1200")
-                   main.Btn_EngineCalc.PerformClick()
+                   Ui.Click(main.Btn_EngineCalc)
                    Dim to2 = Ui.Num(main.txt_To_2)
                    Assert.Equal(317.7, to2, 0)
                    Dim ideal = to2 * 8 ^ (0.4 / 1.4)
@@ -44,7 +44,7 @@ Public Class EngineTests
     Public Sub UnchokedTurbojetStillGivesThroatAreaAndThrust()
         Ui.Run(Sub()
                    Dim main = Engine("0", "20", "2", "600")
-                   main.Btn_EngineCalc.PerformClick()
+                   Ui.Click(main.Btn_EngineCalc)
                    Assert.Equal("Unchoked", main.Lbl_choked.Text)
                    Assert.True(Ui.Num(main.txt_Throat_Area) > 0)
                    Assert.Equal(20 * 0.98, Ui.Num(main.Txt_Nozz_Mdotreal), 2)
@@ -63,7 +63,7 @@ Public Class EngineTests
                        Ui.Type(main.Txt_Bypass_Ratio, "4")
                        Ui.Type(main.Txt_Fan_PR, "1.6")
                        Ui.Type(main.Txt_Fan_Eff, "0.9")
-                       main.Btn_EngineCalc.PerformClick()
+                       Ui.Click(main.Btn_EngineCalc)
                        Assert.Equal(80, Ui.Num(main.Txt_Fan_Mdot), 2)
                        Assert.Equal(20, Ui.Num(main.Txt_Nozz_mdot), 2)
                        Assert.True(Ui.Num(main.Txt_Fan_ExitMach) > 0)
@@ -103,7 +103,7 @@ Public Class EngineTests
                    Dim main = Engine("0.8", "20", "8", "1200")
                    Dim diagram = Aero.My.MyProject.Forms.frmEngineDiagram
                    Dim image As System.Drawing.Image = Nothing
-                   Dim seen = Ui.Answering(Sub() main.Btn_ShowEngineDiagram.PerformClick(), Sub(f) image = diagram.Picbx_EngineStations.Image)
+                   Dim seen = Ui.Answering(Sub() Ui.Click(main.Btn_ShowEngineDiagram), Sub(f) image = diagram.Picbx_EngineStations.Image)
                    Assert.Equal({"Engine Stations"}, seen)
                    Assert.NotNull(image)
                End Sub)

@@ -2,7 +2,7 @@ Public Class NozzleTests
     ''' <summary>Use ISA, 1000 m, Mach 0.8, then the nozzle inputs typed on the Nozzle tab.</summary>
     Private Shared Function Nozzle(stagTemp As String, npr As String, Optional massFlow As String = Nothing) As Aero.Aero_1
         Dim main = Ui.Program()
-        main.btn_useISA.PerformClick()
+        Ui.Click(main.btn_useISA)
         Ui.Type(main.Txt_Altitude, "1000")
         main.Radio_FLMach.Checked = True
         Ui.Type(main.Txt_Flight_Mach, "0.8")
@@ -16,7 +16,7 @@ Public Class NozzleTests
     Public Sub ChokedNozzleByMassFlowSizesThroatAndExit()
         Ui.Run(Sub()
                    Dim main = Nozzle("700", "3", "20")
-                   main.Btn_CalcExitArea.PerformClick()
+                   Ui.Click(main.Btn_CalcExitArea)
                    Assert.Equal("Choked", main.Lbl_choked.Text)
                    Assert.InRange(Ui.Num(main.txt_Throat_Area), 0.0488, 0.049)
                    Assert.Equal(0.249, Ui.Num(main.txt_Throat_Dia), 3)
@@ -33,9 +33,9 @@ Public Class NozzleTests
     Public Sub UnchokedNozzleClearsTheExitBoxes()
         Ui.Run(Sub()
                    Dim main = Nozzle("700", "3", "20")
-                   main.Btn_CalcExitArea.PerformClick()
+                   Ui.Click(main.Btn_CalcExitArea)
                    Ui.Type(main.Txt_NPR, "1.5")
-                   main.Btn_CalcExitArea.PerformClick()
+                   Ui.Click(main.Btn_CalcExitArea)
                    Assert.Equal("Unchoked", main.Lbl_choked.Text)
                    Assert.Equal(0.79, Ui.Num(main.txt_ThroatMach), 2)
                    Assert.Equal("", main.txt_ExitArea.Text)
@@ -48,13 +48,13 @@ Public Class NozzleTests
     Public Sub ChokedRunGivesTheSameResultsAfterAnUnchokedOne()
         Ui.Run(Sub()
                    Dim main = Nozzle("700", "3", "20")
-                   main.Btn_CalcExitArea.PerformClick()
+                   Ui.Click(main.Btn_CalcExitArea)
                    Dim throatTemp = main.txt_ThroatTemp.Text
                    Dim exitArea = main.txt_ExitArea.Text
                    Ui.Type(main.Txt_NPR, "1.5")
-                   main.Btn_CalcExitArea.PerformClick()
+                   Ui.Click(main.Btn_CalcExitArea)
                    Ui.Type(main.Txt_NPR, "3")
-                   main.Btn_CalcExitArea.PerformClick()
+                   Ui.Click(main.Btn_CalcExitArea)
                    Assert.Equal(throatTemp, main.txt_ThroatTemp.Text)
                    Assert.Equal(exitArea, main.txt_ExitArea.Text)
                End Sub)
@@ -66,12 +66,12 @@ Public Class NozzleTests
                    Dim main = Nozzle("700", "3")
                    main.Radio_NozzleDia.Checked = True
                    Ui.Type(main.txt_Dia_Input, "0.3")
-                   main.Btn_CalcExitArea.PerformClick()
+                   Ui.Click(main.Btn_CalcExitArea)
                    Assert.Equal(28.9, Ui.Num(main.Txt_Nozz_mdot), 1)
                    Dim area = main.Txt_ThroatArea_Input.Text
                    main.Radio_NozzleArea.Checked = True
                    Ui.Type(main.Txt_ThroatArea_Input, area)
-                   main.Btn_CalcExitArea.PerformClick()
+                   Ui.Click(main.Btn_CalcExitArea)
                    Assert.Equal(28.9, Ui.Num(main.Txt_Nozz_mdot), 1)
                    Assert.Equal(0.3, Ui.Num(main.txt_Throat_Dia), 3)
                End Sub)
@@ -81,7 +81,7 @@ Public Class NozzleTests
     Public Sub DischargeCoefficientScalesTheRealMassFlow()
         Ui.Run(Sub()
                    Dim main = Nozzle("700", "3", "20")
-                   main.Btn_CalcExitArea.PerformClick()
+                   Ui.Click(main.Btn_CalcExitArea)
                    Ui.Type(main.Txt_NozzCD, "0.9")
                    Assert.Equal(18, Ui.Num(main.Txt_Nozz_Mdotreal), 2)
                    Dim seen = Ui.Answering(Sub() Ui.Type(main.Txt_NozzCD, "1.5"))
@@ -104,15 +104,15 @@ Public Class NozzleTests
     Public Sub RectangularNozzleSizesThroatAndExit()
         Ui.Run(Sub()
                    Dim main = Nozzle("700", "3", "20")
-                   main.Btn_CalcExitArea.PerformClick()
+                   Ui.Click(main.Btn_CalcExitArea)
                    Ui.Type(main.Txt_NPR, "1.5")
-                   main.Btn_CalcExitArea.PerformClick()
+                   Ui.Click(main.Btn_CalcExitArea)
                    Ui.Type(main.Txt_NPR, "3")
-                   main.Btn_CalcExitArea.PerformClick()
+                   Ui.Click(main.Btn_CalcExitArea)
                    Assert.False(main.Txt_ExitRecAR.ReadOnly)
                    Ui.Type(main.Txt_ThroatRecAR, "2")
                    Ui.Type(main.Txt_ExitRecAR, "3")
-                   main.btn_CalcRec_AR.PerformClick()
+                   Ui.Click(main.btn_CalcRec_AR)
                    Assert.Equal(0.156, Ui.Num(main.txt_HeightStar), 3)
                    Assert.Equal(0.313, Ui.Num(main.txt_WidthStar), 3)
                    Assert.Equal(0.0534, 3 * Ui.Num(main.txt_HeightExit) ^ 2, 3)
@@ -126,7 +126,7 @@ Public Class NozzleTests
         Ui.Run(Sub()
                    Dim main = Nozzle("700", "3", "20")
                    main.ThrustClicker.Checked = True
-                   main.Btn_CalcExitArea.PerformClick()
+                   Ui.Click(main.Btn_CalcExitArea)
                    Assert.Contains(main.Thrust, main.TabControl1.TabPages.Cast(Of TabPage))
                    Assert.Equal(Ui.Num(main.txt_Gross_Thrust) + Ui.Num(main.txt_Byp_GrossT) - Ui.Num(main.txt_IntakeMom),
                                 Ui.Num(main.txt_Net_Thrust), 0)
@@ -141,7 +141,7 @@ Public Class NozzleTests
                    Aero.My.MyProject.Forms.frmOptions.Chk_Debug.Checked = True
                    Try
                        Dim shown = 0
-                       Dim seen = Ui.Answering(Sub() main.Btn_CalcExitArea.PerformClick(),
+                       Dim seen = Ui.Answering(Sub() Ui.Click(main.Btn_CalcExitArea),
                                                Sub(f)
                                                    shown = iterations.ListView_DisplayIterations.Items.Count
                                                    iterations.Copyall.PerformClick()

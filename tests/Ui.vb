@@ -84,7 +84,12 @@ Public Module Ui
         If Not main.Visible Then
             main.Show()
         Else
+            ' Mono's TabControl throws when the page that holds the focus is removed while it is the
+            ' last one selected, so the test goes back to the first page as a user would.
+            main.TabControl1.SelectedIndex = 0
             main.ResetToolStripMenuItem.PerformClick()
+            ' Reset leaves the Shock tab as it is.
+            main.ShockClicker.Checked = False
         End If
         Application.DoEvents()
         Return main
@@ -109,11 +114,7 @@ Public Module Ui
 
     ''' <summary>Types over a box's text as a user does, key by key through its filter, then tabs out of it.</summary>
     Public Sub Type(box As Control, text As String)
-        Dim page = box.Parent
-        While page IsNot Nothing AndAlso TypeOf page IsNot TabPage
-            page = page.Parent
-        End While
-        If page IsNot Nothing Then CType(page.Parent, TabControl).SelectedTab = CType(page, TabPage)
+        ShowPage(box)
         box.Focus()
         Dim changed = False
         Dim mark As EventHandler = Sub() changed = True
@@ -134,6 +135,20 @@ Public Module Ui
         Next
         RemoveHandler box.TextChanged, mark
         box.FindForm().SelectNextControl(box, True, True, True, True)
+    End Sub
+
+    ''' <summary>Clicks a button on its tab page, which the user brings up first.</summary>
+    Public Sub Click(button As Button)
+        ShowPage(button)
+        button.PerformClick()
+    End Sub
+
+    Private Sub ShowPage(item As Control)
+        Dim page = item.Parent
+        While page IsNot Nothing AndAlso TypeOf page IsNot TabPage
+            page = page.Parent
+        End While
+        If page IsNot Nothing Then CType(page.Parent, TabControl).SelectedTab = CType(page, TabPage)
     End Sub
 
     ''' <summary>Raises a control's event through its protected On... method, as Windows does.</summary>
