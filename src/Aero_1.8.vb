@@ -162,6 +162,7 @@ Partial Public Class Aero_1
 
         Counter = 0
         txt_CounterCheck.Text = Counter
+        ThrustList.Clear()
 
         frmStoredValues.ListView_StoredThrust.Items.Clear()
 

@@ -36,7 +36,7 @@ Public Class frmCaptureLabel
         ' This row is added only after frmStoredValues is closed. Its values must follow the
         ' column order of Resultstable.
         Resultstable.Rows.Add(CaptureLabel, Altitude, FL_Vel, FL_Mach, NPR, _
-                                        Net_Thr, StagTemp, Nozz_Mdot, ThroatArea, ThroatDia, DataOblShocks2(0))
+                                        Net_Thr, StagTemp, Nozz_Mdot, ThroatArea, ThroatDia, DataOblShocks(0))
 
         Me.Close()
 
@@ -75,8 +75,8 @@ Public Class frmCaptureLabel
         ElseIf PlotD = List_PlotNames(9) Then 'Throat Diameter
             Txt_Capture_Label.Text = ThroatDia.ToString(Metres_DP)
         ElseIf PlotD = List_PlotNames(10) Then 'Oblique Shock 
-            ' Only the first oblique shock value is used, the same one saved with the result row.
-            Txt_Capture_Label.Text = DataOblShocks2(0).ToString(Degrees_DP)
+            ' The ramp angle is used, the same one saved with the result row.
+            Txt_Capture_Label.Text = DataOblShocks(0).ToString(Degrees_DP)
         End If
 
     End Sub

@@ -206,7 +206,7 @@ Public Class frmPlot
             For i As Integer = 0 To Dgv_ResultsTable.SelectedRows.Count - 1
                 Dim imageIndex As Integer = Dgv_ResultsTable.SelectedRows(0).Index
                 MessageBox.Show("Rowindex = " & imageIndex)
-                Resultstable.Rows(imageIndex).Delete()
+                Resultstable.Rows.Remove(CType(Dgv_ResultsTable.SelectedRows(0).DataBoundItem, DataRowView).Row)
             Next
 
         Else

@@ -13,6 +13,7 @@ Public Module Ui
     Private ReadOnly Worker As Thread = StartWorker()
     Private Seen As New List(Of String)
     Private Answer As Action(Of Form)
+    Private AnswerFailure As Exception
 
     Private Function StartWorker() As Thread
         Dim t As New Thread(Sub()
@@ -23,8 +24,18 @@ Public Module Ui
         t.SetApartmentState(ApartmentState.STA)
         t.IsBackground = True
         t.Start()
+        AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() Run(AddressOf DisposeForms)
         Return t
     End Function
+
+    ' Forms left to the finalizer are disposed off their thread, where Mono's drawing fails.
+    Private Sub DisposeForms()
+        Dim forms = Aero.My.MyProject.Forms
+        For Each field In forms.GetType().GetFields()
+            Dim form = TryCast(field.GetValue(forms), Form)
+            If form IsNot Nothing Then form.Dispose()
+        Next
+    End Sub
 
     ''' <summary>
     ''' Runs the test body on the forms' thread and passes on what it throws. A modal window that the
@@ -46,8 +57,10 @@ Public Module Ui
                                                                      End Try
                                                                  End Sub, Nothing, 50, 50)
                          Seen.Clear()
+                         AnswerFailure = Nothing
                          Try
                              body()
+                             If AnswerFailure IsNot Nothing Then ExceptionDispatchInfo.Capture(AnswerFailure).Throw()
                              If Seen.Count > 0 Then Throw New Xunit.Sdk.XunitException("Unexpected window: " & String.Join("; ", Seen))
                          Catch ex As Exception
                              failure = ex
@@ -70,7 +83,11 @@ Public Module Ui
             If f.Modal AndAlso f.Visible AndAlso InHand.Add(f) Then
                 Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                 Seen.Add(If(text Is Nothing, "", CStr(text.GetValue(f)) & " | ") & f.Text)
-                If Answer IsNot Nothing AndAlso text Is Nothing Then Answer(f)
+                Try
+                    If Answer IsNot Nothing AndAlso text Is Nothing Then Answer(f)
+                Catch ex As Exception
+                    If AnswerFailure Is Nothing Then AnswerFailure = ex
+                End Try
                 f.DialogResult = DialogResult.OK
                 f.Close()
                 InHand.Remove(f)
@@ -142,6 +159,22 @@ Public Module Ui
         ShowPage(button)
         button.PerformClick()
     End Sub
+
+    ''' <summary>Answers a file dialog: the file name typed in its box, then its Save button.</summary>
+    Public Sub SaveAs(dialog As Form, file As String)
+        Dim all = Descendants(dialog).ToList()
+        all.First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso Not c.Text.Contains("(*.")).Text = file
+        all.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Save").PerformClick()
+    End Sub
+
+    Private Iterator Function Descendants(parent As Control) As IEnumerable(Of Control)
+        For Each child As Control In parent.Controls
+            Yield child
+            For Each grandchild In Descendants(child)
+                Yield grandchild
+            Next
+        Next
+    End Function
 
     Private Sub ShowPage(item As Control)
         Dim page = item.Parent
