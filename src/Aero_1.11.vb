@@ -372,6 +372,7 @@ Partial Public Class Aero_1
     ''' mass flow, diameter or throat area.
     ''' </summary>
     Private Sub Radio_IMF_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles Radio_EngCore.CheckedChanged
+        If Radio_EngCore.Checked Then Switches(0) = 3
         Txt_IMF.ReadOnly = False
         Txt_Nozz_mdot.Enabled = False
         txt_Dia_Input.ReadOnly = True
@@ -379,6 +380,8 @@ Partial Public Class Aero_1
     End Sub
 
     Private Sub Radio_MassFlow_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles Radio_NozzleMDot.CheckedChanged
+        ' The designer checks this button before Load fills Switches.
+        If Radio_NozzleMDot.Checked AndAlso Switches.Count > 0 Then Switches(0) = 0
         Txt_IMF.ReadOnly = True
         Txt_Nozz_mdot.Enabled = True
         txt_Dia_Input.ReadOnly = True
@@ -386,6 +389,7 @@ Partial Public Class Aero_1
     End Sub
 
     Private Sub Radio_NozzleDia_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles Radio_NozzleDia.CheckedChanged
+        If Radio_NozzleDia.Checked Then Switches(0) = 1
         Txt_IMF.ReadOnly = True
         Txt_Nozz_mdot.Enabled = False
         txt_Dia_Input.ReadOnly = False
@@ -393,6 +397,7 @@ Partial Public Class Aero_1
     End Sub
 
     Private Sub Radio_AreaStar_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles Radio_NozzleArea.CheckedChanged
+        If Radio_NozzleArea.Checked Then Switches(0) = 2
         Txt_IMF.ReadOnly = True
         Txt_Nozz_mdot.Enabled = False
         txt_Dia_Input.ReadOnly = True

@@ -309,11 +309,11 @@ Partial Public Class Aero_1
             Altitude = List(AltIndex + 2)
             Txt_Altitude.Text = Altitude
 
-            If List(8) = 1 Then
+            If List(SwitchIndex + 3) = 0 Then
                 FL_Vel = List(Flight + 2)
                 Txt_Flight_VEL.Text = FL_Vel
 
-            ElseIf List(8) = 0 Then
+            ElseIf List(SwitchIndex + 3) = 1 Then
                 FL_Mach = List(Flight + 4)
                 Txt_Flight_Mach.Text = FL_Mach
 
@@ -329,7 +329,7 @@ Partial Public Class Aero_1
             Eff_Turbine = List(Engine + 10)
             Eff_Nozzle = List(Engine + 12)
             Eff_Mech = List(Engine + 14)
-            To_3 = List(Engine + 26)
+            To_4 = List(Engine + 30)
 
             'Populate engine variables box
             Txt_Comp_ratio.Text = Compressor_Ratio
@@ -341,7 +341,7 @@ Partial Public Class Aero_1
             Txt_Eff_Mech.Text = Eff_Mech
 
             'Populate Freestream conditions
-            txt_To_4.Text = To_3
+            txt_To_4.Text = To_4
 
             'Script to execute engine calcs if run is checked on save
             If List(Tabs + 1) <> "" Then
@@ -370,9 +370,9 @@ Partial Public Class Aero_1
             Txt_NozzCD.Text = NozzCD.ToString(Ratio_DP)
 
             'Shock Data
-            DataOblShocks(0) = List(Shock + 18)
+            DataOblShocks(0) = List(Shock + 2)
             ' The same file line feeds both the stored shock value and the combo box text.
-            Cmb_Shock_Theta.Text = (List(Shock + 18))
+            Cmb_Shock_Theta.Text = (List(Shock + 2))
 
             'Wing Geometry
             DataWing(0) = List(Wing + 2)
@@ -390,7 +390,7 @@ Partial Public Class Aero_1
 
             'Notes
             If Notes + 1 <> Lists Then
-                For NoteCounter As Integer = Notes + 1 To Lists - 2 Step +1
+                For NoteCounter As Integer = Notes + 1 To Lists - 1 Step +1
                     Txt_Notes.Text &= List(NoteCounter) & vbNewLine
                 Next
 

@@ -74,11 +74,11 @@ Partial Public Class Aero_1
             sw.WriteLine("Gas Constant    ")
             sw.WriteLine(Constants(0).ToString(GasConst_DP))
             sw.WriteLine("Cp     ")
-            sw.WriteLine(Cp.ToString(GasConst_DP))
+            sw.WriteLine(sl_cp.ToString(GasConst_DP))
             sw.WriteLine("Cv     ")
-            sw.WriteLine(Cv.ToString(GasConst_DP))
+            sw.WriteLine(sl_cv.ToString(GasConst_DP))
             sw.WriteLine("Gamma     ")
-            sw.WriteLine(Gamma_gen.ToString(Gamma_DP))
+            sw.WriteLine(SL_Gamma.ToString(Gamma_DP))
             sw.WriteLine("ZeroC    ")
             sw.WriteLine(Constants(1).ToString(Temp_DP))
             sw.WriteLine("Flight Mach Limit   ")
@@ -390,9 +390,11 @@ Partial Public Class Aero_1
             'BEGIN SHOCK SAVE
 
             sw.WriteLine("SHOCK")
+            sw.WriteLine(List_Save_Headers_Shock(8))
+            sw.WriteLine(DataOblShocks(0))
 
-            ' Shock values are written only while ShockClicker is checked; otherwise SHOCK is
-            ' followed directly by the blank line before WING.
+            ' The ramp angle always follows SHOCK. The results are written only while ShockClicker
+            ' is checked; otherwise the blank line before WING comes next.
             If ShockClicker.Checked = True Then
 
                 Dim i As Integer

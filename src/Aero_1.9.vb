@@ -78,7 +78,8 @@ Partial Public Class Aero_1
             myNode = 4
             myXValue = "Zero C"
             ' The Constants and Limits indexes must match how those arrays are filled: 0 gas
-            ' constant, 1 zero C, 3 lapse rate, 4 tropopause altitude, 5 gravity; Limits(2) is the
+            ' constant, 1 zero C, 5 gravity, with the lapse rate and tropopause altitude read from
+            ' rows 0 and 1 of Lapsetable; Limits(2) is the
             ' flight Mach limit. Each *_DP string sets the precision, and ToString uses the
             ' current culture, so the decimal separator in the file follows the user's locale.
             myXPath = Constants(1).ToString(Temp_DP)
@@ -117,13 +118,13 @@ Partial Public Class Aero_1
 
             myNode = 10
             myXValue = "Lapse Rate"
-            myXPath = Constants(3).ToString(Lapse_DP)
+            myXPath = CDec(Lapsetable.Rows(0).Item("L")).ToString(Lapse_DP)
 
             CreateNode(myNode, myXValue, myXPath, textwriter)
 
             myNode = 11
             myXValue = "Tropopause Altitude"
-            myXPath = Constants(4).ToString(Press_DP)
+            myXPath = CDec(Lapsetable.Rows(1).Item("H")).ToString(Press_DP)
 
             CreateNode(myNode, myXValue, myXPath, textwriter)
 

@@ -71,7 +71,7 @@ Public Class StoredPlotTests
                                                    stored.btn_Export_Stored.PerformClick()
                                                    stored.btn_clearall_list.PerformClick()
                                                Else
-                                                   Ui.SaveAs(f, file)
+                                                   Ui.ChooseFile(f, file)
                                                End If
                                            End Sub)
                    Dim thrusts = Aero.mdl_Public.Resultstable.Rows.Cast(Of DataRow).Select(Function(r) CDec(r("Net Thrust"))).ToArray()
@@ -116,7 +116,7 @@ Public Class StoredPlotTests
                    Ui.Answering(Sub() main.btn_Open_Plot.PerformClick(),
                                 Sub(f)
                                     If f IsNot plot Then
-                                        Ui.SaveAs(f, csv)
+                                        Ui.ChooseFile(f, csv)
                                         Return
                                     End If
                                     grid = plot.Dgv_ResultsTable.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("NPR").FormattedValue)).ToArray()

@@ -160,11 +160,11 @@ Public Module Ui
         button.PerformClick()
     End Sub
 
-    ''' <summary>Answers a file dialog: the file name typed in its box, then its Save button.</summary>
-    Public Sub SaveAs(dialog As Form, file As String)
+    ''' <summary>Answers a file dialog: the file name typed in its box, then its Save or Open button.</summary>
+    Public Sub ChooseFile(dialog As Form, file As String)
         Dim all = Descendants(dialog).ToList()
         all.First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso Not c.Text.Contains("(*.")).Text = file
-        all.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Save").PerformClick()
+        all.OfType(Of Button)().First(Function(b) {"Save", "Open"}.Contains(b.Text.Replace("&", ""))).PerformClick()
     End Sub
 
     Private Iterator Function Descendants(parent As Control) As IEnumerable(Of Control)
