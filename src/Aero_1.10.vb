@@ -191,6 +191,10 @@ Partial Public Class Aero_1
         Cmb_Shock_Theta.Items.Clear()
         'Clear the shock ramp list items.
         ShkRampList.Clear()
+        'Clear the shock results and the stored ramp angle.
+        DataShocks2.Clear()
+        DataOblShocks2.Clear()
+        DataOblShocks(0) = 0
 
         '-----------------------------------------------------------------------------------------
 

@@ -125,7 +125,11 @@ Public Class FileTests
                    Dim main = Ui.Program()
                    Ui.Click(main.btn_useISA)
                    Ui.Type(main.Txt_Altitude, "5000")
-                   Ui.Type(main.Txt_Flight_VEL, "200")
+                   Ui.Type(main.Txt_Flight_VEL, "700")
+                   main.ShockClicker.Checked = True
+                   Ui.Type(main.Cmb_Shock_Theta, "10")
+                   Ui.Click(main.Btn_Calc_OblShk)
+                   main.TabControl1.SelectedIndex = 0
                    main.EngineClicker.Checked = True
                    main.NotesClicker.Checked = True
                    main.Txt_Notes.Text = "x"
@@ -136,9 +140,12 @@ Public Class FileTests
                    Assert.Equal("", main.txt_Alt_Press.Text)
                    Assert.Equal("101325", main.Txt_SL_Press.Text)
                    Assert.Equal("", main.Txt_Notes.Text)
-                   Assert.Equal(5, main.TabControl1.TabPages.Count)
+                   Assert.DoesNotContain(main.Engine, main.TabControl1.TabPages.Cast(Of TabPage))
+                   Assert.DoesNotContain(main.Notes, main.TabControl1.TabPages.Cast(Of TabPage))
                    Assert.Equal(0, Aero.mdl_Public.Resultstable.Rows.Count)
                    Assert.Equal(0D, Aero.mdl_Public.Net_Thr)
+                   Assert.Equal(0D, Aero.mdl_Public.DataOblShocks(0))
+                   Assert.Equal("", main.Txt_Shock_8.Text)
                End Sub)
     End Sub
 
