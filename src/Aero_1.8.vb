@@ -176,7 +176,7 @@ Partial Public Class Aero_1
         Mask_txt_1(e, ActiveControl)
     End Sub
 
-    Private Sub Txt_SL_Viscosity_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub Txt_SL_Viscosity_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_SL_Viscosity.KeyPress
         Mask_txt_1(e, ActiveControl)
     End Sub
 

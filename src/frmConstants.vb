@@ -144,83 +144,83 @@ Public Class frmConstants
     End Sub
 
     ' Mask used 
-    Private Sub txt_GasConst_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txt_GasConst_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Constant_1.KeyPress
         Mask_txt_1(e, ActiveControl)
     End Sub
 
-    Private Sub txt_ZeroC_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txt_ZeroC_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Constant_2.KeyPress
         Mask_txt_1(e, ActiveControl)
     End Sub
 
-    Private Sub txt_FL_MachLimit_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txt_FL_MachLimit_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Constant_3.KeyPress
         Mask_txt_1(e, ActiveControl)
     End Sub
 
-    Private Sub txt_Lapse_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txt_Lapse_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Constant_4.KeyPress
         Mask_txt_1(e, ActiveControl)
     End Sub
 
-    Private Sub txt_PauseAlt_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txt_PauseAlt_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Constant_5.KeyPress
         Mask_txt_1(e, ActiveControl)
     End Sub
 
-    Private Sub txt_g_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txt_g_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Constant_6.KeyPress
         Mask_txt_1(e, ActiveControl)
     End Sub
 
-    Private Sub txt_Cp_Coef_A1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txt_Cp_Coef_A1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Constant_7.KeyPress
         Mask_txt_1(e, ActiveControl)
     End Sub
 
-    Private Sub txt_Cp_Coef_A2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txt_Cp_Coef_A2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Constant_8.KeyPress
         Mask_txt_1(e, ActiveControl)
     End Sub
 
-    Private Sub txt_Cp_Coef_A3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txt_Cp_Coef_A3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Constant_9.KeyPress
         Mask_txt_1(e, ActiveControl)
     End Sub
 
-    Private Sub txt_Cp_Coef_A4_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txt_Cp_Coef_A4_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Constant_10.KeyPress
         Mask_txt_1(e, ActiveControl)
     End Sub
 
-    Private Sub txt_Cp_Coef_A5_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txt_Cp_Coef_A5_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Constant_11.KeyPress
         Mask_txt_1(e, ActiveControl)
     End Sub
 
-    Private Sub txt_Cp_Coef_A6_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txt_Cp_Coef_A6_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Constant_12.KeyPress
         Mask_txt_1(e, ActiveControl)
     End Sub
 
-    Private Sub txt_Cp_Coef_A7_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txt_Cp_Coef_A7_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Constant_13.KeyPress
         Mask_txt_1(e, ActiveControl)
     End Sub
 
-    Private Sub txt_Cv_Coef_b1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txt_Cv_Coef_b1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Constant_14.KeyPress
         Mask_txt_1(e, ActiveControl)
     End Sub
 
-    Private Sub txt_Cv_Coef_b2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txt_Cv_Coef_b2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Constant_15.KeyPress
         Mask_txt_1(e, ActiveControl)
     End Sub
 
-    Private Sub txt_Cv_Coef_b3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txt_Cv_Coef_b3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Constant_16.KeyPress
         Mask_txt_1(e, ActiveControl)
     End Sub
 
-    Private Sub txt_Cv_Coef_b4_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txt_Cv_Coef_b4_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Constant_21.KeyPress
         Mask_txt_1(e, ActiveControl)
     End Sub
 
-    Private Sub txt_Cv_Coef_b5_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txt_Cv_Coef_b5_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Constant_22.KeyPress
         Mask_txt_1(e, ActiveControl)
     End Sub
 
-    Private Sub txt_Cv_Coef_b6_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txt_Cv_Coef_b6_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Constant_23.KeyPress
         Mask_txt_1(e, ActiveControl)
     End Sub
 
-    Private Sub txt_Cv_Coef_b7_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txt_Cv_Coef_b7_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Constant_24.KeyPress
         Mask_txt_1(e, ActiveControl)
     End Sub
 
