@@ -116,23 +116,20 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
         End Function
     End Class
 
-    Public Class SeriesCollection
-        Inherits Collection(Of Series)
-        Private ReadOnly Owner As Chart
+    ''' <summary>Chart parts found by name; emptying the collection redraws the chart.</summary>
+    Public Class NamedCollection(Of T)
+        Inherits Collection(Of T)
+        Protected ReadOnly Owner As Chart
+        Private ReadOnly PartName As Func(Of T, String)
 
-        Friend Sub New(owner As Chart)
+        Friend Sub New(owner As Chart, partName As Func(Of T, String))
             Me.Owner = owner
+            Me.PartName = partName
         End Sub
 
-        Public Overloads Function Add(name As String) As Series
-            Dim s As New Series With {.Name = name}
-            Add(s)
-            Return s
-        End Function
-
-        Default Public Overloads ReadOnly Property Item(name As String) As Series
+        Default Public Overloads ReadOnly Property Item(name As String) As T
             Get
-                Return Me.First(Function(s) s.Name = name)
+                Return Me.First(Function(part) PartName(part) = name)
             End Get
         End Property
 
@@ -142,12 +139,25 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
         End Sub
     End Class
 
-    Public Class ChartAreaCollection
-        Inherits Collection(Of ChartArea)
-        Private ReadOnly Owner As Chart
+    Public Class SeriesCollection
+        Inherits NamedCollection(Of Series)
 
         Friend Sub New(owner As Chart)
-            Me.Owner = owner
+            MyBase.New(owner, Function(s) s.Name)
+        End Sub
+
+        Public Overloads Function Add(name As String) As Series
+            Dim s As New Series With {.Name = name}
+            Add(s)
+            Return s
+        End Function
+    End Class
+
+    Public Class ChartAreaCollection
+        Inherits NamedCollection(Of ChartArea)
+
+        Friend Sub New(owner As Chart)
+            MyBase.New(owner, Function(a) a.Name)
         End Sub
 
         Public Overloads Function Add(name As String) As ChartArea
@@ -155,17 +165,6 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
             Add(area)
             Return area
         End Function
-
-        Default Public Overloads ReadOnly Property Item(name As String) As ChartArea
-            Get
-                Return Me.First(Function(a) a.Name = name)
-            End Get
-        End Property
-
-        Protected Overrides Sub ClearItems()
-            MyBase.ClearItems()
-            Owner.Invalidate()
-        End Sub
     End Class
 
     Public Class ChartArea

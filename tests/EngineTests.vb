@@ -16,7 +16,7 @@ Public Class EngineTests
 
     ''' <summary>Tools > Options > Turbofan, as the user picks it in the dialog.</summary>
     Private Shared Sub PickEngine(main As Aero.Aero_1, turbofan As Boolean)
-        Dim options = Aero.My.MyProject.Forms.frmOptions
+        Dim options = Ui.Forms.frmOptions
         Ui.Answering(Sub() main.OptionsToolStripMenuItem1.PerformClick(),
                      Sub(f) If turbofan Then options.Radio_Turbofan.Checked = True Else options.Radio_Turbojet.Checked = True)
     End Sub
@@ -101,7 +101,7 @@ Public Class EngineTests
     Public Sub EngineDiagramShowsTheStations()
         Ui.Run(Sub()
                    Dim main = Engine("0.8", "20", "8", "1200")
-                   Dim diagram = Aero.My.MyProject.Forms.frmEngineDiagram
+                   Dim diagram = Ui.Forms.frmEngineDiagram
                    Dim image As System.Drawing.Image = Nothing
                    Dim seen = Ui.Answering(Sub() Ui.Click(main.Btn_ShowEngineDiagram), Sub(f) image = diagram.Picbx_EngineStations.Image)
                    Assert.Equal({"Engine Stations"}, seen)

@@ -1,12 +1,6 @@
 Imports System.IO
 
 Public Class FileTests
-    Private Shared ReadOnly Property Forms As Aero.My.MyProject.MyForms
-        Get
-            Return Aero.My.MyProject.Forms
-        End Get
-    End Property
-
     Private Shared Function TempFile(extension As String) As String
         Return Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & extension)
     End Function
@@ -153,7 +147,7 @@ Public Class FileTests
     Public Sub ProjectTitleNamesTheWindow()
         Ui.Run(Sub()
                    Dim main = Ui.Program()
-                   Dim title = Forms.frmProjectTitle
+                   Dim title = Ui.Forms.frmProjectTitle
                    Dim setTitle = Sub(text As String)
                                       Ui.Answering(Sub() main.ProjectTitleToolStripMenuItem.PerformClick(),
                                                    Sub(f)
@@ -174,17 +168,17 @@ Public Class FileTests
                    Dim main = Ui.Program()
                    Dim file = TempFile(".txt")
                    WithFile(main.SaveToolStripMenuItem, file)
-                   Forms.frmOptions.Chk_Debug.Checked = True
+                   Ui.Forms.frmOptions.Chk_Debug.Checked = True
                    Try
                        Dim listed = 0
                        WithFile(main.OpenToolStripMenuItem, file,
                                 Sub(f)
-                                    listed = Forms.frm_DebugRead.Lst_DebugRead.Items.Count
-                                    Forms.frm_DebugRead.Btn_Close.PerformClick()
+                                    listed = Ui.Forms.frm_DebugRead.Lst_DebugRead.Items.Count
+                                    Ui.Forms.frm_DebugRead.Btn_Close.PerformClick()
                                 End Sub)
                        Assert.Equal(IO.File.ReadAllLines(file).Length, listed)
                    Finally
-                       Forms.frmOptions.Chk_Debug.Checked = False
+                       Ui.Forms.frmOptions.Chk_Debug.Checked = False
                    End Try
                    IO.File.Delete(file)
                End Sub)

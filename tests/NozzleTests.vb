@@ -137,8 +137,8 @@ Public Class NozzleTests
     Public Sub DebugShowsTheGammaIterations()
         Ui.Run(Sub()
                    Dim main = Nozzle("700", "3", "20")
-                   Dim iterations = Aero.My.MyProject.Forms.frmDisplayIterations
-                   Aero.My.MyProject.Forms.frmOptions.Chk_Debug.Checked = True
+                   Dim iterations = Ui.Forms.frmDisplayIterations
+                   Ui.Forms.frmOptions.Chk_Debug.Checked = True
                    Try
                        Dim shown = 0
                        Dim seen = Ui.Answering(Sub() Ui.Click(main.Btn_CalcExitArea),
@@ -151,7 +151,7 @@ Public Class NozzleTests
                        Assert.Contains(seen, Function(s) s.StartsWith(main.txt_Throat_Gamma.Text.Substring(0, 3)) AndAlso s.EndsWith("Selected items"))
                        Assert.Empty(iterations.ListView_DisplayIterations.Items)
                    Finally
-                       Aero.My.MyProject.Forms.frmOptions.Chk_Debug.Checked = False
+                       Ui.Forms.frmOptions.Chk_Debug.Checked = False
                    End Try
                End Sub)
     End Sub

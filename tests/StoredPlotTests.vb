@@ -1,13 +1,6 @@
 Imports System.IO
 
 Public Class StoredPlotTests
-    ''' <summary>The program's own forms, which belong to the thread that runs them.</summary>
-    Private Shared ReadOnly Property Forms As Aero.My.MyProject.MyForms
-        Get
-            Return Aero.My.MyProject.Forms
-        End Get
-    End Property
-
     ''' <summary>A nozzle run at the NPR, then Store thrust with NPR picked as the label.</summary>
     Private Shared Function Store(main As Aero.Aero_1, npr As String) As String
         Ui.Type(main.Txt_NPR, npr)
@@ -17,10 +10,10 @@ Public Class StoredPlotTests
                          main.btn_Store_Thrust.PerformClick()
                      End Sub,
                      Sub(f)
-                         If f Is Forms.frmCaptureLabel Then
-                             Forms.frmCaptureLabel.cmb_CaptureList.Text = "NPR"
-                             label = Forms.frmCaptureLabel.Txt_Capture_Label.Text
-                             Forms.frmCaptureLabel.Btn_Capture_OK.PerformClick()
+                         If f Is Ui.Forms.frmCaptureLabel Then
+                             Ui.Forms.frmCaptureLabel.cmb_CaptureList.Text = "NPR"
+                             label = Ui.Forms.frmCaptureLabel.Txt_Capture_Label.Text
+                             Ui.Forms.frmCaptureLabel.Btn_Capture_OK.PerformClick()
                          End If
                      End Sub)
         Return label
@@ -37,7 +30,7 @@ Public Class StoredPlotTests
     End Function
 
     Private Shared Function StoredRows() As String()
-        Return Forms.frmStoredValues.ListView_StoredThrust.Items.Cast(Of ListViewItem).Select(Function(i) i.Text & "=" & i.SubItems(1).Text).ToArray()
+        Return Ui.Forms.frmStoredValues.ListView_StoredThrust.Items.Cast(Of ListViewItem).Select(Function(i) i.Text & "=" & i.SubItems(1).Text).ToArray()
     End Function
 
     <Fact>
@@ -62,7 +55,7 @@ Public Class StoredPlotTests
                    Dim main = Nozzle()
                    Store(main, "3")
                    Store(main, "4")
-                   Dim stored = Forms.frmStoredValues
+                   Dim stored = Ui.Forms.frmStoredValues
                    Dim file = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".txt")
                    Dim seen = Ui.Answering(Sub() main.Btn_Show_Stored.PerformClick(),
                                            Sub(f)
@@ -87,7 +80,7 @@ Public Class StoredPlotTests
     Public Sub CounterResetForgetsTheStoredThrusts()
         Ui.Run(Sub()
                    Dim main = Nozzle()
-                   Forms.frmOptions.Chk_Debug.Checked = True
+                   Ui.Forms.frmOptions.Chk_Debug.Checked = True
                    Try
                        Store(main, "3")
                        Ui.Click(main.btn_Reset_Counter)
@@ -95,7 +88,7 @@ Public Class StoredPlotTests
                        Store(main, "4")
                        Assert.Equal({"4.00=" & CStr(Aero.mdl_Public.Resultstable.Rows(1)("Net Thrust"))}, StoredRows())
                    Finally
-                       Forms.frmOptions.Chk_Debug.Checked = False
+                       Ui.Forms.frmOptions.Chk_Debug.Checked = False
                    End Try
                End Sub)
     End Sub
@@ -109,7 +102,7 @@ Public Class StoredPlotTests
                    For Each npr In {"3", "6", "4"}
                        Store(main, npr)
                    Next
-                   Dim plot = Forms.frmPlot
+                   Dim plot = Ui.Forms.frmPlot
                    Dim csv = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".csv")
                    Dim xs As Double() = Nothing, grid As String() = Nothing, mdotXs As Double() = Nothing
                    Dim interval As Double, ymax As Double, clearedPoints = -1
@@ -152,7 +145,7 @@ Public Class StoredPlotTests
                    For Each npr In {"3", "6", "4"}
                        Store(main, npr)
                    Next
-                   Dim plot = Forms.frmPlot
+                   Dim plot = Ui.Forms.frmPlot
                    Ui.Answering(Sub() main.btn_Open_Plot.PerformClick(),
                                 Sub(f)
                                     If f Is plot Then

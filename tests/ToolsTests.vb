@@ -1,13 +1,7 @@
 Public Class ToolsTests
-    Private Shared ReadOnly Property Forms As Aero.My.MyProject.MyForms
-        Get
-            Return Aero.My.MyProject.Forms
-        End Get
-    End Property
-
     ''' <summary>Tools > Constants, with the dialog set up by change and then saved.</summary>
     Private Shared Function Constants(main As Aero.Aero_1, change As Action(Of Aero.frmConstants)) As List(Of String)
-        Dim dialog = Forms.frmConstants
+        Dim dialog = Ui.Forms.frmConstants
         Return Ui.Answering(Sub() main.OptionsToolStripMenuItem.PerformClick(),
                             Sub(f)
                                 If f Is dialog Then
@@ -19,7 +13,7 @@ Public Class ToolsTests
 
     ''' <summary>Tools > Options, with the dialog set up by change and then saved.</summary>
     Private Shared Sub Options(main As Aero.Aero_1, change As Action(Of Aero.frmOptions))
-        Dim dialog = Forms.frmOptions
+        Dim dialog = Ui.Forms.frmOptions
         Ui.Answering(Sub() main.OptionsToolStripMenuItem1.PerformClick(),
                      Sub(f)
                          change(dialog)
@@ -66,7 +60,7 @@ Public Class ToolsTests
                    Dim main = Ui.Program()
                    Dim seen = Constants(main, Sub(d) Ui.Type(d.Txt_Constant_1, "5000"))
                    Assert.Contains(seen, Function(s) s.StartsWith("Please enter a number for the Gas Constant of between 0 and 4500"))
-                   Assert.Equal("287.06", Forms.frmConstants.Txt_Constant_1.Text)
+                   Assert.Equal("287.06", Ui.Forms.frmConstants.Txt_Constant_1.Text)
                    seen = Constants(main, Sub(d) Ui.Type(d.Txt_Constant_2, "350"))
                    Assert.Contains(seen, Function(s) s.StartsWith("Please enter a number for Zero Celsius of between 200 and 300"))
                End Sub)
@@ -84,7 +78,7 @@ Public Class ToolsTests
                    Defaults(main)
                    Assert.Equal(287.06D, Aero.mdl_Public.Constants(0))
                    Assert.Equal(9.80665D, Aero.mdl_Public.Constants(5))
-                   Assert.Equal("287.06", Forms.frmConstants.Txt_Constant_1.Text)
+                   Assert.Equal("287.06", Ui.Forms.frmConstants.Txt_Constant_1.Text)
                    Assert.InRange(CDbl(Aero.mdl_Public.Lapsetable.Rows(1)("H")), 10900, 11100)
                    Assert.Equal(288.15, Ui.Num(main.Txt_SL_Temp))
                End Sub)
@@ -182,7 +176,7 @@ Public Class ToolsTests
         Ui.Run(Sub()
                    Dim main = Ui.Program()
                    Ui.Click(main.btn_useISA)
-                   Dim picks = Forms.frm_pickLists
+                   Dim picks = Ui.Forms.frm_pickLists
                    Dim generated As String() = Nothing
                    Ui.Answering(Sub() main.PickListsToolStripMenuItem.PerformClick(),
                                 Sub(f)
@@ -206,7 +200,7 @@ Public Class ToolsTests
         Ui.Run(Sub()
                    Dim main = Ui.Program()
                    Dim version = ""
-                   Ui.Answering(Sub() main.AboutToolStripMenuItem.PerformClick(), Sub(f) version = Forms.frmAbout.Label_Description.Text)
+                   Ui.Answering(Sub() main.AboutToolStripMenuItem.PerformClick(), Sub(f) version = Ui.Forms.frmAbout.Label_Description.Text)
                    Assert.Equal("v" & Aero.mdl_Public.CurrentVersion, version)
                    Assert.Matches("^v\d+\.\d+\.\d+\.\d+$", version)
                End Sub)

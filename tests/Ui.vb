@@ -30,9 +30,8 @@ Public Module Ui
 
     ' Forms left to the finalizer are disposed off their thread, where Mono's drawing fails.
     Private Sub DisposeForms()
-        Dim forms = Aero.My.MyProject.Forms
-        For Each field In forms.GetType().GetFields()
-            Dim form = TryCast(field.GetValue(forms), Form)
+        For Each field In Forms.GetType().GetFields()
+            Dim form = TryCast(field.GetValue(Forms), Form)
             If form IsNot Nothing Then form.Dispose()
         Next
     End Sub
@@ -95,9 +94,16 @@ Public Module Ui
         Next
     End Sub
 
+    ''' <summary>The program's own forms (My.Forms), which belong to the thread that runs them.</summary>
+    Friend ReadOnly Property Forms As Aero.My.MyProject.MyForms
+        Get
+            Return Aero.My.MyProject.Forms
+        End Get
+    End Property
+
     ''' <summary>The main form as the application framework makes it, shown, and reset for the test.</summary>
     Public Function Program() As Aero.Aero_1
-        Dim main = Aero.My.MyProject.Forms.Aero_1
+        Dim main = Forms.Aero_1
         If Not main.Visible Then
             main.Show()
         Else
