@@ -354,8 +354,8 @@ Module Mach_Ratios
     End Sub
 
     ''' <summary>
-    ''' Reads the shared Temp and starts from ThroatMach and StagGamma, so Temp must hold the stagnation temperature before this is
-    ''' called.
+    ''' Reads the shared Temp and starts from ThroatMach and StagGamma, so Temp must hold the
+    ''' stagnation temperature before this is called.
     ''' </summary>
     Private Sub IterateGamma()
 
