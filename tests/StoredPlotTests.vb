@@ -69,6 +69,7 @@ Public Class StoredPlotTests
                                            End Sub)
                    Dim thrusts = Aero.mdl_Public.Resultstable.Rows.Cast(Of DataRow).Select(Function(r) CDec(r("Net Thrust"))).ToArray()
                    Assert.Contains(seen, Function(s) s.StartsWith(thrusts(0).ToString() & vbCrLf & thrusts(1).ToString()))
+                   Assert.Equal(thrusts(0).ToString() & vbCrLf & thrusts(1).ToString() & vbCrLf, Clipboard.GetText())
                    Assert.Equal(thrusts.Select(Function(t) t.ToString()).ToArray(), IO.File.ReadAllLines(file))
                    Assert.Empty(stored.ListView_StoredThrust.Items)
                    Assert.Equal("0", main.txt_CounterCheck.Text)
