@@ -257,6 +257,7 @@ Partial Public Class Aero_1
             ' Nothing once the page has left the collection. A Nothing TempTab6 makes the next
             ' check skip the insert.
             TempTab6 = TabControl1.TabPages("Thrust")
+            TabControl1.Focus() 'Mono's TabControl throws when the page it removes holds the focus
             TabControl1.TabPages.Remove(Thrust)
             Tabstate(1) = 0
 
@@ -282,6 +283,7 @@ Partial Public Class Aero_1
         Else 'is currently unchecked
 
             TempTab9 = TabControl1.TabPages("Notes")
+            TabControl1.Focus() 'Mono's TabControl throws when the page it removes holds the focus
             TabControl1.TabPages.Remove(Notes)
             Tabstate(4) = 0
 
@@ -317,6 +319,7 @@ Partial Public Class Aero_1
         Else 'is currently unchecked
 
             TempTab8 = TabControl1.TabPages("Wing")
+            TabControl1.Focus() 'Mono's TabControl throws when the page it removes holds the focus
             TabControl1.TabPages.Remove(Wing)
             Tabstate(3) = 0
 
@@ -387,6 +390,7 @@ Partial Public Class Aero_1
         Else
 
             TempTab2 = TabControl1.TabPages("Engine")
+            TabControl1.Focus() 'Mono's TabControl throws when the page it removes holds the focus
             TabControl1.TabPages.Remove(Engine)
 
             'REFURBISH THE INPUT PARAMTERS TABPAGE
@@ -467,6 +471,7 @@ Partial Public Class Aero_1
         Else 'is currently unchecked
 
             TempTab7 = TabControl1.TabPages("Shock")
+            TabControl1.Focus() 'Mono's TabControl throws when the page it removes holds the focus
             TabControl1.TabPages.Remove(Shock)
             Tabstate(2) = 0
 

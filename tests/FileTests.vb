@@ -123,7 +123,6 @@ Public Class FileTests
                    main.ShockClicker.Checked = True
                    Ui.Type(main.Cmb_Shock_Theta, "10")
                    Ui.Click(main.Btn_Calc_OblShk)
-                   main.TabControl1.SelectedIndex = 0
                    main.EngineClicker.Checked = True
                    main.NotesClicker.Checked = True
                    main.Txt_Notes.Text = "x"

@@ -121,7 +121,7 @@ Public Class ShockWingTests
                    Dim main = Ui.Program()
                    main.NotesClicker.Checked = True
                    Ui.Type(main.Txt_Notes, "Run 3")
-                   main.TabControl1.SelectedIndex = 0
+                   main.Txt_Notes.Focus()
                    main.NotesClicker.Checked = False
                    main.NotesClicker.Checked = True
                    Assert.Equal("Run 3", main.Txt_Notes.Text)

@@ -107,9 +107,6 @@ Public Module Ui
         If Not main.Visible Then
             main.Show()
         Else
-            ' Mono's TabControl throws when the page that holds the focus is removed while it is the
-            ' last one selected, so the test goes back to the first page as a user would.
-            main.TabControl1.SelectedIndex = 0
             main.ResetToolStripMenuItem.PerformClick()
             ' Reset leaves the Shock tab as it is.
             main.ShockClicker.Checked = False
