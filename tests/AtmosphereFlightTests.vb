@@ -99,11 +99,7 @@ Public Class AtmosphereFlightTests
     <Fact>
     Public Sub FlightByMachFollowsTheAltitude()
         Ui.Run(Sub()
-                   Dim main = Ui.Program()
-                   Ui.Click(main.btn_useISA)
-                   Ui.Type(main.Txt_Altitude, "10000")
-                   main.Radio_FLMach.Checked = True
-                   Ui.Type(main.Txt_Flight_Mach, "2")
+                   Dim main = Ui.Flying("10000", "2")
                    Assert.Equal(599.4, Ui.Num(main.Txt_Flight_VEL), 1)
                    Assert.NotEqual("", main.txt_Fl_RAM_Po.Text)
                    Ui.Type(main.Txt_Altitude, "0")

@@ -1,11 +1,7 @@
 Public Class EngineTests
     ''' <summary>Use ISA, 1000 m, the flight Mach, the Engine tab, then the engine inputs.</summary>
     Private Shared Function Engine(mach As String, intake As String, pressureRatio As String, inletTemp As String) As Aero.Aero_1
-        Dim main = Ui.Program()
-        Ui.Click(main.btn_useISA)
-        Ui.Type(main.Txt_Altitude, "1000")
-        main.Radio_FLMach.Checked = True
-        Ui.Type(main.Txt_Flight_Mach, mach)
+        Dim main = Ui.Flying("1000", mach)
         main.EngineClicker.Checked = True
         main.ThrustClicker.Checked = True
         Ui.Type(main.Txt_IMF, intake)

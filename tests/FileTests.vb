@@ -32,11 +32,7 @@ Public Class FileTests
     <Fact>
     Public Sub SaveAndOpenGiveBackTheSameState()
         Ui.Run(Sub()
-                   Dim main = Ui.Program()
-                   Ui.Click(main.btn_useISA)
-                   Ui.Type(main.Txt_Altitude, "1000")
-                   main.Radio_FLMach.Checked = True
-                   Ui.Type(main.Txt_Flight_Mach, "2")
+                   Dim main = Ui.Flying("1000", "2")
                    main.ShockClicker.Checked = True
                    main.WingClicker.Checked = True
                    main.NotesClicker.Checked = True

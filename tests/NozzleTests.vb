@@ -1,11 +1,7 @@
 Public Class NozzleTests
     ''' <summary>Use ISA, 1000 m, Mach 0.8, then the nozzle inputs typed on the Nozzle tab.</summary>
-    Private Shared Function Nozzle(stagTemp As String, npr As String, Optional massFlow As String = Nothing) As Aero.Aero_1
-        Dim main = Ui.Program()
-        Ui.Click(main.btn_useISA)
-        Ui.Type(main.Txt_Altitude, "1000")
-        main.Radio_FLMach.Checked = True
-        Ui.Type(main.Txt_Flight_Mach, "0.8")
+    Friend Shared Function Nozzle(stagTemp As String, npr As String, Optional massFlow As String = Nothing) As Aero.Aero_1
+        Dim main = Ui.Flying("1000", "0.8")
         Ui.Type(main.Txt_StagTemp, stagTemp)
         Ui.Type(main.Txt_NPR, npr)
         If massFlow IsNot Nothing Then Ui.Type(main.Txt_Nozz_mdot, massFlow)

@@ -1,11 +1,7 @@
 Public Class ShockWingTests
     ''' <summary>Use ISA, the altitude and flight Mach, and the Shock and Wing tabs shown.</summary>
     Private Shared Function Flight(altitude As String, mach As String) As Aero.Aero_1
-        Dim main = Ui.Program()
-        Ui.Click(main.btn_useISA)
-        Ui.Type(main.Txt_Altitude, altitude)
-        main.Radio_FLMach.Checked = True
-        Ui.Type(main.Txt_Flight_Mach, mach)
+        Dim main = Ui.Flying(altitude, mach)
         main.ShockClicker.Checked = True
         main.WingClicker.Checked = True
         Return main

@@ -19,16 +19,6 @@ Public Class StoredPlotTests
         Return label
     End Function
 
-    Private Shared Function Nozzle() As Aero.Aero_1
-        Dim main = Ui.Program()
-        Ui.Click(main.btn_useISA)
-        Ui.Type(main.Txt_Altitude, "1000")
-        Ui.Type(main.Txt_StagTemp, "700")
-        Ui.Type(main.Txt_NPR, "3")
-        Ui.Type(main.Txt_Nozz_mdot, "20")
-        Return main
-    End Function
-
     Private Shared Function StoredRows() As String()
         Return Ui.Forms.frmStoredValues.ListView_StoredThrust.Items.Cast(Of ListViewItem).Select(Function(i) i.Text & "=" & i.SubItems(1).Text).ToArray()
     End Function
@@ -39,7 +29,7 @@ Public Class StoredPlotTests
                    Dim main = Ui.Program()
                    Dim refused = Ui.Answering(Sub() main.btn_Store_Thrust.PerformClick())
                    Assert.Equal({"Net Thrust is zero | "}, refused)
-                   main = Nozzle()
+                   main = NozzleTests.Nozzle("700", "3", "20")
                    Assert.Equal("3.00", Store(main, "3"))
                    Dim thrust = Ui.Num(main.txt_Net_Thrust)
                    Assert.Equal({"3.00=" & CStr(Aero.mdl_Public.Resultstable.Rows(0)("Net Thrust"))}, StoredRows())
@@ -52,7 +42,7 @@ Public Class StoredPlotTests
     <Fact>
     Public Sub StoredValuesWindowCopiesExportsAndClears()
         Ui.Run(Sub()
-                   Dim main = Nozzle()
+                   Dim main = NozzleTests.Nozzle("700", "3", "20")
                    Store(main, "3")
                    Store(main, "4")
                    Dim stored = Ui.Forms.frmStoredValues
@@ -80,7 +70,7 @@ Public Class StoredPlotTests
     <Fact>
     Public Sub CounterResetForgetsTheStoredThrusts()
         Ui.Run(Sub()
-                   Dim main = Nozzle()
+                   Dim main = NozzleTests.Nozzle("700", "3", "20")
                    Ui.Forms.frmOptions.Chk_Debug.Checked = True
                    Try
                        Store(main, "3")
@@ -99,7 +89,7 @@ Public Class StoredPlotTests
         Ui.Run(Sub()
                    Dim main = Ui.Program()
                    Assert.Equal({"No results | Error"}, Ui.Answering(Sub() main.btn_Open_Plot.PerformClick()))
-                   main = Nozzle()
+                   main = NozzleTests.Nozzle("700", "3", "20")
                    For Each npr In {"3", "6", "4"}
                        Store(main, npr)
                    Next
@@ -142,7 +132,7 @@ Public Class StoredPlotTests
     <Fact>
     Public Sub DeleteRowRemovesTheSelectedRow()
         Ui.Run(Sub()
-                   Dim main = Nozzle()
+                   Dim main = NozzleTests.Nozzle("700", "3", "20")
                    For Each npr In {"3", "6", "4"}
                        Store(main, npr)
                    Next

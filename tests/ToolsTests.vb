@@ -33,18 +33,10 @@ Public Class ToolsTests
                        Constants(main, Sub(d) d.Txt_Constant_1.Text = "300")
                        Ui.Click(main.btn_useISA)
                        Assert.Equal(1.172, Ui.Num(main.txt_SL_Dens), 3)
-                   Finally
-                       Defaults(main)
-                   End Try
-               End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub GravityChangesTheAltitudePressure()
-        Ui.Run(Sub()
-                   Dim main = Ui.Program()
-                   Try
-                       Constants(main, Sub(d) d.Txt_Constant_6.Text = "9.7")
+                       Constants(main, Sub(d)
+                                           d.Txt_Constant_1.Text = "287.06"
+                                           d.Txt_Constant_6.Text = "9.7"
+                                       End Sub)
                        Ui.Click(main.btn_useISA)
                        Ui.Type(main.Txt_Altitude, "10000")
                        Assert.InRange(Ui.Num(main.txt_Alt_Press), 26860, 26920)

@@ -115,6 +115,16 @@ Public Module Ui
         Return main
     End Function
 
+    ''' <summary>The program reset, then Use ISA, the altitude and the flight Mach, as a user enters them.</summary>
+    Public Function Flying(altitude As String, mach As String) As Aero.Aero_1
+        Dim main = Program()
+        Click(main.btn_useISA)
+        Type(main.Txt_Altitude, altitude)
+        main.Radio_FLMach.Checked = True
+        Type(main.Txt_Flight_Mach, mach)
+        Return main
+    End Function
+
     ''' <summary>
     ''' Runs the action; each modal window it opens is handed to answer (when given) and closed with
     ''' OK. Returns the texts of the windows closed, a message box's text with its caption.
