@@ -226,7 +226,6 @@ Partial Public Class Aero_1
         Po_3 = Nothing
         To_3 = Nothing
         Po_4 = Nothing
-        To_4 = Nothing
         'No Var Po_5 and To_5 - Wipe Text box only.
         txt_Po_2.Text = String.Empty
         txt_To_2.Text = String.Empty
@@ -450,8 +449,9 @@ Partial Public Class Aero_1
     ''' handler.
     ''' </summary>
     Private Sub Txt_Comp_ratio_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_Comp_ratio.TextChanged
-        ' Only values above Limits(16) are rejected. A value equal to the limit is accepted.
-        If CDec(Txt_Comp_ratio.Text) > Limits(16) Then
+        ' Only values above Limits(16) are rejected. A value equal to the limit is accepted, and
+        ' text that is not yet a number waits for Calculate.
+        If IsNumeric(Txt_Comp_ratio.Text) AndAlso CDec(Txt_Comp_ratio.Text) > Limits(16) Then
             MessageBox.Show("Compressor Ratio limited to " & Limits(16), "Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Compressor_Ratio = DataEngineDft(0)
             ' Assigning Text here raises this handler again. The default in DataEngineDft(0) must

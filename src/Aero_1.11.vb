@@ -25,10 +25,10 @@ Partial Public Class Aero_1
             IMF = CDec(Txt_IMF.Text)
         End If
 
-        If String.IsNullOrEmpty(Txt_Comp_ratio.Text) Then
+        If Not IsNumeric(Txt_Comp_ratio.Text) Then
             MessageBox.Show("Compressor pressure ratio must be set to a number", "Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-            ' An empty compressor ratio falls back to DataEngineDft(0), shows it, and the
-            ' calculation carries on with it. The other inputs instead stop the run.
+            ' A compressor ratio that is not a number falls back to DataEngineDft(0), shows it,
+            ' and the calculation carries on with it. The other inputs instead stop the run.
             Compressor_Ratio = DataEngineDft(0)
             Txt_Comp_ratio.Text = Compressor_Ratio
         ElseIf CDec(Txt_Comp_ratio.Text) <= 1 Or CDec(Txt_Comp_ratio.Text) >= 50 Then
@@ -174,7 +174,7 @@ Partial Public Class Aero_1
 
             'Fan Calc
 
-            If String.IsNullOrEmpty(Txt_Bypass_Ratio.Text) Then
+            If Not IsNumeric(Txt_Bypass_Ratio.Text) Then
                 MessageBox.Show("Please enter a number for the Bypass Ratio", "Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 Exit Sub
             Else
@@ -196,7 +196,7 @@ Partial Public Class Aero_1
                 PolyEff_Fan = CDec(Txt_Fan_Eff.Text)
             End If
 
-            Po_13 = Fan_PR * Po_2 * Intake_Recovery
+            Po_13 = Fan_PR * Po_2
 
             Temp_T = Alt_Temp_Final
 

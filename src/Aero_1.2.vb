@@ -337,9 +337,9 @@ Partial Public Class Aero_1
 
 
                 If TabControl1.TabPages.Contains(TempTab9) = True Then
-                    ' Engine goes to a fixed index, 3 when Notes is present and 2 otherwise. The
-                    ' other optional tabs instead count back from the end.
-                    TabControl1.TabPages.Insert(3, TempTab2)
+                    ' Engine goes to its fixed index 2, after Flight, whether or not Notes is present.
+                    ' The other optional tabs instead count back from the end.
+                    TabControl1.TabPages.Insert(2, TempTab2)
                 Else
                     TabControl1.TabPages.Insert(2, TempTab2)
                 End If
@@ -492,7 +492,8 @@ Partial Public Class Aero_1
     Private Sub Txt_NPR_TextChanged1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_NPR.TextChanged
 
         'txt_NPR.TextLength could be =0 if cut is pressed!!!
-        If Len(Txt_NPR.Text) = 0 Then Exit Sub
+        ' A lone "." typed first waits for its digits in the same way.
+        If Not IsNumeric(Txt_NPR.Text) Then Exit Sub
 
         NPR = CDec(Txt_NPR.Text)
 

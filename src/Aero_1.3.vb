@@ -110,8 +110,8 @@ Partial Public Class Aero_1
                 txt_Exita.Text = String.Empty
                 txt_ExitU.Text = String.Empty
 
-                ' ThroatTemp is read here before Func_throatCalcs runs further down, so it holds
-                ' the value as it stood before this run's throat calculation.
+                ' ThroatTemp is this run's: Func_SubthroatArea or Func_SubthroatMdot above set it
+                ' before Func_throatCalcs further down works it out again.
                 Plume_Temp = ThroatTemp
             ElseIf NPR > NPRcrit Then
                 'NPR > NPRcrit, Pchoked = Psonic
@@ -266,6 +266,8 @@ Partial Public Class Aero_1
             SL_Press = DataSLConditions(0)
             Txt_SL_Press.Text = SL_Press.ToString(Press_DP)
 
+        ElseIf Not IsNumeric(Txt_SL_Press.Text) Then
+            ' A lone "." waits for the digits after it; the calculation refuses it meanwhile.
         ElseIf CDec(Txt_SL_Press.Text) > Limits(12) Then
             MessageBox.Show("Sea Level pressure must be below " & CStr(Limits(12)) & " Pa", "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             SL_Press = Limits(12)
@@ -289,6 +291,8 @@ Partial Public Class Aero_1
             MessageBox.Show("Please enter a temperature", "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             SL_Temp = DataSLConditions(1)
             Txt_SL_Temp.Text = SL_Temp.ToString(Temp_DP)
+        ElseIf Not IsNumeric(Txt_SL_Temp.Text) Then
+            ' A lone "." waits for the digits after it, as for the pressure.
         ElseIf CDec(Txt_SL_Temp.Text) > Limits(13) Then
             MessageBox.Show("Sea level temperature  must be below " & CStr(Limits(13)) & " K", "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             SL_Temp = Limits(13)
@@ -405,11 +409,11 @@ Partial Public Class Aero_1
     ''' afterwards, so the clamped and default branches still end up consistent.
     ''' </summary>
     Private Sub TestNozzDia()
-        If CDec(txt_Dia_Input.Text) > Limits(7) Then
+        If Val(txt_Dia_Input.Text) > Limits(7) Then
             MessageBox.Show("Nozzle diameter must be less than " & CStr(Limits(7)) & "m", "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             ThroatDia = Limits(7)
             txt_Dia_Input.Text = ThroatDia.ToString(Metres_DP)
-        ElseIf CDec(txt_Dia_Input.Text) = 0 Then
+        ElseIf Val(txt_Dia_Input.Text) = 0 Then
             MessageBox.Show("Please enter a nozzle diameter", "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             ThroatDia = 0.1D
             txt_Dia_Input.Text = ThroatDia.ToString(Metres_DP)
@@ -422,13 +426,13 @@ Partial Public Class Aero_1
 
     End Sub
     ''' <summary>
-    ''' A zero area is replaced by the maximum, Limits(15), not by a small default. Text that does
-    ''' not parse falls to the Else branch.
+    ''' A zero area, or text that does not parse, is replaced by the maximum, Limits(15), not by a
+    ''' small default.
     ''' </summary>
     Private Sub TestNozzArea()
         Dim decValue As Decimal
 
-        If (Decimal.TryParse(Txt_ThroatArea_Input.Text, decValue)) AndAlso (decValue = 0) Then
+        If Not Decimal.TryParse(Txt_ThroatArea_Input.Text, decValue) OrElse (decValue = 0) Then
             MessageBox.Show("Please enter a nozzle area", "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             ThroatArea = Limits(15)
             Txt_ThroatArea_Input.Text = ThroatArea.ToString(Area_DP)

@@ -3,13 +3,13 @@ Partial Public Class Aero_1
 
 
     ''' <summary>
-    ''' An empty NPR becomes 1.9, one below 1 becomes 1.1, and one above Limits(5) becomes
-    ''' Limits(5). Each replacement is written back to the box and ends the check. Exactly 1 is
-    ''' accepted.
+    ''' An empty NPR or one that is not a number becomes 1.9, one below 1 becomes 1.1, and one
+    ''' above Limits(5) becomes Limits(5). Each replacement is written back to the box and ends the
+    ''' check. Exactly 1 is accepted.
     ''' </summary>
     Private Sub TestNPR()
 
-        If String.IsNullOrEmpty(Txt_NPR.Text) Then
+        If Not IsNumeric(Txt_NPR.Text) Then
             MessageBox.Show("Please enter a nozzle NPR", "Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             NPR = 1.9
 

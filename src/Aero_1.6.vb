@@ -596,18 +596,19 @@ Partial Public Class Aero_1
         ' Sea level is always taken as altitude zero here.
         SL_Alt = 0
 
-        ' Only an empty box or the exact text "0" is rejected here; "0.0" or "00" pass. The
-        ' density box is cleared so a density from earlier inputs is not left showing.
-        If String.IsNullOrEmpty(Txt_SL_Press.Text) OrElse Txt_SL_Press.Text = CStr(0) Then
+        ' An empty box, the exact text "0" or text that is not a number, such as a lone ".", is
+        ' rejected here; "0.0" or "00" pass. The density box is cleared so a density from earlier
+        ' inputs is not left showing.
+        If String.IsNullOrEmpty(Txt_SL_Press.Text) OrElse Txt_SL_Press.Text = CStr(0) OrElse Not IsNumeric(Txt_SL_Press.Text) Then
             MessageBox.Show("Sea level pressure must be a number")
             txt_SL_Dens.Text = String.Empty
             Exit Sub
         Else : SL_Press = CType(Txt_SL_Press.Text, Decimal)
         End If
 
-        ' Same rule as pressure: empty or exactly "0" stops the calculation before any density is
-        ' worked out.
-        If String.IsNullOrEmpty(Txt_SL_Temp.Text) OrElse Txt_SL_Temp.Text = CStr(0) Then
+        ' Same rule as pressure: empty, exactly "0" or not a number stops the calculation before
+        ' any density is worked out.
+        If String.IsNullOrEmpty(Txt_SL_Temp.Text) OrElse Txt_SL_Temp.Text = CStr(0) OrElse Not IsNumeric(Txt_SL_Temp.Text) Then
             MessageBox.Show("Sea level temperature must be a number")
             txt_SL_Dens.Text = String.Empty
             Exit Sub

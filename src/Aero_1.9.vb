@@ -766,16 +766,16 @@ Partial Public Class Aero_1
 
     ''' <summary>
     ''' Splits the intake mass flow into core and fan flow whenever the bypass ratio text changes.
-    ''' If either field is empty it returns and leaves the previous flows and displays as they were.
+    ''' If the intake flow is empty or the ratio is not yet a number, such as a lone ".", it returns
+    ''' and leaves the previous flows and displays as they were.
     ''' </summary>
     Private Sub Txt_Bypass_Ratio_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_Bypass_Ratio.TextChanged
 
-        If String.IsNullOrEmpty(Txt_IMF.Text) OrElse String.IsNullOrEmpty(Txt_Bypass_Ratio.Text) Then
+        If String.IsNullOrEmpty(Txt_IMF.Text) OrElse Not IsNumeric(Txt_Bypass_Ratio.Text) Then
             Exit Sub
         End If
 
-        ' CDec uses the current culture and throws on text that is not a number, such as a lone
-        ' ".", which the key filter lets through.
+        ' CDec uses the current culture and throws on text that is not a number.
         IMF = CDec(Txt_IMF.Text)
         Byp_Ratio = CDec(Txt_Bypass_Ratio.Text)
         ' The core gets 1 / (ratio + 1) of the intake flow. For example, IMF 100 with ratio 4

@@ -196,6 +196,8 @@ Module Mach_Ratios
 
         Debug.WriteLine("Func_ThroatMassFlow - function to calculate mass flow from given throat area")
 
+        Temp = StagTemp
+
         ThroatMach = 1.0
 
         IterateGamma()

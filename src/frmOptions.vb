@@ -61,17 +61,18 @@ Public Class frmOptions
 
         ' By this point the decimal-place globals are already updated. Leaving here keeps the
         ' dialog open, but those settings stay changed and eff_polytropic keeps its old value.
-        If String.IsNullOrEmpty(txt_Eff_polytropic.Text) Then
+        If String.IsNullOrEmpty(txt_Eff_polytropic.Text) OrElse Not IsNumeric(txt_Eff_polytropic.Text) Then
             MessageBox.Show("Polytropic Efficiency must be a number")
             Exit Sub
         End If
 
-        If CDbl(txt_Eff_polytropic.Text) < 0.001 AndAlso CDbl(txt_Eff_polytropic.Text) > 0.999 Then
+        ' The box opens at 1, so 1 itself is accepted.
+        If CDbl(txt_Eff_polytropic.Text) < 0.001 OrElse CDbl(txt_Eff_polytropic.Text) > 1 Then
             MessageBox.Show("Polytropic Efficiency must be between 0 and 1")
             Exit Sub
         End If
 
-        ' CDec raises an error if the text is not a number.
+        ' The checks above have made sure the text is a number.
         eff_polytropic = CDec(txt_Eff_polytropic.Text)
 
         Me.Close()                      'close the form

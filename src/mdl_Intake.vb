@@ -27,7 +27,7 @@ Module mdl_Intake
     Public Function Func_Fl_RAM_Po(ByRef Gamma As Decimal, ByRef Alt_Press_Final As Decimal, ByRef Fl_Mach As Decimal) As Decimal
         ' When gamma is rejected, the static pressure is returned unchanged and FL_RAM_Po is not
         ' updated.
-        If Gamma < 1 Then
+        If Gamma <= 1 Then
             MessageBox.Show("Gamma must be larger than unity")
             Return Alt_Press_Final
         Else

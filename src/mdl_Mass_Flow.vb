@@ -7,11 +7,11 @@ Module mdl_Mass_Flow
     Function ExitAreaCalc(ByRef Alt_Press_Final As Decimal, ByRef StagPress As Decimal, ByRef StagGamma As Decimal, ByRef Stagdens As Decimal, ByRef Nozz_mdot As Decimal) As Decimal
 
 
-        ' Ambient over stagnation pressure, the inverse of NPR. Only exactly 1 is rejected, and
-        ' that branch returns 0.
+        ' Ambient over stagnation pressure, the inverse of NPR. An NPR of 1 or below is rejected,
+        ' and that branch returns 0.
         InvP_Ratio = Alt_Press_Final / StagPress
 
-        If InvP_Ratio = 1 Then
+        If InvP_Ratio >= 1 Then
 
             MessageBox.Show("NPR must be greater than 1")
 

@@ -29,10 +29,16 @@ Public Class AtmosphereFlightTests
     End Sub
 
     <Fact>
-    Public Sub SeaLevelPressureOverTheLimitIsRefusedAndClamped()
+    Public Sub SeaLevelPressureOverTheLimitOrNotANumberIsRefused()
         Ui.Run(Sub()
                    Dim main = Ui.Program()
-                   Dim seen = Ui.Answering(Sub() Ui.Type(main.Txt_SL_Press, "200000"))
+                   Dim seen = Ui.Answering(Sub()
+                                               Ui.Type(main.Txt_SL_Press, ".")
+                                               Ui.Click(main.btn_Calc_SL_Dens)
+                                           End Sub)
+                   Assert.Equal({"Sea level pressure must be a number | "}, seen)
+                   Assert.Equal("", main.txt_SL_Dens.Text)
+                   seen = Ui.Answering(Sub() Ui.Type(main.Txt_SL_Press, "200000"))
                    Assert.Contains(seen, Function(s) s.StartsWith("Sea Level pressure must be below 110000"))
                    Assert.Equal(110000, Ui.Num(main.Txt_SL_Press))
                End Sub)

@@ -50,6 +50,17 @@ Public Class EngineTests
     End Sub
 
     <Fact>
+    Public Sub CompressorRatioThatIsNotANumberFallsBackToTheDefault()
+        Ui.Run(Sub()
+                   Dim main = Engine("0.8", "20", ".", "1200")
+                   Dim seen = Ui.Answering(Sub() Ui.Click(main.Btn_EngineCalc))
+                   Assert.Contains(seen, Function(s) s.StartsWith("Compressor pressure ratio must be set to a number"))
+                   Assert.Equal(8, Ui.Num(main.Txt_Comp_ratio))
+                   Assert.NotEqual("", main.txt_Po_3.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub TurbofanCycleGivesBypassThrust()
         Ui.Run(Sub()
                    Dim main = Engine("0.8", "100", "8", "1200")
@@ -62,6 +73,7 @@ Public Class EngineTests
                        Ui.Click(main.Btn_EngineCalc)
                        Assert.Equal(80, Ui.Num(main.Txt_Fan_Mdot), 2)
                        Assert.Equal(20, Ui.Num(main.Txt_Nozz_mdot), 2)
+                       Assert.InRange(Ui.Num(main.txt_Po_3) / (8 * 1.6 * Ui.Num(main.txt_Po_2)), 0.9999, 1.0001)
                        Assert.True(Ui.Num(main.Txt_Fan_ExitMach) > 0)
                        Assert.InRange(Ui.Num(main.txt_Byp_GrossT), 25000, 35000)
                        Assert.InRange(Ui.Num(main.txt_Byp_GrossT) - 80 * Ui.Num(main.Txt_Fan_ExitVel), -10, 10)
@@ -79,6 +91,8 @@ Public Class EngineTests
                    Dim main = Engine("0.8", "100", "8", "1200")
                    PickEngine(main, True)
                    Try
+                       Ui.Type(main.Txt_Bypass_Ratio, ".25")
+                       Assert.Equal(20, Ui.Num(main.Txt_Fan_Mdot), 2)
                        Ui.Type(main.Txt_Bypass_Ratio, "4x")
                        Assert.Equal("4", main.Txt_Bypass_Ratio.Text)
                        Assert.Equal(80, Ui.Num(main.Txt_Fan_Mdot), 2)

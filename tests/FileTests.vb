@@ -51,6 +51,8 @@ Public Class FileTests
                    Ui.Click(main.Btn_CalcWing)
                    main.Txt_Notes.Text = "Run 3" & vbCrLf & "second line"
                    Dim before = State(main)
+                   Ui.Answering(Sub() main.OpenToolStripMenuItem.PerformClick(), AddressOf Ui.Cancel)
+                   Assert.Equal(before, State(main))
                    Dim file = TempFile(".txt")
                    WithFile(main.SaveToolStripMenuItem, file)
                    Dim saved = IO.File.ReadAllLines(file)
@@ -129,6 +131,7 @@ Public Class FileTests
                    Assert.Equal("", main.txt_Alt_Press.Text)
                    Assert.Equal("101325", main.Txt_SL_Press.Text)
                    Assert.Equal("", main.Txt_Notes.Text)
+                   Assert.Equal(1200, Ui.Num(main.txt_To_4))
                    Assert.DoesNotContain(main.Engine, main.TabControl1.TabPages.Cast(Of TabPage))
                    Assert.DoesNotContain(main.Notes, main.TabControl1.TabPages.Cast(Of TabPage))
                    Assert.Equal(0, Aero.mdl_Public.Resultstable.Rows.Count)

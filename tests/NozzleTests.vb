@@ -59,17 +59,45 @@ Public Class NozzleTests
     <Fact>
     Public Sub NozzleByThroatDiameterOrAreaGivesTheMassFlow()
         Ui.Run(Sub()
-                   Dim main = Nozzle("700", "3")
+                   Dim main = Nozzle("1500", "3", "20")
+                   Ui.Click(main.Btn_CalcExitArea)
+                   Ui.Type(main.Txt_StagTemp, "700")
                    main.Radio_NozzleDia.Checked = True
                    Ui.Type(main.txt_Dia_Input, "0.3")
                    Ui.Click(main.Btn_CalcExitArea)
                    Assert.Equal(28.9, Ui.Num(main.Txt_Nozz_mdot), 1)
+                   Assert.Equal(Aero.mdl_Tempvariation.Gamma_funct_T(CDec(main.txt_ThroatTemp.Text)), CDec(main.txt_Throat_Gamma.Text), 3)
                    Dim area = main.Txt_ThroatArea_Input.Text
                    main.Radio_NozzleArea.Checked = True
                    Ui.Type(main.Txt_ThroatArea_Input, area)
                    Ui.Click(main.Btn_CalcExitArea)
                    Assert.Equal(28.9, Ui.Num(main.Txt_Nozz_mdot), 1)
                    Assert.Equal(0.3, Ui.Num(main.txt_Throat_Dia), 3)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EmptyThroatDiameterOrAreaIsAskedFor()
+        Ui.Run(Sub()
+                   Dim main = Nozzle("700", "3")
+                   main.Radio_NozzleDia.Checked = True
+                   Dim seen = Ui.Answering(Sub() Ui.Click(main.Btn_CalcExitArea))
+                   Assert.Contains(seen, Function(s) s.StartsWith("Please enter a nozzle diameter"))
+                   Assert.Equal(0.1, Ui.Num(main.txt_Throat_Dia), 3)
+                   main.Radio_NozzleArea.Checked = True
+                   main.Txt_ThroatArea_Input.Text = ""
+                   seen = Ui.Answering(Sub() Ui.Click(main.Btn_CalcExitArea))
+                   Assert.Contains(seen, Function(s) s.StartsWith("Please enter a nozzle area"))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub NprThatIsNotANumberIsAskedFor()
+        Ui.Run(Sub()
+                   Dim main = Nozzle("700", "3")
+                   Dim seen = Ui.Answering(Sub() Ui.Type(main.Txt_NPR, "."))
+                   Assert.Contains(seen, Function(s) s.StartsWith("Please enter a nozzle NPR"))
+                   Assert.Equal(1.9, Ui.Num(main.Txt_NPR))
                End Sub)
     End Sub
 

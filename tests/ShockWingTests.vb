@@ -95,7 +95,7 @@ Public Class ShockWingTests
                    main.ShockClicker.Checked = True
                    Assert.Equal("Atmosphere,Flight,Nozzle,NozzGeo,Throat_Exit,Thrust,Shock,Wing,Notes", tabs())
                    main.EngineClicker.Checked = True
-                   Assert.Equal("Atmosphere,Flight,Nozzle,Engine,NozzGeo,Throat_Exit,Thrust,Shock,Wing,Notes", tabs())
+                   Assert.Equal("Atmosphere,Flight,Engine,Nozzle,NozzGeo,Throat_Exit,Thrust,Shock,Wing,Notes", tabs())
                    main.ShockClicker.Checked = False
                    main.ThrustClicker.Checked = False
                    main.EngineClicker.Checked = False
@@ -107,7 +107,7 @@ Public Class ShockWingTests
                    Assert.Equal("Atmosphere,Flight,Nozzle,NozzGeo,Throat_Exit,Thrust,Shock,Wing,Notes", tabs())
                    main.WingClicker.Checked = False
                    main.EngineClicker.Checked = True
-                   Assert.Equal("Atmosphere,Flight,Nozzle,Engine,NozzGeo,Throat_Exit,Thrust,Shock,Notes", tabs())
+                   Assert.Equal("Atmosphere,Flight,Engine,Nozzle,NozzGeo,Throat_Exit,Thrust,Shock,Notes", tabs())
                End Sub)
     End Sub
 

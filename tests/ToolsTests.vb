@@ -12,14 +12,14 @@ Public Class ToolsTests
     End Function
 
     ''' <summary>Tools > Options, with the dialog set up by change and then saved.</summary>
-    Private Shared Sub Options(main As Aero.Aero_1, change As Action(Of Aero.frmOptions))
+    Private Shared Function Options(main As Aero.Aero_1, change As Action(Of Aero.frmOptions)) As List(Of String)
         Dim dialog = Ui.Forms.frmOptions
-        Ui.Answering(Sub() main.OptionsToolStripMenuItem1.PerformClick(),
-                     Sub(f)
-                         change(dialog)
-                         dialog.btn_Save_DPs.PerformClick()
-                     End Sub)
-    End Sub
+        Return Ui.Answering(Sub() main.OptionsToolStripMenuItem1.PerformClick(),
+                            Sub(f)
+                                change(dialog)
+                                dialog.btn_Save_DPs.PerformClick()
+                            End Sub)
+    End Function
 
     Private Shared Sub Defaults(main As Aero.Aero_1)
         Constants(main, Sub(d) d.btn_Default_Constants.PerformClick())
@@ -141,6 +141,23 @@ Public Class ToolsTests
                    Finally
                        Options(main, Sub(o) o.Chk_CalcTempRise.Checked = False)
                    End Try
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PolytropicEfficiencyMustBeANumberUpToOne()
+        Ui.Run(Sub()
+                   Dim main = Ui.Program()
+                   Try
+                       Dim seen = Options(main, Sub(o) o.txt_Eff_polytropic.Text = "5")
+                       Assert.Contains(seen, Function(s) s.StartsWith("Polytropic Efficiency must be between 0 and 1"))
+                       Assert.NotEqual(5D, Aero.mdl_Public.eff_polytropic)
+                       seen = Options(main, Sub(o) o.txt_Eff_polytropic.Text = ".")
+                       Assert.Contains(seen, Function(s) s.StartsWith("Polytropic Efficiency must be a number"))
+                   Finally
+                       Options(main, Sub(o) o.txt_Eff_polytropic.Text = "1")
+                   End Try
+                   Assert.Equal(1D, Aero.mdl_Public.eff_polytropic)
                End Sub)
     End Sub
 

@@ -87,7 +87,7 @@ Public Module Ui
                 Catch ex As Exception
                     If AnswerFailure Is Nothing Then AnswerFailure = ex
                 End Try
-                f.DialogResult = DialogResult.OK
+                If f.DialogResult = DialogResult.None Then f.DialogResult = DialogResult.OK
                 f.Close()
                 InHand.Remove(f)
             End If
@@ -178,6 +178,11 @@ Public Module Ui
         Dim all = Descendants(dialog).ToList()
         all.First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso Not c.Text.Contains("(*.")).Text = file
         all.OfType(Of Button)().First(Function(b) {"Save", "Open"}.Contains(b.Text.Replace("&", ""))).PerformClick()
+    End Sub
+
+    ''' <summary>Answers a dialog with its Cancel button.</summary>
+    Public Sub Cancel(dialog As Form)
+        Descendants(dialog).OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Cancel").PerformClick()
     End Sub
 
     Private Iterator Function Descendants(parent As Control) As IEnumerable(Of Control)
