@@ -599,7 +599,7 @@ Partial Public Class Aero_1
         ' An empty box, the exact text "0" or text that is not a number, such as a lone ".", is
         ' rejected here; "0.0" or "00" pass. The density box is cleared so a density from earlier
         ' inputs is not left showing.
-        If String.IsNullOrEmpty(Txt_SL_Press.Text) OrElse Txt_SL_Press.Text = CStr(0) OrElse Not IsNumeric(Txt_SL_Press.Text) Then
+        If Not IsNumeric(Txt_SL_Press.Text) OrElse Txt_SL_Press.Text = CStr(0) Then
             MessageBox.Show("Sea level pressure must be a number")
             txt_SL_Dens.Text = String.Empty
             Exit Sub
@@ -608,7 +608,7 @@ Partial Public Class Aero_1
 
         ' Same rule as pressure: empty, exactly "0" or not a number stops the calculation before
         ' any density is worked out.
-        If String.IsNullOrEmpty(Txt_SL_Temp.Text) OrElse Txt_SL_Temp.Text = CStr(0) OrElse Not IsNumeric(Txt_SL_Temp.Text) Then
+        If Not IsNumeric(Txt_SL_Temp.Text) OrElse Txt_SL_Temp.Text = CStr(0) Then
             MessageBox.Show("Sea level temperature must be a number")
             txt_SL_Dens.Text = String.Empty
             Exit Sub

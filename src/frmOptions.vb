@@ -61,7 +61,7 @@ Public Class frmOptions
 
         ' By this point the decimal-place globals are already updated. Leaving here keeps the
         ' dialog open, but those settings stay changed and eff_polytropic keeps its old value.
-        If String.IsNullOrEmpty(txt_Eff_polytropic.Text) OrElse Not IsNumeric(txt_Eff_polytropic.Text) Then
+        If Not IsNumeric(txt_Eff_polytropic.Text) Then
             MessageBox.Show("Polytropic Efficiency must be a number")
             Exit Sub
         End If
