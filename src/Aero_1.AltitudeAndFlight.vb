@@ -181,7 +181,7 @@ Partial Public Class Aero_1
         ' The active control is captured before the mask call and put back afterwards, so focus
         ' stays on this box.
         Dim ctl As Control = Me.ActiveControl
-        Mask_txt_2(e, ctl)
+        Mask_txt_Whole(e, ctl)
         Me.ActiveControl = ctl
     End Sub
 
@@ -207,14 +207,14 @@ Partial Public Class Aero_1
         End If
     End Sub
 
-    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_FLVelocity.CheckedChanged
+    Private Sub Radio_FLVelocity_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_FLVelocity.CheckedChanged
         Txt_Flight_Mach.Enabled = False
         Txt_Flight_VEL.Enabled = True
         ' Switches(2) records which box drives the pair: 0 for velocity, 1 for Mach.
         Switches(2) = 0
     End Sub
 
-    Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_FLMach.CheckedChanged
+    Private Sub Radio_FLMach_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_FLMach.CheckedChanged
         Txt_Flight_Mach.Enabled = True
         Txt_Flight_VEL.Enabled = False
         ' Switches(2) = 1 marks Mach as the driving input.
@@ -223,7 +223,7 @@ Partial Public Class Aero_1
 
     Private Sub Txt_Flight_VEL_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Flight_VEL.KeyPress
         Dim ctl As Control = Me.ActiveControl
-        Mask_txt_1(e, ctl)
+        Mask_txt_Decimal(e, ctl)
         Me.ActiveControl = ctl
     End Sub
 
@@ -267,7 +267,7 @@ Partial Public Class Aero_1
 
     Private Sub Txt_Flight_Mach_KeyPress(ByVal Sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Flight_Mach.KeyPress
         Dim ctl As Control = Me.ActiveControl
-        Mask_txt_1(e, ctl)
+        Mask_txt_Decimal(e, ctl)
         Me.ActiveControl = ctl
     End Sub
 
@@ -318,7 +318,7 @@ Partial Public Class Aero_1
 
     Private Sub Txt_IMF_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_IMF.KeyPress
         Dim ctl As Control = Me.ActiveControl
-        Mask_txt_1(e, ctl)
+        Mask_txt_Decimal(e, ctl)
         Me.ActiveControl = ctl
     End Sub
 

@@ -354,17 +354,17 @@ Partial Public Class Aero_1
 
     Private Sub Txt_Intake_Rec_Keypress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Intake_Rec.KeyPress
         'Used to mask certain characters out of the text box
-        Mask_txt_1(e, ActiveControl)
+        Mask_txt_Decimal(e, ActiveControl)
     End Sub
 
     Private Sub Txt_IntakeVel_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_IntakeVel.KeyPress
         'Used to mask certain characters out of the text box
-        Mask_txt_1(e, ActiveControl)
+        Mask_txt_Decimal(e, ActiveControl)
     End Sub
 
-    Private Sub Txt_To_3_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txt_To_4.KeyPress
+    Private Sub Txt_To_4_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txt_To_4.KeyPress
         'Used to mask certain characters out of the text box
-        Mask_txt_1(e, ActiveControl)
+        Mask_txt_Decimal(e, ActiveControl)
     End Sub
 
     ''' <summary>
@@ -406,49 +406,49 @@ Partial Public Class Aero_1
 
     Private Sub Txt_DiaStar_Input_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txt_Dia_Input.KeyPress
         'Used to mask certain characters out of the text box
-        Mask_txt_1(e, ActiveControl)
+        Mask_txt_Decimal(e, ActiveControl)
 
     End Sub
 
     Private Sub Txt_AreaStar_Input_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_ThroatArea_Input.KeyPress
         'Used to mask certain characters out of the text box
-        Mask_txt_1(e, ActiveControl)
+        Mask_txt_Decimal(e, ActiveControl)
 
     End Sub
 
     Private Sub Txt_Comp_ratio_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Comp_ratio.KeyPress
         'Used to mask certain characters out of the text box
-        Mask_txt_1(e, ActiveControl)
+        Mask_txt_Decimal(e, ActiveControl)
     End Sub
 
     Private Sub Txt_Eff_Comp_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Eff_Comp.KeyPress
         'Used to mask certain characters out of the text box
-        Mask_txt_1(e, ActiveControl)
+        Mask_txt_Decimal(e, ActiveControl)
     End Sub
 
     Private Sub Txt_Eff_Comb_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Eff_Comb.KeyPress
         'Used to mask certain characters out of the text box
-        Mask_txt_1(e, ActiveControl)
+        Mask_txt_Decimal(e, ActiveControl)
     End Sub
 
     Private Sub Txt_Eff_Turb_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Eff_Turb.KeyPress
         'Used to mask certain characters out of the text box
-        Mask_txt_1(e, ActiveControl)
+        Mask_txt_Decimal(e, ActiveControl)
     End Sub
 
     Private Sub Txt_eff_Nozz_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_eff_Nozz.KeyPress
         'Used to mask certain characters out of the text box
-        Mask_txt_1(e, ActiveControl)
+        Mask_txt_Decimal(e, ActiveControl)
     End Sub
 
     Private Sub Txt_Eff_Mech_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Eff_Mech.KeyPress
         'Used to mask certain characters out of the text box
-        Mask_txt_1(e, ActiveControl)
+        Mask_txt_Decimal(e, ActiveControl)
     End Sub
 
     Private Sub Txt_Nozz_mdot_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Nozz_mdot.KeyPress
         'Used to mask certain characters out of the text box
-        Mask_txt_1(e, ActiveControl)
+        Mask_txt_Decimal(e, ActiveControl)
     End Sub
 
 #End Region
@@ -480,7 +480,7 @@ Partial Public Class Aero_1
 
     Private Sub Txt_NozzCD_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_NozzCD.KeyPress
         'Used to mask certain characters out of the text box
-        Mask_txt_1(e, ActiveControl)
+        Mask_txt_Decimal(e, ActiveControl)
     End Sub
 
     Private Sub Txt_NozzCD_TextChanged(sender As System.Object, e As System.EventArgs) Handles Txt_NozzCD.TextChanged
@@ -510,23 +510,22 @@ Partial Public Class Aero_1
 
     Private Sub Txt_Fan_PR_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Fan_PR.KeyPress
         'Used to mask certain characters out of the text box
-        Mask_txt_1(e, ActiveControl)
+        Mask_txt_Decimal(e, ActiveControl)
     End Sub
 
     Private Sub Txt_Fan_Eff_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Fan_Eff.KeyPress
         'Used to mask certain characters out of the text box
-        Mask_txt_1(e, ActiveControl)
+        Mask_txt_Decimal(e, ActiveControl)
     End Sub
 
     Private Sub Txt_Fan_PR_Leave(sender As System.Object, e As System.EventArgs) Handles Txt_Fan_PR.Leave
 
-        Dim PolyEff_Fan As Decimal
-        ' The local holds the fan pressure ratio and hides the class member of the same name. This
-        ' check only resets the box to 1.4, and the range (1, 1.9] applies.
-        If Decimal.TryParse(Txt_Fan_PR.Text, PolyEff_Fan) = False OrElse PolyEff_Fan > 1.9 OrElse PolyEff_Fan <= 1 Then
+        Dim ChkValue As Decimal
+        ' This check only resets the box to 1.4, and the range (1, 1.9] applies.
+        If Decimal.TryParse(Txt_Fan_PR.Text, ChkValue) = False OrElse ChkValue > 1.9 OrElse ChkValue <= 1 Then
             MessageBox.Show("Please enter a Fan pressure Ratio between 1 and 1.9", "Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-            PolyEff_Fan = 1.4
-            Txt_Fan_PR.Text = PolyEff_Fan
+            ChkValue = 1.4
+            Txt_Fan_PR.Text = ChkValue
 
         End If
 

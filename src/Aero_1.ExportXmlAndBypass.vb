@@ -13,9 +13,9 @@ Partial Public Class Aero_1
     ''' </summary>
     Private Sub ExportXMLToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExportXMLToolStripMenuItem.Click
         Dim textwriter As XmlTextWriter
-        Dim myXPath As String
+        Dim myValue As String
         Dim myNode As String
-        Dim myXValue As String
+        Dim myName As String
         Dim myCurrentDate As String
         Dim myCurrentTime As String
 
@@ -58,627 +58,627 @@ Partial Public Class Aero_1
             ' myNode is a String, so each number is converted to text before it is passed on. Keep
             ' the numbers unique, since two entries can share a label.
             myNode = 1
-            myXValue = "Project Title"
-            myXPath = ProjectTitle
+            myName = "Project Title"
+            myValue = ProjectTitle
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 2
-            myXValue = "Date"
-            myXPath = myCurrentDate
+            myName = "Date"
+            myValue = myCurrentDate
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 3
-            myXValue = "Aero Version"
-            myXPath = CurrentVersion
+            myName = "Aero Version"
+            myValue = CurrentVersion
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 4
-            myXValue = "Zero C"
+            myName = "Zero C"
             ' The Constants and Limits indexes must match how those arrays are filled: 0 gas
             ' constant, 1 zero C, 5 gravity, with the lapse rate and tropopause altitude read from
             ' rows 0 and 1 of Lapsetable; Limits(2) is the
             ' flight Mach limit. Each *_DP string sets the precision, and ToString uses the
             ' current culture, so the decimal separator in the file follows the user's locale.
-            myXPath = Constants(1).ToString(Temp_DP)
+            myValue = Constants(1).ToString(Temp_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 5
-            myXValue = "Gas Constant"
-            myXPath = Constants(0).ToString(GasConst_DP)
+            myName = "Gas Constant"
+            myValue = Constants(0).ToString(GasConst_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 6
-            myXValue = "Sea Level Cp"
-            myXPath = sl_cp.ToString(GasConst_DP)
+            myName = "Sea Level Cp"
+            myValue = sl_cp.ToString(GasConst_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 7
-            myXValue = "Seal Level Cv"
-            myXPath = sl_cv.ToString(GasConst_DP)
+            myName = "Seal Level Cv"
+            myValue = sl_cv.ToString(GasConst_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 8
-            myXValue = "Sea Level Gamma"
-            myXPath = SL_Gamma.ToString(Gamma_DP)
+            myName = "Sea Level Gamma"
+            myValue = SL_Gamma.ToString(Gamma_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 9
-            myXValue = "Flight Mach Limit"
-            myXPath = Limits(2).ToString(GasConst_DP)
+            myName = "Flight Mach Limit"
+            myValue = Limits(2).ToString(GasConst_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 10
-            myXValue = "Lapse Rate"
-            myXPath = CDec(Lapsetable.Rows(0).Item("L")).ToString(Lapse_DP)
+            myName = "Lapse Rate"
+            myValue = CDec(Lapsetable.Rows(0).Item("L")).ToString(Lapse_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 11
-            myXValue = "Tropopause Altitude"
-            myXPath = CDec(Lapsetable.Rows(1).Item("H")).ToString(Press_DP)
+            myName = "Tropopause Altitude"
+            myValue = CDec(Lapsetable.Rows(1).Item("H")).ToString(Press_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 12
-            myXValue = "Gravity"
-            myXPath = Constants(5).ToString(GasConst_DP)
+            myName = "Gravity"
+            myValue = Constants(5).ToString(GasConst_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 13
-            myXValue = "SL Altitude"
-            myXPath = SL_Alt.ToString(Metres_DP)
+            myName = "SL Altitude"
+            myValue = SL_Alt.ToString(Metres_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 14
-            myXValue = "SL Pressure"
-            myXPath = SL_Press.ToString(Press_DP)
+            myName = "SL Pressure"
+            myValue = SL_Press.ToString(Press_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 15
-            myXValue = "SL Temperature"
-            myXPath = SL_Temp.ToString(Temp_DP)
+            myName = "SL Temperature"
+            myValue = SL_Temp.ToString(Temp_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 16
-            myXValue = "SL Viscosity"
-            myXPath = SL_Viscosity.ToString(Visc_DP)
+            myName = "SL Viscosity"
+            myValue = SL_Viscosity.ToString(Visc_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 17
-            myXValue = "SL Density"
-            myXPath = SL_Dens.ToString(Dens_DP)
+            myName = "SL Density"
+            myValue = SL_Dens.ToString(Dens_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 18
-            myXValue = "SL Sound Speed"
-            myXPath = SL_SoundSpeed.ToString(Vel_DP)
+            myName = "SL Sound Speed"
+            myValue = SL_SoundSpeed.ToString(Vel_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             ' Enthalpy and Prandtl number are written only when the fluids option is on, and then
             ' always to two decimals ("F2"); 1234.567 becomes 1234.57. With the option off, nodes
             ' 19 and 20 are simply absent.
             If frmOptions.Chk_Fluids.Checked = True Then
                 myNode = 19
-                myXValue = "SL_Enthalpy"
-                myXPath = SL_Enthalpy.ToString("F2")
+                myName = "SL_Enthalpy"
+                myValue = SL_Enthalpy.ToString("F2")
 
-                CreateNode(myNode, myXValue, myXPath, textwriter)
+                CreateNode(myNode, myName, myValue, textwriter)
 
                 myNode = 20
-                myXValue = "SL Prandtl Number"
-                myXPath = SL_Prandtl.ToString("F2")
+                myName = "SL Prandtl Number"
+                myValue = SL_Prandtl.ToString("F2")
 
-                CreateNode(myNode, myXValue, myXPath, textwriter)
+                CreateNode(myNode, myName, myValue, textwriter)
             End If
 
             myNode = 21
-            myXValue = "Altitude"
-            myXPath = Altitude.ToString(Metres_DP)
+            myName = "Altitude"
+            myValue = Altitude.ToString(Metres_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 22
-            myXValue = "Alt  Pressure"
-            myXPath = Alt_Press_Final.ToString(Press_DP)
+            myName = "Alt  Pressure"
+            myValue = Alt_Press_Final.ToString(Press_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 23
-            myXValue = "Alt Temperature"
-            myXPath = Alt_Temp_Final.ToString(Temp_DP)
+            myName = "Alt Temperature"
+            myValue = Alt_Temp_Final.ToString(Temp_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 24
-            myXValue = "Alt Viscosity"
-            myXPath = Alt_Viscosity.ToString(Visc_DP)
+            myName = "Alt Viscosity"
+            myValue = Alt_Viscosity.ToString(Visc_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 25
-            myXValue = "Alt Density"
-            myXPath = Alt_Dens.ToString(Dens_DP)
+            myName = "Alt Density"
+            myValue = Alt_Dens.ToString(Dens_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 26
-            myXValue = "Alt Sound Speed"
-            myXPath = Alt_SoundSpeed.ToString(Vel_DP)
+            myName = "Alt Sound Speed"
+            myValue = Alt_SoundSpeed.ToString(Vel_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 27
-            myXValue = "Alt Gamma"
-            myXPath = Alt_Gamma.ToString(Gamma_DP)
+            myName = "Alt Gamma"
+            myValue = Alt_Gamma.ToString(Gamma_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             ' Same fluids option as above; nodes 28 and 29 are absent when it is off.
             If frmOptions.Chk_Fluids.Checked = True Then
                 myNode = 28
-                myXValue = "Alt Enthalpy"
-                myXPath = Alt_delta_Enthalpy.ToString("F2")
+                myName = "Alt Enthalpy"
+                myValue = Alt_delta_Enthalpy.ToString("F2")
 
-                CreateNode(myNode, myXValue, myXPath, textwriter)
+                CreateNode(myNode, myName, myValue, textwriter)
 
                 myNode = 29
-                myXValue = "Alt Prandtl Number"
-                myXPath = Alt_Prandtl.ToString("F2")
+                myName = "Alt Prandtl Number"
+                myValue = Alt_Prandtl.ToString("F2")
 
-                CreateNode(myNode, myXValue, myXPath, textwriter)
+                CreateNode(myNode, myName, myValue, textwriter)
             End If
 
             myNode = 40
-            myXValue = "Flight Velocity"
-            myXPath = FL_Vel.ToString(Vel_DP)
+            myName = "Flight Velocity"
+            myValue = FL_Vel.ToString(Vel_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 41
-            myXValue = "Flight Mach"
-            myXPath = FL_Mach.ToString(Mach_DP)
+            myName = "Flight Mach"
+            myValue = FL_Mach.ToString(Mach_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 42
-            myXValue = "RAM Total Pressure"
-            myXPath = FL_RAM_Po.ToString(Temp_DP)
+            myName = "RAM Total Pressure"
+            myValue = FL_RAM_Po.ToString(Temp_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 43
-            myXValue = "RAM Total Temperature"
-            myXPath = FL_RAM_To.ToString(Temp_DP)
+            myName = "RAM Total Temperature"
+            myValue = FL_RAM_To.ToString(Temp_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 44
-            myXValue = "RAM Total Density"
-            myXPath = FL_RAM_DensO.ToString(Dens_DP)
+            myName = "RAM Total Density"
+            myValue = FL_RAM_DensO.ToString(Dens_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 45
-            myXValue = "Intake Mass Flow Rate"
-            myXPath = IMF.ToString(mdot_DP)
+            myName = "Intake Mass Flow Rate"
+            myValue = IMF.ToString(mdot_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 46
-            myXValue = "Intake Capture Area"
-            myXPath = CAP_Area.ToString(Area_DP)
+            myName = "Intake Capture Area"
+            myValue = CAP_Area.ToString(Area_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 47
-            myXValue = "Intake Velocity"
-            myXPath = Intake_Vel.ToString(Vel_DP)
+            myName = "Intake Velocity"
+            myValue = Intake_Vel.ToString(Vel_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 48
-            myXValue = "Bypass Ratio"
-            myXPath = Byp_Ratio.ToString(Ratio_DP)
+            myName = "Bypass Ratio"
+            myValue = Byp_Ratio.ToString(Ratio_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             ' Engine station values are written only while the engine view is switched on.
             ' Otherwise nodes 60-74 are skipped even if the fields still hold earlier values.
             If EngineClicker.Checked = True Then
                 myNode = 60
-                myXValue = "Compressor Pressure Ratio"
-                myXPath = Compressor_Ratio.ToString(Ratio_DP)
+                myName = "Compressor Pressure Ratio"
+                myValue = Compressor_Ratio.ToString(Ratio_DP)
 
-                CreateNode(myNode, myXValue, myXPath, textwriter)
+                CreateNode(myNode, myName, myValue, textwriter)
 
                 myNode = 61
-                myXValue = "Intake Recovery"
-                myXPath = Intake_Recovery.ToString(Eff_DP)
+                myName = "Intake Recovery"
+                myValue = Intake_Recovery.ToString(Eff_DP)
 
-                CreateNode(myNode, myXValue, myXPath, textwriter)
+                CreateNode(myNode, myName, myValue, textwriter)
 
                 myNode = 62
-                myXValue = "Compressor Efficiency"
-                myXPath = Eff_Comp.ToString(Eff_DP)
+                myName = "Compressor Efficiency"
+                myValue = Eff_Comp.ToString(Eff_DP)
 
-                CreateNode(myNode, myXValue, myXPath, textwriter)
+                CreateNode(myNode, myName, myValue, textwriter)
 
                 myNode = 63
-                myXValue = "Combustor Efficiency"
-                myXPath = Eff_Combustor.ToString(Eff_DP)
+                myName = "Combustor Efficiency"
+                myValue = Eff_Combustor.ToString(Eff_DP)
 
-                CreateNode(myNode, myXValue, myXPath, textwriter)
+                CreateNode(myNode, myName, myValue, textwriter)
 
                 myNode = 64
-                myXValue = "Turbine Efficiency"
-                myXPath = Eff_Turbine.ToString(Eff_DP)
+                myName = "Turbine Efficiency"
+                myValue = Eff_Turbine.ToString(Eff_DP)
 
-                CreateNode(myNode, myXValue, myXPath, textwriter)
+                CreateNode(myNode, myName, myValue, textwriter)
 
                 myNode = 65
-                myXValue = "Nozzle Efficiency"
-                myXPath = Eff_Nozzle.ToString(Eff_DP)
+                myName = "Nozzle Efficiency"
+                myValue = Eff_Nozzle.ToString(Eff_DP)
 
-                CreateNode(myNode, myXValue, myXPath, textwriter)
+                CreateNode(myNode, myName, myValue, textwriter)
 
                 myNode = 66
-                myXValue = "Mechanical Efficiency"
-                myXPath = Eff_Mech.ToString(Eff_DP)
+                myName = "Mechanical Efficiency"
+                myValue = Eff_Mech.ToString(Eff_DP)
 
-                CreateNode(myNode, myXValue, myXPath, textwriter)
+                CreateNode(myNode, myName, myValue, textwriter)
 
                 myNode = 67
-                myXValue = "Po 1"
-                myXPath = Po_1.ToString(Press_DP)
+                myName = "Po 1"
+                myValue = Po_1.ToString(Press_DP)
 
-                CreateNode(myNode, myXValue, myXPath, textwriter)
+                CreateNode(myNode, myName, myValue, textwriter)
 
                 myNode = 68
-                myXValue = "To 1"
-                myXPath = To_1.ToString(Temp_DP)
+                myName = "To 1"
+                myValue = To_1.ToString(Temp_DP)
 
-                CreateNode(myNode, myXValue, myXPath, textwriter)
+                CreateNode(myNode, myName, myValue, textwriter)
 
                 myNode = 69
-                myXValue = "Po 2"
-                myXPath = Po_2.ToString(Press_DP)
+                myName = "Po 2"
+                myValue = Po_2.ToString(Press_DP)
 
-                CreateNode(myNode, myXValue, myXPath, textwriter)
+                CreateNode(myNode, myName, myValue, textwriter)
 
                 myNode = 70
-                myXValue = "To 2"
-                myXPath = To_2.ToString(Temp_DP)
+                myName = "To 2"
+                myValue = To_2.ToString(Temp_DP)
 
-                CreateNode(myNode, myXValue, myXPath, textwriter)
+                CreateNode(myNode, myName, myValue, textwriter)
 
                 myNode = 71
-                myXValue = "Po 3"
-                myXPath = Po_3.ToString(Press_DP)
+                myName = "Po 3"
+                myValue = Po_3.ToString(Press_DP)
 
-                CreateNode(myNode, myXValue, myXPath, textwriter)
+                CreateNode(myNode, myName, myValue, textwriter)
 
                 myNode = 72
-                myXValue = "To 3"
-                myXPath = To_3.ToString(Temp_DP)
+                myName = "To 3"
+                myValue = To_3.ToString(Temp_DP)
 
-                CreateNode(myNode, myXValue, myXPath, textwriter)
+                CreateNode(myNode, myName, myValue, textwriter)
 
                 myNode = 73
-                myXValue = "Po 4"
-                myXPath = Po_4.ToString(Press_DP)
+                myName = "Po 4"
+                myValue = Po_4.ToString(Press_DP)
 
-                CreateNode(myNode, myXValue, myXPath, textwriter)
+                CreateNode(myNode, myName, myValue, textwriter)
 
                 myNode = 74
-                myXValue = "To 4"
-                myXPath = To_4.ToString(Temp_DP)
+                myName = "To 4"
+                myValue = To_4.ToString(Temp_DP)
 
-                CreateNode(myNode, myXValue, myXPath, textwriter)
+                CreateNode(myNode, myName, myValue, textwriter)
             End If
 
             ' The nozzle section has no switch and is written on every export, including values
             ' left at 0 if nothing was calculated.
             myNode = 100
-            myXValue = "Nozzle Pressure Ratio"
-            myXPath = NPR.ToString(NPR_DP)
+            myName = "Nozzle Pressure Ratio"
+            myValue = NPR.ToString(NPR_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 101
-            myXValue = "Stagnation Pressure"
-            myXPath = StagPress.ToString(Press_DP)
+            myName = "Stagnation Pressure"
+            myValue = StagPress.ToString(Press_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 102
-            myXValue = "Stagnation Temperature"
-            myXPath = StagTemp.ToString(Temp_DP)
+            myName = "Stagnation Temperature"
+            myValue = StagTemp.ToString(Temp_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 103
-            myXValue = "Stagnation Density"
-            myXPath = StagDens.ToString(Dens_DP)
+            myName = "Stagnation Density"
+            myValue = StagDens.ToString(Dens_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 104
-            myXValue = "Stagnation Gamma"
-            myXPath = StagGamma.ToString(Gamma_DP)
+            myName = "Stagnation Gamma"
+            myValue = StagGamma.ToString(Gamma_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 105
-            myXValue = "NPR critical"
-            myXPath = NPRcrit.ToString(Ratio_DP)
+            myName = "NPR critical"
+            myValue = NPRcrit.ToString(Ratio_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 106
-            myXValue = "Mass Flow Rate"
-            myXPath = Nozz_Mdot.ToString(mdot_DP)
+            myName = "Mass Flow Rate"
+            myValue = Nozz_Mdot.ToString(mdot_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 107
-            myXValue = "Throat Area"
-            myXPath = ThroatArea.ToString(Area_DP)
+            myName = "Throat Area"
+            myValue = ThroatArea.ToString(Area_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 108
-            myXValue = "Exit Area"
-            myXPath = ExitArea.ToString(Area_DP)
+            myName = "Exit Area"
+            myValue = ExitArea.ToString(Area_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 120
-            myXValue = "Throat Radius"
-            myXPath = ThroatRad.ToString(Metres_DP)
+            myName = "Throat Radius"
+            myValue = ThroatRad.ToString(Metres_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 121
-            myXValue = "Throat Diameter"
-            myXPath = ThroatDia.ToString(Metres_DP)
+            myName = "Throat Diameter"
+            myValue = ThroatDia.ToString(Metres_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 122
-            myXValue = "Throat Reynolds"
-            myXPath = Throat_Re.ToString(Re_DP)
+            myName = "Throat Reynolds"
+            myValue = Throat_Re.ToString(Re_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 123
-            myXValue = "Exit Radius"
-            myXPath = ExitRad.ToString(Metres_DP)
+            myName = "Exit Radius"
+            myValue = ExitRad.ToString(Metres_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 124
-            myXValue = "Exit Diameter"
-            myXPath = ExitDia.ToString(Metres_DP)
+            myName = "Exit Diameter"
+            myValue = ExitDia.ToString(Metres_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 125
-            myXValue = "Exit Reynolds"
-            myXPath = Exit_Re.ToString(Re_DP)
+            myName = "Exit Reynolds"
+            myValue = Exit_Re.ToString(Re_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 126
-            myXValue = "Throat Aspect Ratio"
-            myXPath = ThroatRecAR.ToString(ARatio_DP)
+            myName = "Throat Aspect Ratio"
+            myValue = ThroatRecAR.ToString(ARatio_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 127
-            myXValue = "Exit Aspect Ratio"
-            myXPath = ExitRecAR.ToString(ARatio_DP)
+            myName = "Exit Aspect Ratio"
+            myValue = ExitRecAR.ToString(ARatio_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 128
-            myXValue = "Throat Height"
-            myXPath = HeightStar.ToString(Metres_DP)
+            myName = "Throat Height"
+            myValue = HeightStar.ToString(Metres_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 129
-            myXValue = "Throat Width"
-            myXPath = WidthStar.ToString(Metres_DP)
+            myName = "Throat Width"
+            myValue = WidthStar.ToString(Metres_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 130
-            myXValue = "Rectangular Throat Hydraulic Diameter"
-            myXPath = Throat_Hyd_dia.ToString(Metres_DP)
+            myName = "Rectangular Throat Hydraulic Diameter"
+            myValue = Throat_Hyd_dia.ToString(Metres_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 131
-            myXValue = "Rectangular Throat Reynolds"
-            myXPath = Throat_Rec_Re.ToString(Re_DP)
+            myName = "Rectangular Throat Reynolds"
+            myValue = Throat_Rec_Re.ToString(Re_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 132
-            myXValue = "Exit height"
-            myXPath = HeightExit.ToString(Metres_DP)
+            myName = "Exit height"
+            myValue = HeightExit.ToString(Metres_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 133
-            myXValue = "Exit Width"
-            myXPath = WidthExit.ToString(Metres_DP)
+            myName = "Exit Width"
+            myValue = WidthExit.ToString(Metres_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 134
-            myXValue = "Exit Hydraulic Diameter"
-            myXPath = Exit_Hyd_dia.ToString(Metres_DP)
+            myName = "Exit Hydraulic Diameter"
+            myValue = Exit_Hyd_dia.ToString(Metres_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 135
             ' This label repeats node 125's "Exit Reynolds". Node 125 is the round exit and node
             ' 135 the rectangular one, so readers of the file must tell them apart by node number.
-            myXValue = "Exit Reynolds"
-            myXPath = Exit_Rec_Re.ToString(Re_DP)
+            myName = "Exit Reynolds"
+            myValue = Exit_Rec_Re.ToString(Re_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 150
-            myXValue = "Throat Mach Number"
-            myXPath = ThroatMach.ToString(Mach_DP)
+            myName = "Throat Mach Number"
+            myValue = ThroatMach.ToString(Mach_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 151
-            myXValue = "Throat Pressure"
-            myXPath = ThroatPress.ToString(Press_DP)
+            myName = "Throat Pressure"
+            myValue = ThroatPress.ToString(Press_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 152
-            myXValue = "Throat Temperature"
-            myXPath = ThroatTemp.ToString(Temp_DP)
+            myName = "Throat Temperature"
+            myValue = ThroatTemp.ToString(Temp_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 153
-            myXValue = "Throat Density"
-            myXPath = ThroatDens.ToString(Dens_DP)
+            myName = "Throat Density"
+            myValue = ThroatDens.ToString(Dens_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 154
-            myXValue = "Throat Viscosity"
-            myXPath = Throat_viscosity.ToString(Visc_DP)
+            myName = "Throat Viscosity"
+            myValue = Throat_viscosity.ToString(Visc_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 155
-            myXValue = "Throat Sound Speed"
-            myXPath = Throata.ToString(Vel_DP)
+            myName = "Throat Sound Speed"
+            myValue = Throata.ToString(Vel_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 156
-            myXValue = "Throat Velocity"
-            myXPath = ThroatU.ToString(Vel_DP)
+            myName = "Throat Velocity"
+            myValue = ThroatU.ToString(Vel_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 157
-            myXValue = "Exit Mach Number"
-            myXPath = ExitMach.ToString(Mach_DP)
+            myName = "Exit Mach Number"
+            myValue = ExitMach.ToString(Mach_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 158
-            myXValue = "Exit Pressure"
-            myXPath = ExitPress.ToString(Press_DP)
+            myName = "Exit Pressure"
+            myValue = ExitPress.ToString(Press_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 159
-            myXValue = "Exit Temperature"
-            myXPath = ExitTemp.ToString(Temp_DP)
+            myName = "Exit Temperature"
+            myValue = ExitTemp.ToString(Temp_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 160
-            myXValue = "Exit Density"
-            myXPath = ExitDens.ToString(Dens_DP)
+            myName = "Exit Density"
+            myValue = ExitDens.ToString(Dens_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 161
-            myXValue = "Exit Viscosity"
-            myXPath = Exit_Viscosity.ToString(Visc_DP)
+            myName = "Exit Viscosity"
+            myValue = Exit_Viscosity.ToString(Visc_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 162
-            myXValue = "Exit Sound Speed"
-            myXPath = Exita.ToString(Vel_DP)
+            myName = "Exit Sound Speed"
+            myValue = Exita.ToString(Vel_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 163
-            myXValue = "Exit Velocity"
-            myXPath = ExitU.ToString(Vel_DP)
+            myName = "Exit Velocity"
+            myValue = ExitU.ToString(Vel_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 164
-            myXValue = "Fan Mass Flow Rate"
-            myXPath = Fan_mdot.ToString(mdot_DP)
+            myName = "Fan Mass Flow Rate"
+            myValue = Fan_mdot.ToString(mdot_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             myNode = 165
-            myXValue = "Fan Exit Velocity"
-            myXPath = v_16.ToString(Vel_DP)
+            myName = "Fan Exit Velocity"
+            myValue = v_16.ToString(Vel_DP)
 
-            CreateNode(myNode, myXValue, myXPath, textwriter)
+            CreateNode(myNode, myName, myValue, textwriter)
 
             ' Thrust figures are written only while the thrust view is switched on.
             If ThrustClicker.Checked = True Then
                 myNode = 180
-                myXValue = "Intake Momentum"
-                myXPath = Intake_Mom.ToString(Momentum_DP)
+                myName = "Intake Momentum"
+                myValue = Intake_Mom.ToString(Momentum_DP)
 
-                CreateNode(myNode, myXValue, myXPath, textwriter)
+                CreateNode(myNode, myName, myValue, textwriter)
 
                 myNode = 181
-                myXValue = "Core Gross Thrust"
-                myXPath = Gross_T.ToString(Force_DP)
+                myName = "Core Gross Thrust"
+                myValue = Gross_T.ToString(Force_DP)
 
-                CreateNode(myNode, myXValue, myXPath, textwriter)
+                CreateNode(myNode, myName, myValue, textwriter)
 
                 myNode = 182
-                myXValue = "Core Plume Power"
-                myXPath = Core_Plume_Power.ToString(Power_DP)
+                myName = "Core Plume Power"
+                myValue = Core_Plume_Power.ToString(Power_DP)
 
-                CreateNode(myNode, myXValue, myXPath, textwriter)
+                CreateNode(myNode, myName, myValue, textwriter)
 
                 myNode = 183
-                myXValue = "Bypass Gross Thrust"
-                myXPath = Byp_GrossT.ToString(Force_DP)
+                myName = "Bypass Gross Thrust"
+                myValue = Byp_GrossT.ToString(Force_DP)
 
-                CreateNode(myNode, myXValue, myXPath, textwriter)
+                CreateNode(myNode, myName, myValue, textwriter)
 
                 myNode = 184
-                myXValue = "Bypass Power"
-                myXPath = Byp_Power.ToString(Power_DP)
+                myName = "Bypass Power"
+                myValue = Byp_Power.ToString(Power_DP)
 
-                CreateNode(myNode, myXValue, myXPath, textwriter)
+                CreateNode(myNode, myName, myValue, textwriter)
 
                 myNode = 185
-                myXValue = "Net Thrust"
-                myXPath = Net_Thr.ToString(Force_DP)
+                myName = "Net Thrust"
+                myValue = Net_Thr.ToString(Force_DP)
 
-                CreateNode(myNode, myXValue, myXPath, textwriter)
+                CreateNode(myNode, myName, myValue, textwriter)
             End If
 
             ' Shock tables are written only when the shock tab state is 1. An empty list writes
@@ -690,20 +690,20 @@ Partial Public Class Aero_1
                 ' List_Save_Headers_Shock must hold an entry for every index used.
                 For Table_Counter As Integer = 0 To DataShocks2.Count - 1
                     myNode = 190 + Table_Counter
-                    myXValue = List_Save_Headers_Shock(Table_Counter)
-                    myXPath = DataShocks2(Table_Counter).ToString
+                    myName = List_Save_Headers_Shock(Table_Counter)
+                    myValue = DataShocks2(Table_Counter).ToString
 
-                    CreateNode(myNode, myXValue, myXPath, textwriter)
+                    CreateNode(myNode, myName, myValue, textwriter)
                 Next
 
                 ' Oblique-shock labels start 8 places into the shared header list. For example,
                 ' the third oblique value (index 2) becomes node 212 with header 10.
                 For Table_Counter As Integer = 0 To DataOblShocks2.Count - 1
                     myNode = 210 + Table_Counter
-                    myXValue = List_Save_Headers_Shock(Table_Counter + 8)
-                    myXPath = DataOblShocks2(Table_Counter).ToString
+                    myName = List_Save_Headers_Shock(Table_Counter + 8)
+                    myValue = DataOblShocks2(Table_Counter).ToString
 
-                    CreateNode(myNode, myXValue, myXPath, textwriter)
+                    CreateNode(myNode, myName, myValue, textwriter)
                 Next
             End If
 
@@ -713,19 +713,19 @@ Partial Public Class Aero_1
                 ' Node 250 holds only the section title, with an empty value. The data entries
                 ' follow from 251.
                 myNode = 250
-                myXValue = List_Save_Headers_Wing(0)
-                myXPath = String.Empty
+                myName = List_Save_Headers_Wing(0)
+                myValue = String.Empty
 
-                CreateNode(myNode, myXValue, myXPath, textwriter)
+                CreateNode(myNode, myName, myValue, textwriter)
                 Dim Table_Counter = 0
                 While Table_Counter <= DataWing.Count - 1
                     myNode = 251 + Table_Counter
                     ' Labels are shifted by one past the title. DataWing(0) becomes node 251 with
                     ' header 1, so the header list needs DataWing.Count + 1 entries.
-                    myXValue = List_Save_Headers_Wing(Table_Counter + 1)
-                    myXPath = DataWing(Table_Counter).ToString
+                    myName = List_Save_Headers_Wing(Table_Counter + 1)
+                    myValue = DataWing(Table_Counter).ToString
 
-                    CreateNode(myNode, myXValue, myXPath, textwriter)
+                    CreateNode(myNode, myName, myValue, textwriter)
                     Table_Counter = Table_Counter + 1
                 End While
             End If

@@ -134,7 +134,7 @@ Partial Public Class Aero_1
         ' The active control is saved and set back after the mask call, so focus ends where it was
         ' before the key press.
         Ctr = Me.ActiveControl
-        Mask_txt_1(e, Ctr)
+        Mask_txt_Decimal(e, Ctr)
         Me.ActiveControl = Ctr
 
     End Sub

@@ -11,7 +11,7 @@ Partial Public Class Aero_1
     ''' reordered line shifts everything after it.
     ''' </summary>
     Private Sub SaveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem.Click
-        Dim FLAlt, OutputDate As String
+        Dim OutputDate, OutputTime As String
 
         'Ask for fileName, default to the title box value, ".txt" extension
         SaveFileDialog1.Title = "Specifiy Destination Filename"
@@ -29,18 +29,16 @@ Partial Public Class Aero_1
             'Open the file for save
             Dim sw As New IO.StreamWriter(SaveFileDialog1.FileName)
 
-            ' Despite the names, OutputDate holds the long time and FLAlt the long date; the date
-            ' is written first.
-            OutputDate = Format(Now, "Long Time")
-            FLAlt = Format(Now, "Long Date")
+            OutputTime = Format(Now, "Long Time")
+            OutputDate = Format(Now, "Long Date")
 
             ' The first line holds the program name and version, and the second holds the date and
             ' time.
             sw.Write("Aero ")
             sw.WriteLine(CurrentVersion)
-            sw.Write(FLAlt)
+            sw.Write(OutputDate)
             sw.Write("   ")
-            sw.WriteLine(OutputDate)
+            sw.WriteLine(OutputTime)
 
             sw.WriteLine(ProjectTitle)
 
@@ -655,7 +653,7 @@ Partial Public Class Aero_1
         ' Call the user define event handler in mdl_txtBoxMask....'Grab current active control....
         Dim cntrlname As Control = Me.ActiveControl
         'pass reference of "e" and control name to ENabled TextBox event  and then set current active control to returened control
-        Mask_txt_2(e, cntrlname)
+        Mask_txt_Whole(e, cntrlname)
         Me.ActiveControl = cntrlname 'Set current active control to Enabled TextBox control....
     End Sub
 

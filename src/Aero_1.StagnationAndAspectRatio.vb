@@ -36,7 +36,7 @@ Partial Public Class Aero_1
     End Sub
 
     Private Sub Txt_StagTemp_KeyPress(ByVal Sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_StagTemp.KeyPress
-        mdl_txtBoxMask.Mask_txt_1(e, Me.ActiveControl)
+        mdl_txtBoxMask.Mask_txt_Decimal(e, Me.ActiveControl)
     End Sub
 
     Private Sub Txt_StagTemp_TextChanged1(sender As Object, e As EventArgs) Handles Txt_StagTemp.TextChanged

@@ -480,11 +480,11 @@ Partial Public Class Aero_1
     End Sub
 
     Private Sub Txt_NPR_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_NPR.KeyPress
-        ' The active control is captured before Mask_txt_1 and set again after it, so focus ends
+        ' The active control is captured before Mask_txt_Decimal and set again after it, so focus ends
         ' on the box being typed in.
         Dim TextBoxControl As Control
         TextBoxControl = ActiveControl
-        Mask_txt_1(e, TextBoxControl)
+        Mask_txt_Decimal(e, TextBoxControl)
         ActiveControl = TextBoxControl
 
     End Sub

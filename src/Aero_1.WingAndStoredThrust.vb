@@ -9,7 +9,7 @@ Partial Public Class Aero_1
     ''' Inputs are read into DataWing in a fixed order, and later steps read slots 0 to 4 as root,
     ''' tip, semi-span, sweep and junction width.
     ''' </summary>
-    Public Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_CalcWing.Click
+    Public Sub Btn_CalcWing_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_CalcWing.Click
 
         'Equation for Mean aerodynamic chord defined in Aircraft 2.01
         '-----------------------------------
@@ -169,43 +169,43 @@ Partial Public Class Aero_1
     End Sub
 
     Private Sub Txt_SL_Press_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_SL_Press.KeyPress
-        Mask_txt_1(e, ActiveControl)
+        Mask_txt_Decimal(e, ActiveControl)
     End Sub
 
     Private Sub Txt_SL_Temp_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_SL_Temp.KeyPress
-        Mask_txt_1(e, ActiveControl)
+        Mask_txt_Decimal(e, ActiveControl)
     End Sub
 
     Private Sub Txt_SL_Viscosity_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_SL_Viscosity.KeyPress
-        Mask_txt_1(e, ActiveControl)
+        Mask_txt_Decimal(e, ActiveControl)
     End Sub
 
     Private Sub Txt_ThroatAR_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_ThroatRecAR.KeyPress
-        Mask_txt_1(e, ActiveControl)
+        Mask_txt_Decimal(e, ActiveControl)
     End Sub
 
     Private Sub Txt_ExitAR_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_ExitRecAR.KeyPress
-        Mask_txt_1(e, ActiveControl)
+        Mask_txt_Decimal(e, ActiveControl)
     End Sub
 
     Private Sub Txt_RootChord_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_RootChord.KeyPress
-        Mask_txt_1(e, ActiveControl)
+        Mask_txt_Decimal(e, ActiveControl)
     End Sub
 
     Private Sub Txt_TipChord_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_TipChord.KeyPress
-        Mask_txt_1(e, ActiveControl)
+        Mask_txt_Decimal(e, ActiveControl)
     End Sub
 
     Private Sub Txt_SemiSpan_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_SemiSpan.KeyPress
-        Mask_txt_1(e, ActiveControl)
+        Mask_txt_Decimal(e, ActiveControl)
     End Sub
 
     Private Sub Txt_LE_Sweep_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_LE_Sweep.KeyPress
-        Mask_txt_1(e, ActiveControl)
+        Mask_txt_Decimal(e, ActiveControl)
     End Sub
 
     Private Sub Txt_FuzJuncWidth_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_FuzJuncWidth.KeyPress
-        Mask_txt_1(e, ActiveControl)
+        Mask_txt_Decimal(e, ActiveControl)
     End Sub
 
 

@@ -71,7 +71,7 @@ Public Class frmConstants
     ''' The three checks run in order and stop at the first failure. A failed field is reset to its
     ''' stored constant, and nothing is saved or closed.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Save_Options.Click
+    Private Sub btn_Save_Options_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Save_Options.Click
 
         Dim i As Integer
 
@@ -145,83 +145,83 @@ Public Class frmConstants
 
     ' Mask used 
     Private Sub txt_GasConst_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Constant_1.KeyPress
-        Mask_txt_1(e, ActiveControl)
+        Mask_txt_Decimal(e, ActiveControl)
     End Sub
 
     Private Sub txt_ZeroC_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Constant_2.KeyPress
-        Mask_txt_1(e, ActiveControl)
+        Mask_txt_Decimal(e, ActiveControl)
     End Sub
 
     Private Sub txt_FL_MachLimit_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Constant_3.KeyPress
-        Mask_txt_1(e, ActiveControl)
+        Mask_txt_Decimal(e, ActiveControl)
     End Sub
 
     Private Sub txt_Lapse_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Constant_4.KeyPress
-        Mask_txt_1(e, ActiveControl)
+        Mask_txt_Decimal(e, ActiveControl)
     End Sub
 
     Private Sub txt_PauseAlt_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Constant_5.KeyPress
-        Mask_txt_1(e, ActiveControl)
+        Mask_txt_Decimal(e, ActiveControl)
     End Sub
 
     Private Sub txt_g_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Constant_6.KeyPress
-        Mask_txt_1(e, ActiveControl)
+        Mask_txt_Decimal(e, ActiveControl)
     End Sub
 
     Private Sub txt_Cp_Coef_A1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Constant_7.KeyPress
-        Mask_txt_1(e, ActiveControl)
+        Mask_txt_Decimal(e, ActiveControl)
     End Sub
 
     Private Sub txt_Cp_Coef_A2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Constant_8.KeyPress
-        Mask_txt_1(e, ActiveControl)
+        Mask_txt_Decimal(e, ActiveControl)
     End Sub
 
     Private Sub txt_Cp_Coef_A3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Constant_9.KeyPress
-        Mask_txt_1(e, ActiveControl)
+        Mask_txt_Decimal(e, ActiveControl)
     End Sub
 
     Private Sub txt_Cp_Coef_A4_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Constant_10.KeyPress
-        Mask_txt_1(e, ActiveControl)
+        Mask_txt_Decimal(e, ActiveControl)
     End Sub
 
     Private Sub txt_Cp_Coef_A5_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Constant_11.KeyPress
-        Mask_txt_1(e, ActiveControl)
+        Mask_txt_Decimal(e, ActiveControl)
     End Sub
 
     Private Sub txt_Cp_Coef_A6_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Constant_12.KeyPress
-        Mask_txt_1(e, ActiveControl)
+        Mask_txt_Decimal(e, ActiveControl)
     End Sub
 
     Private Sub txt_Cp_Coef_A7_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Constant_13.KeyPress
-        Mask_txt_1(e, ActiveControl)
+        Mask_txt_Decimal(e, ActiveControl)
     End Sub
 
     Private Sub txt_Cv_Coef_b1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Constant_14.KeyPress
-        Mask_txt_1(e, ActiveControl)
+        Mask_txt_Decimal(e, ActiveControl)
     End Sub
 
     Private Sub txt_Cv_Coef_b2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Constant_15.KeyPress
-        Mask_txt_1(e, ActiveControl)
+        Mask_txt_Decimal(e, ActiveControl)
     End Sub
 
     Private Sub txt_Cv_Coef_b3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Constant_16.KeyPress
-        Mask_txt_1(e, ActiveControl)
+        Mask_txt_Decimal(e, ActiveControl)
     End Sub
 
     Private Sub txt_Cv_Coef_b4_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Constant_21.KeyPress
-        Mask_txt_1(e, ActiveControl)
+        Mask_txt_Decimal(e, ActiveControl)
     End Sub
 
     Private Sub txt_Cv_Coef_b5_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Constant_22.KeyPress
-        Mask_txt_1(e, ActiveControl)
+        Mask_txt_Decimal(e, ActiveControl)
     End Sub
 
     Private Sub txt_Cv_Coef_b6_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Constant_23.KeyPress
-        Mask_txt_1(e, ActiveControl)
+        Mask_txt_Decimal(e, ActiveControl)
     End Sub
 
     Private Sub txt_Cv_Coef_b7_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Constant_24.KeyPress
-        Mask_txt_1(e, ActiveControl)
+        Mask_txt_Decimal(e, ActiveControl)
     End Sub
 
     Private Sub btn_Default_Constants_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Default_Constants.Click

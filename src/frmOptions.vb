@@ -151,11 +151,8 @@ Public Class frmOptions
         End If
     End Sub
 
-    ''' <summary>
-    ''' This handler is bound to txt_Eff_polytropic, whatever its name says.
-    ''' </summary>
-    Private Sub Txt_Eff_adiabatic_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txt_Eff_polytropic.KeyPress
-        Mask_txt_1(e, Me.ActiveControl)              'pass the key pressed to mdl_txtBoxMask and if not a valid 
+    Private Sub txt_Eff_polytropic_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txt_Eff_polytropic.KeyPress
+        Mask_txt_Decimal(e, Me.ActiveControl)              'pass the key pressed to mdl_txtBoxMask and if not a valid 
     End Sub                                                        'character reject it from the text box and ring a pling to indicate a beep
 
     Private Sub Radio_Turbojet_CheckedChanged(sender As Object, e As EventArgs) Handles Radio_Turbojet.CheckedChanged

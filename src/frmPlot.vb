@@ -47,7 +47,7 @@ Public Class frmPlot
     Private Sub Tstrp_Xaxis_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Tstrp_Xaxis.KeyPress
         ' The active control is saved and then restored after masking, so focus stays in this box.
         Dim t As Control = Me.ActiveControl
-        Call Mask_txt_1(e, t)
+        Call Mask_txt_Decimal(e, t)
         Me.ActiveControl = t
     End Sub
 
@@ -72,7 +72,7 @@ Public Class frmPlot
 
     Private Sub Tstrp_Yaxis_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Tstrp_Yaxis.KeyPress
         Dim t As Control = Me.ActiveControl
-        Call Mask_txt_1(e, t)
+        Call Mask_txt_Decimal(e, t)
         Me.ActiveControl = t
     End Sub
 
@@ -95,13 +95,13 @@ Public Class frmPlot
 
     Private Sub Tstrp_Xmax_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Tstrp_Xmax.KeyPress
         Dim t As Control = Me.ActiveControl
-        Call Mask_txt_1(e, t)
+        Call Mask_txt_Decimal(e, t)
         Me.ActiveControl = t
     End Sub
 
     Private Sub Tstrp_Ymax_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Tstrp_Ymax.KeyPress
         Dim t As Control = Me.ActiveControl
-        Call Mask_txt_1(e, t)
+        Call Mask_txt_Decimal(e, t)
         Me.ActiveControl = t
     End Sub
 
@@ -204,8 +204,8 @@ Public Class frmPlot
         MessageBox.Show("Selected rows are " & Dgv_ResultsTable.SelectedRows.Count)
         If Dgv_ResultsTable.SelectedRows.Count > 0 Then
             For i As Integer = 0 To Dgv_ResultsTable.SelectedRows.Count - 1
-                Dim imageIndex As Integer = Dgv_ResultsTable.SelectedRows(0).Index
-                MessageBox.Show("Rowindex = " & imageIndex)
+                Dim rowIndex As Integer = Dgv_ResultsTable.SelectedRows(0).Index
+                MessageBox.Show("Rowindex = " & rowIndex)
                 Resultstable.Rows.Remove(CType(Dgv_ResultsTable.SelectedRows(0).DataBoundItem, DataRowView).Row)
             Next
 

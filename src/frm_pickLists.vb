@@ -19,15 +19,15 @@ Public Class frm_pickLists
     End Sub
 
     Private Sub txt_PickL_Lwr_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt_PickL_Lwr.KeyPress
-        mdl_txtBoxMask.Mask_txt_1(e, Me.ActiveControl)
+        mdl_txtBoxMask.Mask_txt_Decimal(e, Me.ActiveControl)
     End Sub
 
     Private Sub txt_PickL_Step_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt_PickL_Step.KeyPress
-        mdl_txtBoxMask.Mask_txt_1(e, Me.ActiveControl)
+        mdl_txtBoxMask.Mask_txt_Decimal(e, Me.ActiveControl)
     End Sub
 
     Private Sub txt_PickL_Upper_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt_PickL_Upper.KeyPress
-        mdl_txtBoxMask.Mask_txt_1(e, Me.ActiveControl)
+        mdl_txtBoxMask.Mask_txt_Decimal(e, Me.ActiveControl)
     End Sub
 
     Private Sub btn_PickL_Generate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_PickL_Generate.Click

@@ -175,7 +175,7 @@ Module mdl_Mach_and_Vel
                 'do nothing 
             Case Else
                 ' Call the button event to draw graph and calculate the effect of ramp angle
-                Aero_1.Button2_Click(Nothing, Nothing)
+                Aero_1.Btn_CalcWing_Click(Nothing, Nothing)
         End Select
     End Sub
     '****************************************************************************

@@ -3,7 +3,7 @@ Module mdl_txtBoxMask
     'this code for formatting api input text boxes.
     'inputs that only enables numbers and dps
 
-    Sub Mask_txt_1(ByRef e As KeyPressEventArgs, ByRef activecontrol As Control)
+    Sub Mask_txt_Decimal(ByRef e As KeyPressEventArgs, ByRef activecontrol As Control)
 
 
         'Allow only numeric input into the float textboxes. Note vbkey.back and . for flaots already used -- also native asc(e.keychar).enables backspace and delete
@@ -32,7 +32,7 @@ Module mdl_txtBoxMask
 
     'this code for formatting api input text boxes.
     'used for inputs that enables only whole numnbers
-    Sub Mask_txt_2(ByRef e As KeyPressEventArgs, ByRef activecontrol As Control)
+    Sub Mask_txt_Whole(ByRef e As KeyPressEventArgs, ByRef activecontrol As Control)
 
         'Allow only numeric input into the float textboxes. Note vbkey.back and . for flaots already used -- also native asc(e.keychar).enables backspace and delete
         If Asc(e.KeyChar) <> 8 Then
