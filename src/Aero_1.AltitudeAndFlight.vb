@@ -88,7 +88,6 @@ Partial Public Class Aero_1
             End If
 
             'stagnated to altitude
-            Dim ATMOS_CALC3 As New ClsAtmosphere_calc
             Dim y As Integer
             For y = 1 To Lapsetable.Rows.Count - 1
                 Atmos_ints_Table.Rows(y).Item("T") = ATMOS_CALC4.Atmos_Temp(Atmos_ints_Table.Rows(y - 1).Item("T"), Lapsetable.Rows(y - 1).Item("L"), Lapsetable.Rows(y).Item("z"), Lapsetable.Rows(y - 1).Item("z"))
@@ -311,7 +310,7 @@ Partial Public Class Aero_1
 
     Private Sub CheckFlMach()
         If FL_Mach > Limits(2) Then
-            FL_Mach = 5
+            FL_Mach = Limits(2)
             Txt_Flight_Mach.Text = FL_Mach
         End If
     End Sub

@@ -47,12 +47,12 @@ Partial Public Class Aero_1
             MessageBox.Show("Please enter a number between 0 and 5000 for the Turbine Inlet Temperature", "Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             ' On bad input the box is reset to 1200 and the run stops, so the default only takes
             ' effect when the button is pressed again.
-            InletTemp = 1200
+            InletTemp = DataEngineDft(1)
             txt_To_4.Text = InletTemp
             Exit Sub
         ElseIf String.IsNullOrEmpty(txt_To_4.Text) Then
             MessageBox.Show("Turbine inlet temperature must be set to a number", "Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-            txt_To_4.Text = 1200
+            txt_To_4.Text = DataEngineDft(1)
             Exit Sub
         Else
 
@@ -71,7 +71,7 @@ Partial Public Class Aero_1
         Else
             'Dft value
             MessageBox.Show("Please enter a number between 0 and 1 for the Intake Recovery", "Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-            ChkValue = 0.93
+            ChkValue = DataIntakeDft(0)
             Txt_Intake_Rec.Text = ChkValue
             Exit Sub
         End If
@@ -84,7 +84,7 @@ Partial Public Class Aero_1
         Else
             'Dft value
             MessageBox.Show("Please enter a number between 0 and 1 for the Compressor Efficiency", "Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-            ChkValue = 0.87
+            ChkValue = DataEngineDft(3)
             Txt_Eff_Comp.Text = ChkValue
             Exit Sub
         End If
@@ -97,7 +97,7 @@ Partial Public Class Aero_1
         Else
             'Dft value
             MessageBox.Show("Please enter a number between 0 and 1 for the Combustion Efficiency", "Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-            ChkValue = 0.98
+            ChkValue = DataEngineDft(4)
             Txt_Eff_Comb.Text = ChkValue
             Exit Sub
         End If
@@ -110,7 +110,7 @@ Partial Public Class Aero_1
         Else
             'Dft value
             MessageBox.Show("Please enter a number between 0 and 1 for the Turbine Efficiency", "Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-            ChkValue = 0.9
+            ChkValue = DataEngineDft(5)
             Txt_Eff_Turb.Text = ChkValue
             Exit Sub
 
@@ -124,7 +124,7 @@ Partial Public Class Aero_1
         Else
             'Dft value
             MessageBox.Show("Please enter a number between 0 and 1 for the Mechanical Efficiency", "Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-            ChkValue = 0.99
+            ChkValue = DataEngineDft(6)
             Txt_Eff_Mech.Text = ChkValue
             Exit Sub
         End If
@@ -493,7 +493,7 @@ Partial Public Class Aero_1
         ' raises TextChanged again, and 0.98 passes the check, so the reset runs only once.
         If Not Decimal.TryParse(Txt_NozzCD.Text, DisCD) OrElse DisCD > 1 Then
             MessageBox.Show("Please enter a Nozzle Discharge Coefficient no greater than 1", "Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-            DisCD = 0.98
+            DisCD = DatanozzleDft(0)
             Txt_NozzCD.Text = DisCD
             Exit Sub
         ElseIf Not String.IsNullOrEmpty(Txt_NozzCD.Text) Then

@@ -17,7 +17,6 @@ Partial Public Class Aero_1
         Dim myNode As String
         Dim myName As String
         Dim myCurrentDate As String
-        Dim myCurrentTime As String
 
 
         SaveFileDialog1.Title = "Specifiy Destination Filename"
@@ -30,9 +29,8 @@ Partial Public Class Aero_1
             ' Shows the chosen path on the form so the user can see where the last export went.
             txt_Destination.Text = SaveFileDialog1.FileName()
 
-            ' The "Long Time" and "Long Date" named formats follow the machine's regional
-            ' settings, so the date text in the file changes with the user's locale.
-            myCurrentTime = Format(Now(), "Long Time")
+            ' The "Long Date" named format follows the machine's regional settings, so the date
+            ' text in the file changes with the user's locale.
             myCurrentDate = Format(Now(), "Long Date")
 
             'Open the stream to our “XML file”

@@ -41,13 +41,12 @@ Partial Public Class Aero_1
 
             ' Ideal-gas density, rho = P / (Constants(0) * T). For example, P = 200000,
             ' Constants(0) = 250 and T = 400 give 2.0.
-            StagDens = CDec(StagPress / (Constants(0) * StagTemp))
+            StagDens = StagPress / (Constants(0) * StagTemp)
 
             TestNPR()
 
             NPR = StagPress / Alt_Press_Final
 
-            Constants(0) = Constants(0)
             ' When NPR equals NPRcrit exactly, neither branch runs. The throat and exit fields
             ' keep whatever an earlier run left, and the code below still runs with those global
             ' values.
@@ -125,17 +124,17 @@ Partial Public Class Aero_1
                     ThroatArea = Func_ChkThroatArea(StagDens, StagTemp, StagPress, Nozz_Mdot)
                     ThroatRad = Func_Rad(ThroatArea)
                     ThroatDia = Func_Dia(ThroatArea)
-                    Txt_Nozz_mdot.Text = CStr(Nozz_Mdot.ToString(mdot_DP))
-                    txt_Dia_Input.Text = CStr(ThroatDia.ToString(Metres_DP))
-                    Txt_ThroatArea_Input.Text = CStr(ThroatArea.ToString(Area_DP))
+                    Txt_Nozz_mdot.Text = Nozz_Mdot.ToString(mdot_DP)
+                    txt_Dia_Input.Text = ThroatDia.ToString(Metres_DP)
+                    Txt_ThroatArea_Input.Text = ThroatArea.ToString(Area_DP)
 
                 ElseIf Radio_NozzleMDot.Checked = True Then
                     TestNozzMdot()
                     ThroatArea = Func_ChkThroatArea(StagDens, StagTemp, StagPress, Nozz_Mdot)
                     ThroatRad = Func_Rad(ThroatArea)
                     ThroatDia = Func_Dia(ThroatArea)
-                    txt_Dia_Input.Text = CStr(ThroatDia.ToString(Metres_DP))
-                    Txt_ThroatArea_Input.Text = CStr(ThroatArea.ToString(Area_DP))
+                    txt_Dia_Input.Text = ThroatDia.ToString(Metres_DP)
+                    Txt_ThroatArea_Input.Text = ThroatArea.ToString(Area_DP)
 
                 ElseIf Radio_NozzleDia.Checked = True Then
                     TestNozzDia()
@@ -191,38 +190,38 @@ Partial Public Class Aero_1
 
                 Next
 
-                txt_ExitArea.Text = CStr(ExitArea.ToString(Area_DP))
-                txt_ExitRad.Text = CStr(ExitRad.ToString(Metres_DP))
-                txt_ExitDia.Text = CStr(ExitDia.ToString(Metres_DP))
+                txt_ExitArea.Text = ExitArea.ToString(Area_DP)
+                txt_ExitRad.Text = ExitRad.ToString(Metres_DP)
+                txt_ExitDia.Text = ExitDia.ToString(Metres_DP)
 
                 ExitDens = Func_ExitCond_D_EX(ExitGamma, StagDens)
                 Exita = Func_ExitCond_a_EX(ExitGamma)
                 ExitU = Func_ExitCond_U_EX(ExitGamma)
 
-                txt_ExitMach.Text = CStr(ExitMach.ToString(Mach_DP))
-                txt_ExitPress.Text = CStr(ExitPress.ToString(Press_DP))
-                txt_ExitTemp.Text = CStr(ExitTemp.ToString(Temp_DP))
-                txt_ExitDens.Text = CStr(ExitDens.ToString(Dens_DP))
-                txt_Exit_gamma.Text = CStr(ExitGamma.ToString(Gamma_DP))
-                txt_Exita.Text = CStr(Exita.ToString(Vel_DP))
-                txt_ExitU.Text = CStr(ExitU.ToString(Vel_DP))
+                txt_ExitMach.Text = ExitMach.ToString(Mach_DP)
+                txt_ExitPress.Text = ExitPress.ToString(Press_DP)
+                txt_ExitTemp.Text = ExitTemp.ToString(Temp_DP)
+                txt_ExitDens.Text = ExitDens.ToString(Dens_DP)
+                txt_Exit_gamma.Text = ExitGamma.ToString(Gamma_DP)
+                txt_Exita.Text = Exita.ToString(Vel_DP)
+                txt_ExitU.Text = ExitU.ToString(Vel_DP)
 
                 ' Power-law viscosity, mu = mu_SL * (T / T_SL)^0.75. An exit temperature of twice
                 ' SL_Temp multiplies mu_SL by about 1.682.
-                Exit_Viscosity = CDec(CDbl(SL_Viscosity) * (ExitTemp / SL_Temp) ^ (0.75))
-                txt_Exit_Visc.Text = CStr(Exit_Viscosity.ToString(Visc_DP))
+                Exit_Viscosity = CDec(SL_Viscosity * (ExitTemp / SL_Temp) ^ (0.75))
+                txt_Exit_Visc.Text = Exit_Viscosity.ToString(Visc_DP)
 
                 ' Reynolds number on the exit diameter, rho U D / mu. For example, 1.0 * 500 * 0.2
                 ' / 0.00002 gives 5,000,000.
                 Exit_Re = ExitDens * ExitU * ExitDia / Exit_Viscosity
-                txt_Exit_Re.Text = CStr(Exit_Re.ToString(Re_DP))
+                txt_Exit_Re.Text = Exit_Re.ToString(Re_DP)
 
                 Plume_Temp = ExitTemp
 
             End If
 
             ' Recomputed from the diameter because not every branch above sets ThroatRad.
-            ThroatRad = CDec(ThroatDia / 2)
+            ThroatRad = ThroatDia / 2
             txt_StagDens.Text = StagDens.ToString(Dens_DP)
 
             Txt_NozzCD.Text = CStr(NozzCD)
@@ -230,7 +229,7 @@ Partial Public Class Aero_1
 
 
             txt_Throat_Rad.Text = ThroatRad.ToString(Metres_DP)
-            txt_Throat_Dia.Text = CStr(ThroatDia.ToString(Metres_DP))
+            txt_Throat_Dia.Text = ThroatDia.ToString(Metres_DP)
             txt_Throat_Area.Text = ThroatArea.ToString(Area_DP)
 
             Func_throatCalcs(StagPress, StagTemp, SL_Viscosity, SL_Temp)
@@ -332,7 +331,7 @@ Partial Public Class Aero_1
             Intake_Recovery = DataIntakeDft(0)
             Txt_Intake_Rec.Text = Intake_Recovery.ToString(Eff_DP)
         ElseIf CDec(Txt_Intake_Rec.Text) > 1 Then
-            MessageBox.Show("Intake Recovery must be below " & CStr(1), "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            MessageBox.Show("Intake Recovery must be below 1", "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Intake_Recovery = DataIntakeDft(0)
             Txt_Intake_Rec.Text = Intake_Recovery.ToString(Eff_DP)
         Else
@@ -358,7 +357,7 @@ Partial Public Class Aero_1
     Private Sub TestIMF()
         ' Only the exact text "0" counts as zero. Text such as "0.0" goes on to the limit test and
         ' is accepted.
-        If String.IsNullOrEmpty(Txt_IMF.Text) OrElse Txt_IMF.Text = CStr(0) Then
+        If String.IsNullOrEmpty(Txt_IMF.Text) OrElse Txt_IMF.Text = "0" Then
             MessageBox.Show("Please enter an intake mass flow rate", "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             IMF = 1
             Txt_IMF.Text = IMF.ToString(mdot_DP)
@@ -373,7 +372,7 @@ Partial Public Class Aero_1
         End If
     End Sub
     Private Sub TestNozzMdot()
-        If String.IsNullOrEmpty(Txt_Nozz_mdot.Text) OrElse Txt_Nozz_mdot.Text = CStr(0) Then
+        If String.IsNullOrEmpty(Txt_Nozz_mdot.Text) OrElse Txt_Nozz_mdot.Text = "0" Then
             MessageBox.Show("Please enter a mass flow", "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Nozz_Mdot = 1
             Txt_Nozz_mdot.Text = Nozz_Mdot.ToString(mdot_DP)
@@ -419,7 +418,7 @@ Partial Public Class Aero_1
             txt_Dia_Input.Text = ThroatDia.ToString(Metres_DP)
         Else
             ThroatDia = CDec(txt_Dia_Input.Text)
-            ThroatRad = CDec(ThroatDia / 2)
+            ThroatRad = ThroatDia / 2
             ThroatArea = CDec(Math.PI * (ThroatRad ^ 2))
 
         End If
@@ -444,7 +443,7 @@ Partial Public Class Aero_1
         Else
             ThroatArea = CDec(Txt_ThroatArea_Input.Text)
             ThroatRad = CDec((ThroatArea / Math.PI) ^ 0.5)
-            ThroatDia = CDec(2 * ThroatRad)
+            ThroatDia = 2 * ThroatRad
         End If
 
     End Sub
@@ -452,7 +451,7 @@ Partial Public Class Aero_1
     ''' An empty box or "0" gives 300 K, and a value above Limits(4) is clamped to it.
     ''' </summary>
     Private Sub TestStagTemp()
-        If String.IsNullOrEmpty(Txt_StagTemp.Text) OrElse Txt_StagTemp.Text = CStr(0) Then
+        If String.IsNullOrEmpty(Txt_StagTemp.Text) OrElse Txt_StagTemp.Text = "0" Then
             MessageBox.Show("Please enter a stagnation temperature", "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             StagTemp = 300
             Txt_StagTemp.Text = StagTemp.ToString(Temp_DP)
@@ -462,7 +461,7 @@ Partial Public Class Aero_1
             StagTemp = Limits(4)
             Txt_StagTemp.Text = StagTemp.ToString(Temp_DP)
         Else
-            StagTemp = CDec(Txt_StagTemp.Text.ToString)
+            StagTemp = CDec(Txt_StagTemp.Text)
         End If
     End Sub
 End Class

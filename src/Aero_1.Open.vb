@@ -73,7 +73,6 @@ Partial Public Class Aero_1
                 Dim LISTEND As Integer = Array.FindIndex(List, Function(s As String) s = "Listend")
 
                 Dim nectr As Integer
-                nectr = 0
 
                 ' Writes to debug output only. When Listend is missing the index is -1 and the loop
                 ' does not run.

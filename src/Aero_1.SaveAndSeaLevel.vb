@@ -589,15 +589,13 @@ Partial Public Class Aero_1
     ''' number, and refreshes the altitude results if an altitude is entered.
     ''' </summary>
     Private Sub Btn_Calc_SL_Dens_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Calc_SL_Dens.Click
-        Constants(0) = Constants(0)
-
         ' Sea level is always taken as altitude zero here.
         SL_Alt = 0
 
         ' An empty box, the exact text "0" or text that is not a number, such as a lone ".", is
         ' rejected here; "0.0" or "00" pass. The density box is cleared so a density from earlier
         ' inputs is not left showing.
-        If Not IsNumeric(Txt_SL_Press.Text) OrElse Txt_SL_Press.Text = CStr(0) Then
+        If Not IsNumeric(Txt_SL_Press.Text) OrElse Txt_SL_Press.Text = "0" Then
             MessageBox.Show("Sea level pressure must be a number")
             txt_SL_Dens.Text = String.Empty
             Exit Sub
@@ -606,7 +604,7 @@ Partial Public Class Aero_1
 
         ' Same rule as pressure: empty, exactly "0" or not a number stops the calculation before
         ' any density is worked out.
-        If Not IsNumeric(Txt_SL_Temp.Text) OrElse Txt_SL_Temp.Text = CStr(0) Then
+        If Not IsNumeric(Txt_SL_Temp.Text) OrElse Txt_SL_Temp.Text = "0" Then
             MessageBox.Show("Sea level temperature must be a number")
             txt_SL_Dens.Text = String.Empty
             Exit Sub
@@ -617,7 +615,7 @@ Partial Public Class Aero_1
 
         SL_Dens = Sea_Level_Calc.Atmos_Dens(SL_Press, SL_Temp)
 
-        txt_SL_Dens.Text = CType(SL_Dens, Decimal).ToString(Dens_DP)
+        txt_SL_Dens.Text = SL_Dens.ToString(Dens_DP)
 
         'SEA LEVEL ENTHALPY & PRANDTL
 

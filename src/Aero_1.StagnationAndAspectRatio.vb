@@ -42,7 +42,6 @@ Partial Public Class Aero_1
     Private Sub Txt_StagTemp_TextChanged1(sender As Object, e As EventArgs) Handles Txt_StagTemp.TextChanged
         TestStagTemp()
 
-        Constants(0) = Constants(0)
         Temp_T = StagTemp
         txt_TempT.Text = Temp_T.ToString(Temp_DP)
         StagGamma = Gamma_funct_T(Temp_T)
@@ -86,11 +85,11 @@ Partial Public Class Aero_1
     End Sub
 
     Private Sub Txt_StagTemp_Leave(sender As Object, e As EventArgs) Handles Txt_StagTemp.Leave
-        Dim SearchResult As String = CType(Txt_StagTemp.FindStringExact(Txt_StagTemp.Text), String)
+        Dim SearchResult As Integer = Txt_StagTemp.FindStringExact(Txt_StagTemp.Text)
 
         If Not String.IsNullOrEmpty(Txt_StagTemp.Text) Then
             ' FindStringExact returns -1 when no item matches, so only new temperatures are added.
-            If CType(SearchResult, Decimal) <= -1 Then
+            If SearchResult <= -1 Then
                 StagTempList.Add(CType(Txt_StagTemp.Text, Decimal))
                 StagTempList.Sort()
                 Me.Txt_StagTemp.Items.Add(CType(Txt_StagTemp.Text, Decimal))

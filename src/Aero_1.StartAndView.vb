@@ -332,17 +332,11 @@ Partial Public Class Aero_1
         'If EngineClicker is currently CHECKED ie wanted True
         If EngineClicker.Checked = True Then
 
-            'NB: If notes are being displayed then have to select last-but-one index
             If TempTab2 Is Nothing = False Then
 
-
-                If TabControl1.TabPages.Contains(TempTab9) = True Then
-                    ' Engine goes to its fixed index 2, after Flight, whether or not Notes is present.
-                    ' The other optional tabs instead count back from the end.
-                    TabControl1.TabPages.Insert(2, TempTab2)
-                Else
-                    TabControl1.TabPages.Insert(2, TempTab2)
-                End If
+                ' Engine goes to its fixed index 2, after Flight, whether or not Notes is present.
+                ' The other optional tabs instead count back from the end.
+                TabControl1.TabPages.Insert(2, TempTab2)
 
 
                 'Switch off if on
@@ -514,8 +508,6 @@ Partial Public Class Aero_1
         'So can rely on precedence. 
         If Len(txt_Alt_Press.Text) = 0 Then Exit Sub
 
-        Alt_Press_Final = CDec(txt_Alt_Press.Text)
-
         'The unwinder will cycle round after this again as an Alt_Press has been chosen
         Alt_Press_Final = CDec(txt_Alt_Press.Text)
         ' Stagnation pressure is ambient times NPR. For example, NPR 2 with an ambient of 101325
@@ -557,13 +549,13 @@ Partial Public Class Aero_1
     End Sub
 
     Private Sub Txt_NPR_Leave1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_NPR.Leave
-        Dim Find_text As String
+        Dim Found As Integer
 
         ' TestNPR runs before the list check, on the text as it stands when focus leaves.
         TestNPR()
 
         'Discovers if nozzle pressure ratio vaue exists in NPR list
-        Find_text = CStr(Txt_NPR.FindStringExact(Txt_NPR.Text))
+        Found = Txt_NPR.FindStringExact(Txt_NPR.Text)
 
         ' Returning here keeps a value whose stagnation pressure is below ambient out of the NPR
         ' list.
@@ -576,7 +568,7 @@ Partial Public Class Aero_1
         If Len(Txt_NPR.Text) <> 0 Then
             ' FindStringExact returns -1 when no item matches, so only values not yet in the
             ' drop-down are added.
-            If CDec(Find_text) <= -1 Then
+            If Found <= -1 Then
                 NPRList.Add(CDec(Txt_NPR.Text))
                 ' NPRList is sorted, but the combo item is appended at the end, so the drop-down
                 ' keeps entry order.
@@ -593,16 +585,16 @@ Partial Public Class Aero_1
     End Sub
 
     Private Sub Txt_Nozz_mdot_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_Nozz_mdot.Leave
-        Dim Find_text As String
+        Dim Found As Integer
 
         'Discovers if nozzle mass flow vaue exists in nozzle mass flow list
-        Find_text = CStr(Txt_Nozz_mdot.FindStringExact(Txt_Nozz_mdot.Text))
+        Found = Txt_Nozz_mdot.FindStringExact(Txt_Nozz_mdot.Text)
 
         'Adds to nozzle mass flow list if value is not already in the list
         If Len(Txt_Nozz_mdot.Text) <> 0 Then
             ' This uses the same -1 test as NPR, so a mass flow already in the drop-down is not
             ' added twice.
-            If CDec(Find_text) <= -1 Then
+            If Found <= -1 Then
                 NozzMdotList.Add(CDec(Txt_Nozz_mdot.Text))
                 ' Only the list is sorted. The drop-down item goes on the end.
                 NozzMdotList.Sort()

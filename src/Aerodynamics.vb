@@ -37,7 +37,6 @@ Public Class ClsAtmosphere_calc
             Atmos_PwrTerm = (Constants(5) * Atmos_M) / (Atmos_Rstar * Lapse_BI)
             Atmos_Press = Press_BI * ((Temp_BI / Temp) ^ Atmos_PwrTerm)
         End If
-        Atmos_Press = Atmos_Press 'psf
         Return Atmos_Press
     End Function
 

@@ -80,7 +80,6 @@ Public Class frmStoredValues
 
         'copies the 'stored' values to a text file for export
 
-        Dim count As Integer = ThrustList.Count
         Dim i As Integer = 0
 
 

@@ -36,19 +36,19 @@ Public Class frm_pickLists
             Exit Sub
         End If
         Dim PickList_Lwr As Decimal
-        PickList_Lwr = CDec(txt_PickL_Lwr.Text.ToString)
+        PickList_Lwr = CDec(txt_PickL_Lwr.Text)
         If String.IsNullOrEmpty(txt_PickL_Step.Text) Then
             MessageBox.Show("Please set a step value")
             Exit Sub
         End If
         Dim PicklistStep As Decimal
-        PicklistStep = CDec(txt_PickL_Step.Text.ToString)
+        PicklistStep = CDec(txt_PickL_Step.Text)
         If String.IsNullOrEmpty(txt_PickL_Upper.Text) Then
             MessageBox.Show("Please set an upper bound for the pick list")
             Exit Sub
         End If
         Dim PickList_Upper As Decimal
-        PickList_Upper = CDec(txt_PickL_Upper.Text.ToString)
+        PickList_Upper = CDec(txt_PickL_Upper.Text)
         ' A step of zero or less is refused only when lower is below upper. Otherwise the loop
         ' never runs and the list holds just the lower bound.
         If PicklistStep <= 0 AndAlso PickList_Lwr < PickList_Upper Then
@@ -59,7 +59,7 @@ Public Class frm_pickLists
         lst_Picklist.Items.Clear()
         ' Decimal keeps repeated adding of steps like 0.1 exact, so 0.1 + 0.1 + 0.1 gives 0.3 with
         ' no binary rounding drift.
-        Dim tester As Decimal = CDec(PickList_Lwr)
+        Dim tester As Decimal = PickList_Lwr
 
         'Add the lower bound to the list view as the 1st enty
         lst_Picklist.Items.Add(CStr(PickList_Lwr))
@@ -67,7 +67,7 @@ Public Class frm_pickLists
         ' or above the upper bound and can overshoot it. Example: lower 0, step 500, upper 1200
         ' gives 0, 500, 1000, 1500.
         While tester < PickList_Upper
-            tester = CDec(tester + PicklistStep)
+            tester = tester + PicklistStep
             lst_Picklist.Items.Add(CStr(tester))
         End While
 
