@@ -1,8 +1,6 @@
 Option Explicit On
 
-Imports System.IO.IOException
-Imports System.Math, System.Convert, Microsoft.Win32
-Imports Nozzle_GDT = System.Windows.Forms.DataVisualization.Charting
+Imports System.Math
 Imports System.Windows.Forms.DataVisualization.Charting
 
 Partial Public Class Aero_1

@@ -1,7 +1,4 @@
 Imports System.Windows.Forms.DataVisualization.Charting
-Imports System.Windows.Forms.ToolStripStatusLabel
-Imports System.IO.IsolatedStorage
-Imports Microsoft.Win32
 
 
 Partial Public Class Aero_1

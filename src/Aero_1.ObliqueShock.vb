@@ -1,5 +1,4 @@
 Imports System.Windows.Forms.DataVisualization.Charting
-Imports Microsoft.Win32
 Imports System.Xml
 
 Partial Public Class Aero_1

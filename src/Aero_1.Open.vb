@@ -1,6 +1,4 @@
 Imports System.IO
-Imports System.Data.OleDb
-Imports System.Drawing.Printing
 Partial Public Class Aero_1
     Inherits System.Windows.Forms.Form
 

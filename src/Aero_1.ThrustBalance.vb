@@ -1,7 +1,6 @@
 #Region "Imports"
 
 Option Explicit On
-Imports System.Data.OleDb
 Imports System.Windows.Forms
 
 

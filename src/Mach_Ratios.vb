@@ -3,7 +3,6 @@ Module Mach_Ratios
 
     Dim Radius As Decimal, Dia As Decimal, Area As Decimal, PressRATIO As Decimal, DensRATIO As Decimal, TempRATIO As Decimal, A As Decimal, Temp As Decimal
     Dim TStar As Decimal, PStar As Decimal, DStar As Decimal, AreaStar As Decimal, RadStar As Decimal, DiaStar As Decimal, NozzMdot As Decimal, GammaStar As Decimal
-    Public Const c_Pi As Single = 3.1415927F
 
     ' Guess values
     Dim Gamma As Decimal = 1.4

@@ -37,7 +37,7 @@ Module mdl_Mass_Flow
 
     Function Func_ExitRad() As Decimal
 
-        ExitRad = (ExitArea / mdl_Public.c_Pi) ^ 0.5
+        ExitRad = (ExitArea / c_Pi) ^ 0.5
 
         Return ExitRad
 
