@@ -152,7 +152,7 @@ Partial Public Class Aero_1
 
         '*-*-*-**-*-*-* Fan / nil Stage *-*-*-**-*-*-* 
 
-        '03. Select turbojet or turbofan engine type (ramjet and scram are contained in other procedure)
+        'Select turbojet or turbofan engine type (ramjet and scram are contained in other procedure)
 
         If Switches(1) = 0 Then
             'Turbojet
@@ -243,7 +243,7 @@ Partial Public Class Aero_1
 
         '*-*-*-**-*-*-* Core Calculations *-*-*-**-*-*-*
 
-        '07. Checks run to see if there is an empty text box
+        'Checks run to see if there is an empty text box
 
         Debug.WriteLine("Core Engine Calculations")
         If String.IsNullOrEmpty(Txt_Intake_Rec.Text) Or String.IsNullOrEmpty(Txt_Eff_Comp.Text) Or String.IsNullOrEmpty(Txt_Eff_Comb.Text) Or String.IsNullOrEmpty(Txt_Eff_Turb.Text) Or String.IsNullOrEmpty(Txt_eff_Nozz.Text) Or String.IsNullOrEmpty(Txt_Eff_Mech.Text) Then
@@ -257,14 +257,14 @@ Partial Public Class Aero_1
 
         '*-*-*-**-*-*-* Compressor Stage *-*-*-**-*-*-*
 
-        '05. Static Gamma calculation required for compressor stage
+        'Static Gamma calculation required for compressor stage
         Temp_T = Alt_Temp_Final
         txt_TempT.Text = Temp_T.ToString(Temp_DP)
         ' Alt_Gamma is taken at ambient static temperature. The normal shock calculation reads it,
         ' so it holds the value from the last engine run.
         Alt_Gamma = Gamma_funct_T(Temp_T)
 
-        '06. 'Po_3 and To_3 calculations
+        'Po_3 and To_3 calculations
         Po_3 = Compressor_Ratio * Po_2_5
 
         'To_3 iteration section

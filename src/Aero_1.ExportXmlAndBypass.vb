@@ -773,7 +773,6 @@ Partial Public Class Aero_1
             Exit Sub
         End If
 
-        ' CDec uses the current culture and throws on text that is not a number.
         IMF = CDec(Txt_IMF.Text)
         Byp_Ratio = CDec(Txt_Bypass_Ratio.Text)
         ' The core gets 1 / (ratio + 1) of the intake flow. For example, IMF 100 with ratio 4

@@ -4,8 +4,6 @@ Imports System.Xml
 Partial Public Class Aero_1
     Inherits System.Windows.Forms.Form
 
-    'Required by the Windows Form Designer
-
     '##################################################################################################################
     '  Oblique Shocks
     '##################################################################################################################
@@ -182,8 +180,6 @@ Partial Public Class Aero_1
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        ' The Finally block makes sure the base form is disposed even if disposing the components
-        ' throws.
         Try
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()

@@ -77,8 +77,6 @@ Partial Public Class Aero_1
         Txt_SL_Temp.Text = DataSLConditions(1) 'Reset Txt to earlier value
         Txt_SL_Viscosity.Text = DataSLConditions(2) 'Reset Txt to earlier value
         txt_SL_Dens.Text = String.Empty 'Wipe textbox.
-        ' Assigning Nothing to a Decimal field stores 0, not an empty value. Every wiped Decimal
-        ' in this routine therefore reads as zero until it is recalculated.
         SL_Dens = Nothing 'Wipe var
         txt_SL_SoundSpeed.Text = String.Empty 'Wipe textbox.
         SL_SoundSpeed = Nothing 'Wipe var
@@ -88,8 +86,6 @@ Partial Public Class Aero_1
         'Reset altitude and all corresponding values to initial conditions.
         RemoveHandler Txt_Altitude.TextChanged, AddressOf Txt_Altitude_TextChanged
         Txt_Altitude.Text = String.Empty
-        ' Emptying Text does not remove the dropdown entries of a ComboBox, so both steps are
-        ' needed.
         Txt_Altitude.Items.Clear()
         Altitude = Nothing
         ' Only the combo box handler is detached. Events on the trackbar itself are not, so any
@@ -181,8 +177,6 @@ Partial Public Class Aero_1
         Dim i As Integer
         'Reset Shock Textboxes from array.
         For Each ctrl In ShockTextBoxes
-            ' ctrl is a class field, not a local variable, so after the loop it still refers to
-            ' the last textbox visited.
             ctrl.Text = String.Empty
         Next
 

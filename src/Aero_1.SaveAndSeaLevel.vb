@@ -1,10 +1,6 @@
 Partial Public Class Aero_1
     Inherits System.Windows.Forms.Form
 
-    'BEGIN ENGINE TAB STUFF
-
-    'BEGIN NOZZLE TAB STUFF
-
     ''' <summary>
     ''' Writes the report as label line then value line, grouped under upper-case headers with a
     ''' blank line between sections. The order and line count are fixed, so any added, removed or

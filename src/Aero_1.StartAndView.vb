@@ -11,10 +11,6 @@ Partial Public Class Aero_1
     'Global variable declarations
     '---------------------------------------------------------------------------------------------
 
-    ''' <summary>
-    ''' The control arrays are built after InitializeComponent, since the controls are Nothing until
-    ''' it has run.
-    ''' </summary>
     Public Sub New()
         InitializeComponent()
 

@@ -6,10 +6,6 @@ Imports System.Windows.Forms.DataVisualization.Charting
 Partial Public Class Aero_1
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' These ten TabPage fields are declared with Dim, so they are private and hold Nothing until
-    ''' assigned. They lack WithEvents, so no Handles clause can bind to them.
-    ''' </summary>
     Dim TempTab0 As System.Windows.Forms.TabPage
     Dim TempTab1 As System.Windows.Forms.TabPage
     Dim TempTab2 As System.Windows.Forms.TabPage
@@ -24,35 +20,18 @@ Partial Public Class Aero_1
     ''''VARIABLES'''
 
     'Atmospheric Value
-    ''' <summary>
-    ''' Decimal fields start at 0 until assigned. Dividing by one that is still unset throws
-    ''' DivideByZeroException, where Double would give Infinity or NaN.
-    ''' </summary>
     Dim SL_Alt As Decimal 'Sea Level Altitude
-    ''' <summary>
-    ''' Decimal keeps about 28 to 29 significant digits and at most 28 decimal places. A small value
-    ''' such as 1.8E-5 is held exactly, but anything below 1E-28 becomes 0.
-    ''' </summary>
     Dim SL_Dens As Decimal
     Dim SL_Viscosity As Decimal
     Dim sl_k As Decimal
     Dim SL_Prandtl As Decimal
     Dim SL_Enthalpy As Decimal
     Dim Alt_Viscosity As Decimal 'Altitude Viscosity
-    ''' <summary>
-    ''' Math.Sqrt, Math.Pow and the other Math functions take Double, so any of these values passed
-    ''' to them is converted and loses Decimal's extra digits. Converting a result back to Decimal
-    ''' throws OverflowException above about 7.9E28.
-    ''' </summary>
     Dim Alt_SoundSpeed As Decimal
     Dim Intake_Vel As Decimal
 
     'Engine condition variables
     Dim Po_1 As Decimal
-    ''' <summary>
-    ''' Decimal arithmetic throws OverflowException instead of saturating. A chain of products on
-    ''' these fields fails at the first step that passes about 7.9E28, not at the final result.
-    ''' </summary>
     Dim To_1 As Decimal
     Dim Po_2 As Decimal
     Dim To_2 As Decimal
@@ -107,22 +86,12 @@ Partial Public Class Aero_1
     Dim ExitRecAR As Decimal
     'Used to reset text boxes.
     Private ctrl As Control
-    ''' <summary>
-    ''' Both arrays are Nothing until assigned, so indexing or looping over either one before then
-    ''' throws NullReferenceException.
-    ''' </summary>
     Dim WingtabTextBoxes() As TextBox
     Dim ShockTextBoxes() As TextBox
 
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    ''' <summary>
-    ''' Friend WithEvents lets a method bind to these controls through a Handles clause. Assigning a
-    ''' new control to one of these fields moves those handlers from the old instance to the new
-    ''' one. The class is partial and marked DesignerGenerated, so renaming a field here breaks
-    ''' every Handles clause and reference that still uses the old name.
-    ''' </summary>
     Friend WithEvents Amb_Po As System.Windows.Forms.Label
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
@@ -166,11 +135,6 @@ Partial Public Class Aero_1
     Friend WithEvents btn_CalcRec_AR As System.Windows.Forms.Button
     Friend WithEvents Label35 As System.Windows.Forms.Label
     Friend WithEvents Label33 As System.Windows.Forms.Label
-    ''' <summary>
-    ''' Whether Text on a MaskedTextBox includes literals and prompt characters depends on
-    ''' TextMaskFormat. Parsing Text as a number can therefore fail when the mask is only partly
-    ''' filled.
-    ''' </summary>
     Friend WithEvents txt_Throat_Dia As System.Windows.Forms.MaskedTextBox
     Friend WithEvents txt_ExitDia As System.Windows.Forms.MaskedTextBox
     Friend WithEvents Thrust As System.Windows.Forms.TabPage
@@ -282,17 +246,9 @@ Partial Public Class Aero_1
     Friend WithEvents OptionsToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OpenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
-    ''' <summary>
-    ''' ShowDialog on either file dialog returns DialogResult.Cancel when the user dismisses it.
-    ''' FileName is meaningful only after DialogResult.OK.
-    ''' </summary>
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
     Friend WithEvents ProjectTitleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
-    ''' <summary>
-    ''' RadioButtons clear each other automatically only when they share the same parent container.
-    ''' A button placed in a different panel or group box is not unchecked by this pair.
-    ''' </summary>
     Friend WithEvents Radio_FLMach As System.Windows.Forms.RadioButton
     Friend WithEvents Radio_FLVelocity As System.Windows.Forms.RadioButton
     Friend WithEvents Label3 As System.Windows.Forms.Label
@@ -408,10 +364,6 @@ Partial Public Class Aero_1
     Friend WithEvents Label17 As System.Windows.Forms.Label
     Friend WithEvents Label142 As System.Windows.Forms.Label
     Friend WithEvents txt_JetEnginePower As System.Windows.Forms.MaskedTextBox
-    ''' <summary>
-    ''' A ComboBox accepts typed text that is not in Items unless DropDownStyle is DropDownList, so
-    ''' its Text may hold a value that was never offered in the list.
-    ''' </summary>
     Friend WithEvents Txt_Altitude As System.Windows.Forms.ComboBox
     Friend WithEvents Txt_Flight_VEL As System.Windows.Forms.ComboBox
     Friend WithEvents Txt_Flight_Mach As System.Windows.Forms.ComboBox
@@ -432,11 +384,6 @@ Partial Public Class Aero_1
     Friend WithEvents PickListsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents btn_Open_Plot As System.Windows.Forms.ToolStripButton
     Friend WithEvents GroupBox_Engine As System.Windows.Forms.GroupBox
-    ''' <summary>
-    ''' TrackBar.Value is an Integer and must lie within Minimum to Maximum. Assigning a value
-    ''' outside that range throws ArgumentOutOfRangeException, so a computed altitude has to be
-    ''' rounded and clamped before it is set.
-    ''' </summary>
     Friend WithEvents Trck_altitude As System.Windows.Forms.TrackBar
     Friend WithEvents Label145 As System.Windows.Forms.Label
     Friend WithEvents Label144 As System.Windows.Forms.Label

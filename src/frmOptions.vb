@@ -158,8 +158,6 @@ Public Class frmOptions
     Private Sub Radio_Turbojet_CheckedChanged(sender As Object, e As EventArgs) Handles Radio_Turbojet.CheckedChanged
         ' Switches(1) holds the engine cycle: 0 for turbojet, 1 for turbofan.
         Switches(1) = 0
-        ' ctrl is the form-level field, so after the loop it still refers to the last control. An
-        ' empty array leaves nothing to hide.
         For Each ctrl In FantabTextBoxes     'for each item in the array do the following:
             ctrl.Visible = False             'make it invisible
         Next

@@ -57,8 +57,6 @@ Public Class frm_pickLists
         End If
         'Clear Listview
         lst_Picklist.Items.Clear()
-        ' Decimal keeps repeated adding of steps like 0.1 exact, so 0.1 + 0.1 + 0.1 gives 0.3 with
-        ' no binary rounding drift.
         Dim tester As Decimal = PickList_Lwr
 
         'Add the lower bound to the list view as the 1st enty

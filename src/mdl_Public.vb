@@ -9,19 +9,10 @@ Module mdl_Public
 #End Region
 #Region "Declarations"
 #Region "Constants"
-    ''' <summary>
-    ''' Single keeps about seven significant digits, so this value is rounded, and that rounding
-    ''' carries into any Decimal or Double arithmetic it is mixed into.
-    ''' </summary>
     Public c_Pi As Single = 3.1415927
 #End Region
 #Region "Default parameters and SL conditions"
     Public NozzCD As Decimal = 0.98
-    ''' <summary>
-    ''' The VB ^ operator works in Double, so any power of these Decimal values has Double
-    ''' precision. A NaN or infinite result throws an OverflowException when stored back into a
-    ''' Decimal.
-    ''' </summary>
     Public Gamma_gen, Cp, Cv, Altitude As Decimal
     Public Atmos_BI_std, Atmos_BI As Integer
     Public k As Decimal
@@ -66,10 +57,6 @@ Module mdl_Public
     Public Alt_delta_Enthalpy As Decimal
 #End Region
 #Region "Nozzle Exit conditions"
-    ''' <summary>
-    ''' Func_ExitMach takes a parameter with this same name, which hides this field inside that
-    ''' function.
-    ''' </summary>
     Public NPR As Decimal ' Nozzle pressure ratio
     Public StagTemp As Decimal
     Public StagPress As Decimal
@@ -133,9 +120,6 @@ Module mdl_Public
 #End Region
 #Region "Calculated changes to conditions"
 #Region "SL flow conditions"
-    ''' <summary>
-    ''' Only code in this module can raise this event; other code subscribes with AddHandler.
-    ''' </summary>
     Public Event CalcSLDens(ByVal text As String)
 #End Region
 #End Region
@@ -147,9 +131,6 @@ Module mdl_Public
 #Region "Fantabs"
 #End Region
 #Region "Flow & Gas dynamics tables"
-    ''' <summary>
-    ''' Both arrays are Nothing until assigned.
-    ''' </summary>
     Public FantabTextBoxes() As Windows.Forms.TextBox
     Public Fantablabels() As Windows.Forms.Label
     Public Gamma_fT As Decimal ' Ratio of Cp to Cv at Temperature T
@@ -317,9 +298,6 @@ Module mdl_Public
 #End Region
 #End Region
 #Region "Logic"
-    ''' <summary>
-    ''' These lists start empty, and reading an index before it is filled throws.
-    ''' </summary>
     Public Switches As New List(Of Integer)
     Public Tabstate As New List(Of Integer)
 #End Region
