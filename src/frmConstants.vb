@@ -196,31 +196,31 @@ Public Class frmConstants
         Mask_txt_Decimal(e, ActiveControl)
     End Sub
 
-    Private Sub txt_Cv_Coef_b1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Constant_14.KeyPress
+    Private Sub txt_K_Coef_b1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Constant_14.KeyPress
         Mask_txt_Decimal(e, ActiveControl)
     End Sub
 
-    Private Sub txt_Cv_Coef_b2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Constant_15.KeyPress
+    Private Sub txt_K_Coef_b2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Constant_15.KeyPress
         Mask_txt_Decimal(e, ActiveControl)
     End Sub
 
-    Private Sub txt_Cv_Coef_b3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Constant_16.KeyPress
+    Private Sub txt_K_Coef_b3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Constant_16.KeyPress
         Mask_txt_Decimal(e, ActiveControl)
     End Sub
 
-    Private Sub txt_Cv_Coef_b4_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Constant_21.KeyPress
+    Private Sub txt_K_Coef_b4_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Constant_21.KeyPress
         Mask_txt_Decimal(e, ActiveControl)
     End Sub
 
-    Private Sub txt_Cv_Coef_b5_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Constant_22.KeyPress
+    Private Sub txt_K_Coef_b5_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Constant_22.KeyPress
         Mask_txt_Decimal(e, ActiveControl)
     End Sub
 
-    Private Sub txt_Cv_Coef_b6_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Constant_23.KeyPress
+    Private Sub txt_K_Coef_b6_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Constant_23.KeyPress
         Mask_txt_Decimal(e, ActiveControl)
     End Sub
 
-    Private Sub txt_Cv_Coef_b7_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Constant_24.KeyPress
+    Private Sub txt_K_Coef_b7_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Constant_24.KeyPress
         Mask_txt_Decimal(e, ActiveControl)
     End Sub
 

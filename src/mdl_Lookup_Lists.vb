@@ -204,23 +204,23 @@ Module mdl_Lookup_Lists
         ' Copies Limits(2), the third Limits entry (5 with the defaults), so PopulateLimits must
         ' run before this routine.
         Constants.Add(Limits(2)) '         no units, flight mach limit dft value, for plotting change to proper units if needed (/sec or ...)
-        Constants.Add(1) 'Gas Constant "R" single cell addded to allow future derivitive classes for cell(2) to have separate gamma from W.A.F!
-        Constants.Add(1)                 'Gamma
+        Constants.Add(1) 'Lapse rate, shown on the Constants form
+        Constants.Add(1) 'Tropopause altitude, shown on the Constants form
         Constants.Add(980665.0E-5)       'Gravity m/s^2
-        Constants.Add(1052721.0E-23)     'sea level air density Kg/meter^3
-        Constants.Add(-1201619.0E-19)    'sea level air viscosity (-) kg/m/s
-        Constants.Add(5445124.0E-16)     'sea level speed of sound m/s
-        Constants.Add(-1224811.0E-12)    'Stan lapse rate in Kelvins
-        Constants.Add(1349796.0E-9)      'Throat Diameter percent of area te turn Incraments
-        Constants.Add(-4719632.0E-7)     'Exit Diameter percent of area te turn Incraments
-        Constants.Add(1052398.0E-3)      'dft Cannon nozzle temp into the combustor (K)
-        Constants.Add(241.0E-4)          'dft Cannon Nozzle Coef Discharge, tweek as needed
-        Constants.Add(81.0E-2)           'dft Mass flow per second (kg/sec)
-        Constants.Add(194)               'Nozzle Roughness (µm) Pentium Art! Absolute to get reynolds
-        Constants.Add(65667738617.0E-25)  'This is a validation constant to reconstruct quasi valid sea level viscosity
-        Constants.Add(-33866729811.0E-21)  'This is the second IV slope set
-        Constants.Add(94262187084.0E-18)  'this is the varibale that can be tweaked for any deficiency in viscosity calculations in ranges (.8m)
-        Constants.Add(75055646319.0E-17)
+        Constants.Add(1052721.0E-23) 'Cp polynomial, T^6 coefficient
+        Constants.Add(-1201619.0E-19) 'Cp polynomial, T^5 coefficient
+        Constants.Add(5445124.0E-16) 'Cp polynomial, T^4 coefficient
+        Constants.Add(-1224811.0E-12) 'Cp polynomial, T^3 coefficient
+        Constants.Add(1349796.0E-9) 'Cp polynomial, T^2 coefficient
+        Constants.Add(-4719632.0E-7) 'Cp polynomial, T coefficient
+        Constants.Add(1052398.0E-3) 'Cp polynomial, constant term (J/kg K)
+        Constants.Add(241.0E-4) 'Thermal conductivity at zero C (W/m K), power law and Sutherland
+        Constants.Add(81.0E-2) 'Thermal conductivity power-law exponent
+        Constants.Add(194) 'Sutherland constant for thermal conductivity (K)
+        Constants.Add(65667738617.0E-25) 'Thermal conductivity polynomial, T^3 coefficient
+        Constants.Add(-33866729811.0E-21) 'Thermal conductivity polynomial, T^2 coefficient
+        Constants.Add(94262187084.0E-18) 'Thermal conductivity polynomial, T coefficient
+        Constants.Add(75055646319.0E-17) 'Thermal conductivity polynomial, constant term
 
     End Sub
 
@@ -236,24 +236,24 @@ Module mdl_Lookup_Lists
             ' second value of the last row: 86000.0 after Populate_Stan_Lapse, or 30000 after the
             ' Cold, Hot or Tropical routine. The value is taken once, so a later change of day
             ' does not alter this entry here.
-            .Add(Lapsetable.Rows(Lapsetable.Rows.Count - 1).ItemArray(1)) 'Flight Velocity limit meters/sec, index is lenght of rows -1 to quiry last entry
-            .Add(5000)     '3.33 altitude limit in kilo meters needs to be converted for calculation
+            .Add(Lapsetable.Rows(Lapsetable.Rows.Count - 1).ItemArray(1)) 'Altitude limit (m): H of the last row of the lapse table
+            .Add(5000) 'Flight velocity limit (m/s) for pick lists
             .Add(5)       'Flight Mach limit
-            .Add(1000)   'LAPSE RATE
-            .Add(5000)  'Tropopause Alt Limit
-            .Add(200)  'Nozzle Stag Temp schedule limits temp reasons for .6 MACH INLET 4-18-2017 
-            .Add(1000)        'G Limit
-            .Add(10.0)        'Limit meters/second flight velocity for slider bar limit 
-            .Add(89.9)      'Sea level air density Kg/meter^3 limit for slider bar
-            .Add(1000.0)    'sea level air viscosity (-) kg/m/s limit for slider bar
-            .Add(4500.0)    'sea level speed of sound m/s limit for slider bar
-            .Add(20.0)    'throat % area increment
-            .Add(110000.0)  'sea level air nozzle mass flow Kg/sec
-            .Add(1000)    'limit for sea level pressure
-            .Add(1)      'Limit for Mach number
-            .Add(78.5)    '% of shock limit for shockAngle limit to Shockwaveangle
-            .Add(100)     'Limit on table sheet
-            .Add(30)     'Limit on table sheet
+            .Add(1000) 'Intake mass flow limit (kg/s)
+            .Add(5000) 'Stagnation temperature limit (K)
+            .Add(200) 'NPR limit
+            .Add(1000) 'Nozzle mass flow limit (kg/s)
+            .Add(10.0) 'Nozzle throat diameter limit (m)
+            .Add(89.9) 'Wing leading edge sweep limit (degrees)
+            .Add(1000.0) 'Rectangular nozzle aspect ratio limit
+            .Add(4500.0) 'Gas constant limit (J/kg K)
+            .Add(20.0) 'Gravity limit (m/s^2)
+            .Add(110000.0) 'Sea level pressure limit (Pa)
+            .Add(1000) 'Sea level temperature limit (K)
+            .Add(1) 'Sea level viscosity limit (kg/m s)
+            .Add(78.5) 'Nozzle throat area limit (m^2)
+            .Add(100) 'Compressor pressure ratio limit
+            .Add(30) 'Oblique shock ramp angle limit (degrees); supersonic flight replaces it with the maximum for its Mach
         End With
 
     End Sub
@@ -261,23 +261,23 @@ Module mdl_Lookup_Lists
     Sub PopulateTabState()
 
         'populate tabstate 
-        Tabstate.Add(0) 'Key tab
-        Tabstate.Add(0) 'Constants
-        Tabstate.Add(0) 'Intake design
-        Tabstate.Add(0) 'Engine design
-        Tabstate.Add(0) 'Nozzle design
+        Tabstate.Add(0) 'Engine
+        Tabstate.Add(0) 'Thrust
+        Tabstate.Add(0) 'Shock
+        Tabstate.Add(0) 'Wing
+        Tabstate.Add(0) 'Notes
 
     End Sub
 
     Sub PopulateSwitches()
 
         'Populate switches
-        Switches.Add(0) 'nozzle index 0
-        Switches.Add(0) 'Throat index 1
-        Switches.Add(0) 'Design thrust index 2
-        Switches.Add(0) 'Motor-Nozzle mass flow match index 3
-        Switches.Add(0) 'Warm button switches
-        Switches.Add(0)   '(slope switch to be added mabey) index 5 
+        Switches.Add(0) 'nozzle input: 0 mass flow, 1 diameter, 2 area, 3 engine core
+        Switches.Add(0) 'engine: 0 turbojet, 1 turbofan
+        Switches.Add(0) 'flight input: 0 velocity, 1 Mach
+        Switches.Add(0) 'atmosphere day, an index into Atmos_Days
+        Switches.Add(0) 'thermal conductivity: 0 power law, 1 Sutherland, 2 polynomial
+        Switches.Add(0) 'oblique shock solution: 0 weak, 1 strong
 
     End Sub
 

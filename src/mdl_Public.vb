@@ -136,7 +136,7 @@ Module mdl_Public
     Public Gamma_fT As Decimal ' Ratio of Cp to Cv at Temperature T
     Public CpfT As Decimal ' Specific heat at constant pressure at Temperature T
     Public CvfT As Decimal ' Specific heat at constant volume at Temperature T
-    Public kft As Decimal ' Isobaric coefficient of volume expansion
+    Public kft As Decimal ' Thermal conductivity at Temperature T
     Public KfT_Table As DataTable
     Public CaptureLabel As String
 #Region "Nozzle table variables"
