@@ -191,12 +191,12 @@ Partial Public Class Aero_1
     End Sub
 
     Private Sub Txt_Altitude_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txt_Altitude.Leave
-        Dim ctlind As Integer
+        Dim Found As Integer
         ' The typed value is only added to the list and dropdown when no exact entry already
         ' exists, which keeps duplicates out.
-        ctlind = Txt_Altitude.FindStringExact(Txt_Altitude.Text)
+        Found = Txt_Altitude.FindStringExact(Txt_Altitude.Text)
         If Not String.IsNullOrEmpty(Txt_Altitude.Text) Then
-            If ctlind <= -1 Then
+            If Found <= -1 Then
                 Altitudelist.Add(CType(Txt_Altitude.Text, Decimal))
                 Altitudelist.Sort()
                 Txt_Altitude.Items.Add(CType(Txt_Altitude.Text, Decimal))
@@ -225,10 +225,10 @@ Partial Public Class Aero_1
     End Sub
 
     Private Sub Txt_Flight_VEL_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txt_Flight_VEL.Leave
-        Dim ctlind As Integer
-        ctlind = Txt_Flight_VEL.FindStringExact(Txt_Flight_VEL.Text)
+        Dim Found As Integer
+        Found = Txt_Flight_VEL.FindStringExact(Txt_Flight_VEL.Text)
         If Not String.IsNullOrEmpty(Txt_Flight_VEL.Text) Then
-            If ctlind <= -1 Then
+            If Found <= -1 Then
                 FlightVelList.Add(CType(Txt_Flight_VEL.Text, Decimal))
                 FlightVelList.Sort()
                 Txt_Flight_VEL.Items.Add(CType(Txt_Flight_VEL.Text, Decimal))
@@ -269,10 +269,10 @@ Partial Public Class Aero_1
     End Sub
 
     Private Sub Txt_Flight_Mach_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txt_Flight_Mach.Leave
-        Dim ctlind As Integer
-        ctlind = Txt_Flight_Mach.FindStringExact(Txt_Flight_Mach.Text)
+        Dim Found As Integer
+        Found = Txt_Flight_Mach.FindStringExact(Txt_Flight_Mach.Text)
         If Not String.IsNullOrEmpty(Txt_Flight_Mach.Text) Then
-            If ctlind <= -1 Then
+            If Found <= -1 Then
                 FlightMachList.Add(CType(Txt_Flight_Mach.Text, Decimal))
                 FlightMachList.Sort()
                 Txt_Flight_Mach.Items.Add(CType(Txt_Flight_Mach.Text, Decimal))

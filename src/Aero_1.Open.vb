@@ -70,12 +70,12 @@ Partial Public Class Aero_1
                 Dim ShockRamp As Integer = Array.FindIndex(List, Function(s As String) s = "ShockRamplist")
                 Dim LISTEND As Integer = Array.FindIndex(List, Function(s As String) s = "Listend")
 
-                Dim nectr As Integer
+                Dim LineIndex As Integer
 
                 ' Writes to debug output only. When Listend is missing the index is -1 and the loop
                 ' does not run.
-                For nectr = 0 To LISTEND Step +1
-                    Debug.WriteLine(List(nectr))
+                For LineIndex = 0 To LISTEND Step +1
+                    Debug.WriteLine(List(LineIndex))
                     Debug.WriteLine("Endindex = " & LISTEND)
                 Next
 

@@ -93,16 +93,16 @@ Partial Public Class Aero_1
         sl_cv = Cv_funct_T(Temp_T)
 
         'ASSIGN THE VARIABLES FOR MENU ITEMS WHICH ARE TO BECOME=/TEMPORARILY REMOVED FROM THE TAB LIST
-        TempTab0 = TabControl1.TabPages(0)
-        TempTab1 = TabControl1.TabPages("Intake")
-        TempTab2 = TabControl1.TabPages("Engine")
-        TempTab3 = TabControl1.TabPages("Nozzle")
-        TempTab4 = TabControl1.TabPages("NozzGeo")
-        TempTab5 = TabControl1.TabPages("Throat_Exit")
-        TempTab6 = TabControl1.TabPages("Thrust")
-        TempTab7 = TabControl1.TabPages("Shock")
-        TempTab8 = TabControl1.TabPages("Wing")
-        TempTab9 = TabControl1.TabPages("Notes")
+        TempTab_Atmosphere = TabControl1.TabPages(0)
+        TempTab_Intake = TabControl1.TabPages("Intake")
+        TempTab_Engine = TabControl1.TabPages("Engine")
+        TempTab_Nozzle = TabControl1.TabPages("Nozzle")
+        TempTab_NozzGeo = TabControl1.TabPages("NozzGeo")
+        TempTab_ThroatExit = TabControl1.TabPages("Throat_Exit")
+        TempTab_Thrust = TabControl1.TabPages("Thrust")
+        TempTab_Shock = TabControl1.TabPages("Shock")
+        TempTab_Wing = TabControl1.TabPages("Wing")
+        TempTab_Notes = TabControl1.TabPages("Notes")
 
         'SET THE INITIAL STATES OF TABS Menu items:  REMOVE ALL THE OPTION TABS FROM DISPLAY 
         'These tabpages are removed only when Aero is loaded. Other tabs are in the Atmostabs for which Visible is already set to False.
@@ -203,45 +203,45 @@ Partial Public Class Aero_1
         If ThrustClicker.Checked = True Then
             'Check the overall sequenced boolean logic and look at the timing of events before trying to bypass sections.
             'IF WING, SHOCK AND NOTES are displayed.
-            If TabControl1.TabPages.Contains(TempTab7) = True And TabControl1.TabPages.Contains(TempTab8) = True And TabControl1.TabPages.Contains(TempTab9) = True Then
+            If TabControl1.TabPages.Contains(TempTab_Shock) = True And TabControl1.TabPages.Contains(TempTab_Wing) = True And TabControl1.TabPages.Contains(TempTab_Notes) = True Then
 
-                If TempTab6 Is Nothing = False Then
+                If TempTab_Thrust Is Nothing = False Then
                     ' Thrust goes ahead of Shock, Wing and Notes, which sit last when shown. For
                     ' example, with six pages including those three, Thrust goes to index 3 and
                     ' they move to 4, 5 and 6.
-                    TabControl1.TabPages.Insert(I - 3, TempTab6)
+                    TabControl1.TabPages.Insert(I - 3, TempTab_Thrust)
                 End If
 
                 'IF SHOCK AND WING are displayed.
-            ElseIf TabControl1.TabPages.Contains(TempTab7) = True And TabControl1.TabPages.Contains(TempTab8) = True Then
+            ElseIf TabControl1.TabPages.Contains(TempTab_Shock) = True And TabControl1.TabPages.Contains(TempTab_Wing) = True Then
 
-                If TempTab6 Is Nothing = False Then
-                    TabControl1.TabPages.Insert(I - 2, TempTab6)
+                If TempTab_Thrust Is Nothing = False Then
+                    TabControl1.TabPages.Insert(I - 2, TempTab_Thrust)
                 End If
 
                 'If Wing and notes are displayed.
-            ElseIf TabControl1.TabPages.Contains(TempTab8) = True And TabControl1.TabPages.Contains(TempTab9) = True Then
+            ElseIf TabControl1.TabPages.Contains(TempTab_Wing) = True And TabControl1.TabPages.Contains(TempTab_Notes) = True Then
 
-                If TempTab6 Is Nothing = False Then
-                    TabControl1.TabPages.Insert(I - 2, TempTab6)
+                If TempTab_Thrust Is Nothing = False Then
+                    TabControl1.TabPages.Insert(I - 2, TempTab_Thrust)
                 End If
 
                 'If Shock and Notes are displayed.
-            ElseIf TabControl1.TabPages.Contains(TempTab7) = True And TabControl1.TabPages.Contains(TempTab9) = True Then
+            ElseIf TabControl1.TabPages.Contains(TempTab_Shock) = True And TabControl1.TabPages.Contains(TempTab_Notes) = True Then
 
-                If TempTab6 Is Nothing = False Then
-                    TabControl1.TabPages.Insert(I - 2, TempTab6)
+                If TempTab_Thrust Is Nothing = False Then
+                    TabControl1.TabPages.Insert(I - 2, TempTab_Thrust)
                 End If
 
-            ElseIf TabControl1.TabPages.Contains(TempTab7) = True Or TabControl1.TabPages.Contains(TempTab8) = True Or TabControl1.TabPages.Contains(TempTab9) = True Then
+            ElseIf TabControl1.TabPages.Contains(TempTab_Shock) = True Or TabControl1.TabPages.Contains(TempTab_Wing) = True Or TabControl1.TabPages.Contains(TempTab_Notes) = True Then
 
-                If TempTab6 Is Nothing = False Then
-                    TabControl1.TabPages.Insert(I - 1, TempTab6)
+                If TempTab_Thrust Is Nothing = False Then
+                    TabControl1.TabPages.Insert(I - 1, TempTab_Thrust)
                 End If
             Else
 
-                If TempTab6 Is Nothing = False Then
-                    TabControl1.TabPages.Insert(I, TempTab6)
+                If TempTab_Thrust Is Nothing = False Then
+                    TabControl1.TabPages.Insert(I, TempTab_Thrust)
                 End If
 
             End If
@@ -250,9 +250,9 @@ Partial Public Class Aero_1
         Else 'is currently unchecked
 
             ' The page is fetched by name before Remove, because TabPages("Thrust") returns
-            ' Nothing once the page has left the collection. A Nothing TempTab6 makes the next
+            ' Nothing once the page has left the collection. A Nothing TempTab_Thrust makes the next
             ' check skip the insert.
-            TempTab6 = TabControl1.TabPages("Thrust")
+            TempTab_Thrust = TabControl1.TabPages("Thrust")
             TabControl1.Focus() 'Mono's TabControl throws when the page it removes holds the focus
             TabControl1.TabPages.Remove(Thrust)
             Tabstate(1) = 0
@@ -269,16 +269,16 @@ Partial Public Class Aero_1
         'If NotesClicker is currently CHECKED ie wanted True
         If NotesClicker.Checked = True Then
 
-            If TempTab9 Is Nothing = False Then
+            If TempTab_Notes Is Nothing = False Then
                 ' Notes is always appended, which keeps it as the last tab.
-                TabControl1.TabPages.Insert(I, TempTab9)
+                TabControl1.TabPages.Insert(I, TempTab_Notes)
             End If
 
             Tabstate(4) = 1
 
         Else 'is currently unchecked
 
-            TempTab9 = TabControl1.TabPages("Notes")
+            TempTab_Notes = TabControl1.TabPages("Notes")
             TabControl1.Focus() 'Mono's TabControl throws when the page it removes holds the focus
             TabControl1.TabPages.Remove(Notes)
             Tabstate(4) = 0
@@ -295,17 +295,17 @@ Partial Public Class Aero_1
         'If WingClicker is currently CHECKED ie wanted True
         If WingClicker.Checked = True Then
 
-            If TabControl1.TabPages.Contains(TempTab9) = True Then
+            If TabControl1.TabPages.Contains(TempTab_Notes) = True Then
 
-                If TempTab8 Is Nothing = False Then
+                If TempTab_Wing Is Nothing = False Then
                     ' Wing goes in front of Notes when Notes is shown, so Notes stays last.
-                    TabControl1.TabPages.Insert(I - 1, TempTab8)
+                    TabControl1.TabPages.Insert(I - 1, TempTab_Wing)
                 End If
 
             Else
 
-                If TempTab8 Is Nothing = False Then
-                    TabControl1.TabPages.Insert(I, TempTab8)
+                If TempTab_Wing Is Nothing = False Then
+                    TabControl1.TabPages.Insert(I, TempTab_Wing)
                 End If
 
             End If
@@ -314,7 +314,7 @@ Partial Public Class Aero_1
 
         Else 'is currently unchecked
 
-            TempTab8 = TabControl1.TabPages("Wing")
+            TempTab_Wing = TabControl1.TabPages("Wing")
             TabControl1.Focus() 'Mono's TabControl throws when the page it removes holds the focus
             TabControl1.TabPages.Remove(Wing)
             Tabstate(3) = 0
@@ -328,11 +328,11 @@ Partial Public Class Aero_1
         'If EngineClicker is currently CHECKED ie wanted True
         If EngineClicker.Checked = True Then
 
-            If TempTab2 Is Nothing = False Then
+            If TempTab_Engine Is Nothing = False Then
 
                 ' Engine goes to its fixed index 2, after Flight, whether or not Notes is present.
                 ' The other optional tabs instead count back from the end.
-                TabControl1.TabPages.Insert(2, TempTab2)
+                TabControl1.TabPages.Insert(2, TempTab_Engine)
 
 
                 'Switch off if on
@@ -379,7 +379,7 @@ Partial Public Class Aero_1
 
         Else
 
-            TempTab2 = TabControl1.TabPages("Engine")
+            TempTab_Engine = TabControl1.TabPages("Engine")
             TabControl1.Focus() 'Mono's TabControl throws when the page it removes holds the focus
             TabControl1.TabPages.Remove(Engine)
 
@@ -434,24 +434,24 @@ Partial Public Class Aero_1
         'If ShockClicker is currently CHECKED ie wanted True
         If ShockClicker.Checked = True Then
 
-            If TabControl1.TabPages.Contains(TempTab9) = True And TabControl1.TabPages.Contains(TempTab8) = True Then
+            If TabControl1.TabPages.Contains(TempTab_Notes) = True And TabControl1.TabPages.Contains(TempTab_Wing) = True Then
 
-                If TempTab7 Is Nothing = False Then
+                If TempTab_Shock Is Nothing = False Then
                     ' Shock goes before both Wing and Notes. With only one of them shown, it goes
                     ' one place from the end.
-                    TabControl1.TabPages.Insert(I - 2, TempTab7)
+                    TabControl1.TabPages.Insert(I - 2, TempTab_Shock)
                 End If
 
-            ElseIf TabControl1.TabPages.Contains(TempTab9) = True Or TabControl1.TabPages.Contains(TempTab8) = True Then
+            ElseIf TabControl1.TabPages.Contains(TempTab_Notes) = True Or TabControl1.TabPages.Contains(TempTab_Wing) = True Then
 
-                If TempTab7 Is Nothing = False Then
-                    TabControl1.TabPages.Insert(I - 1, TempTab7)
+                If TempTab_Shock Is Nothing = False Then
+                    TabControl1.TabPages.Insert(I - 1, TempTab_Shock)
                 End If
 
             Else
 
-                If TempTab7 Is Nothing = False Then
-                    TabControl1.TabPages.Insert(I, TempTab7)
+                If TempTab_Shock Is Nothing = False Then
+                    TabControl1.TabPages.Insert(I, TempTab_Shock)
                 End If
 
             End If
@@ -460,7 +460,7 @@ Partial Public Class Aero_1
 
         Else 'is currently unchecked
 
-            TempTab7 = TabControl1.TabPages("Shock")
+            TempTab_Shock = TabControl1.TabPages("Shock")
             TabControl1.Focus() 'Mono's TabControl throws when the page it removes holds the focus
             TabControl1.TabPages.Remove(Shock)
             Tabstate(2) = 0

@@ -6,16 +6,16 @@ Imports System.Windows.Forms.DataVisualization.Charting
 Partial Public Class Aero_1
     Inherits System.Windows.Forms.Form
 
-    Dim TempTab0 As System.Windows.Forms.TabPage
-    Dim TempTab1 As System.Windows.Forms.TabPage
-    Dim TempTab2 As System.Windows.Forms.TabPage
-    Dim TempTab3 As System.Windows.Forms.TabPage
-    Dim TempTab4 As System.Windows.Forms.TabPage
-    Dim TempTab5 As System.Windows.Forms.TabPage
-    Dim TempTab6 As System.Windows.Forms.TabPage
-    Dim TempTab7 As System.Windows.Forms.TabPage
-    Dim TempTab8 As System.Windows.Forms.TabPage
-    Dim TempTab9 As System.Windows.Forms.TabPage
+    Dim TempTab_Atmosphere As System.Windows.Forms.TabPage
+    Dim TempTab_Intake As System.Windows.Forms.TabPage
+    Dim TempTab_Engine As System.Windows.Forms.TabPage
+    Dim TempTab_Nozzle As System.Windows.Forms.TabPage
+    Dim TempTab_NozzGeo As System.Windows.Forms.TabPage
+    Dim TempTab_ThroatExit As System.Windows.Forms.TabPage
+    Dim TempTab_Thrust As System.Windows.Forms.TabPage
+    Dim TempTab_Shock As System.Windows.Forms.TabPage
+    Dim TempTab_Wing As System.Windows.Forms.TabPage
+    Dim TempTab_Notes As System.Windows.Forms.TabPage
 
     ''''VARIABLES'''
 
