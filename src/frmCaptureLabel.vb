@@ -21,13 +21,13 @@ Public Class frmCaptureLabel
 
         'The label is assigned to a listview
         Dim LV As New ListViewItem
-        ' Counter - 1 picks the most recent thrust, so Counter must be at least 1 here.
         LV.Text = CaptureLabel
 
         'The Listview used is the frmStoredValues listview. So the frmStoredValues is loaded ready for the values 
         frmStoredValues.ListView_StoredThrust.Items.Add(LV)
 
         'The net thrust that we want to save is added to the listview
+        ' Counter - 1 picks the most recent thrust, so Counter must be at least 1 here.
         LV.SubItems.Add(CStr(ThrustList(Counter - 1)))
 
         'frmStoredValues is displayed
